@@ -1,0 +1,51 @@
+Partial Class VulnerabilityPatcher
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents winupdateload As System.ComponentModel.BackgroundWorker
+    Friend WithEvents RSSICON As System.Windows.Forms.PictureBox
+    Friend WithEvents ChromeLabel As System.Windows.Forms.Label
+    Friend WithEvents PictureBox25 As System.Windows.Forms.PictureBox
+    Friend WithEvents ChromeRightClickMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RTB As System.Windows.Forms.RichTextBox
+    Friend WithEvents RTBRightClick As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TstToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CopySelectedTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CCleanerLabel As System.Windows.Forms.Label
+    Friend WithEvents PictureBox27 As System.Windows.Forms.PictureBox
+    Friend WithEvents CCleanerRightClickMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents FacebookICON As System.Windows.Forms.PictureBox
+    Friend WithEvents ForumIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents DonateIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents RestorePointIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents LogIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents abouticon As System.Windows.Forms.PictureBox
+    Friend WithEvents agreementicon As System.Windows.Forms.PictureBox
+    Friend WithEvents OptionsMain As System.Windows.Forms.Panel
+    Friend WithEvents OptionalUpdateInstall As System.Windows.Forms.CheckBox
+    Friend WithEvents DisableSilentInstallCheckbox As System.Windows.Forms.CheckBox
+    Friend WithEvents DeleteIconsCheckbox As System.Windows.Forms.CheckBox
+    Friend WithEvents CHKBTN As System.Windows.Forms.Button
+    Friend WithEvents Reset_OPT As System.Windows.Forms.Button
+    Friend WithEvents SkipReader_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipLabel As System.Windows.Forms.Label
+    Friend WithEvents SkipFlashPL_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipiTunes_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipQuickTime_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipJRE_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipJREx64_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipFirefox_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipSchockwave_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipFlashAX_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipAir_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipCCleaner_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipChrome_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipSilverlight_CHK As System.Windows.Forms.CheckBox
+End Class

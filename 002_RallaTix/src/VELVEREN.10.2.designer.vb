@@ -1,0 +1,55 @@
+Partial Class VELVEREN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SkipWiseRegistry_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipWorldWideTelescope_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipSCCM07_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipProcessHacker_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipWinSCP_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipToroiseSVN_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipPnotes_chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipPDFEdit_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipVirtualBox_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipWindowsRepair_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipSST_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipTeamViewer_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipµTorrent_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipRevo_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipWinRAR_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipPidgin_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipRealPlayer_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipSafari_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipPicasa_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipSpybot_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipVLCMedia_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipWireShark_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipYahooMsg_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipThunderBird_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipCCleaner_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipChrome_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipAdobeAIR_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents CHK_KillPrograms As System.Windows.Forms.CheckBox
+    Friend WithEvents AutoRunWindowsUpdates As System.Windows.Forms.CheckBox
+    Friend WithEvents CHK_Restart As System.Windows.Forms.CheckBox
+    Friend WithEvents CHK_Shutdown As System.Windows.Forms.CheckBox
+    Friend WithEvents DeleteIconsCheckbox As System.Windows.Forms.CheckBox
+    Friend WithEvents DisableLogs_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipLabel As System.Windows.Forms.Label
+    Friend WithEvents MinimizeToTrayUpdates_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents MinimizeToTray_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents DisableAutoUpdate_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents RestorePoint_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents Reset_OPT As System.Windows.Forms.Button
+    Friend WithEvents SaveLog_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SeperatorLabel As System.Windows.Forms.Label
+    Friend WithEvents BTN_CMDLINE As System.Windows.Forms.Button
+    Friend WithEvents LogPathPicture As System.Windows.Forms.PictureBox
+    Friend WithEvents AppPanel As System.Windows.Forms.Panel
+    Friend WithEvents CommonSoftware As System.Windows.Forms.PictureBox
+    Protected WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Protected WithEvents Label15 As System.Windows.Forms.Label
+    Protected WithEvents Label7 As System.Windows.Forms.Label
+    Protected WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Chk_MagicISOCHK As System.Windows.Forms.CheckBox
+    Protected WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class VELVEREN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Chk_DAEMONToolsLite As System.Windows.Forms.CheckBox
+    Friend WithEvents UpdateIcon As PictureBox
+    Friend WithEvents SelectUtilities As Label
+    Friend WithEvents SelectDeveloper As Label
+    Friend WithEvents SelectMediaTools As Label
+    Friend WithEvents SelectGraphics As Label
+    Friend WithEvents SelectMultimedia As Label
+    Friend WithEvents SelectBrowsers As Label
+    Friend WithEvents SelectMessaging As Label
+    Friend WithEvents SelectSharing As Label
+    Friend WithEvents SelectMiscellaneous As Label
+    Friend WithEvents SelectPhone As Label
+    Friend WithEvents SelectSecurity As Label
+    Friend WithEvents LanguageLabel As Label
+    Friend WithEvents LanguageDropDown As ComboBox
+    Friend WithEvents EnableBeta_Chk As CheckBox
+    Friend WithEvents DisableSilentInstallCheckbox As CheckBox
+    Friend WithEvents Chk_KeepContent As CheckBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents SkipHOtspotSHield_Chk As CheckBox
+    Friend WithEvents SkipSteam_Chk As CheckBox
+    Friend WithEvents SkipPeaZip As CheckBox
+    Friend WithEvents Panel_Skip As System.Windows.Forms.Panel
+    Friend WithEvents Skipzoner_chk As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_OracleJava8x64 As CheckBox
+    Friend WithEvents Chk_OracleJava8x86 As CheckBox
+    Friend WithEvents SkipJRE8x64_Chk As CheckBox
+    Friend WithEvents SkipJRE8x86_Chk As CheckBox
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents Chk_AnyVideoConverter As CheckBox
+    Friend WithEvents SkipAnyVideoConverter_chk As CheckBox
+    Friend WithEvents SkipSUPERAntiSpyware_Chk As CheckBox
+    Friend WithEvents SkipAutoHotKey_Chk As CheckBox
+    Friend WithEvents SkipStartupDelayer_Chk As CheckBox
+    Friend WithEvents Chk_StartupDelayer As CheckBox
+    Friend WithEvents SkipUnchecky_chk As CheckBox
+    Friend WithEvents Chk_MalwareBytesAntiExploit As CheckBox
+    Friend WithEvents SkipMalwarebytesAE_Chk As CheckBox
+    Friend WithEvents Button1 As Button
+    Friend WithEvents BTN_Export As Button
+    Friend WithEvents SkipClassicShell_Chk As CheckBox
+    Friend WithEvents Chk_ClassicShell As CheckBox
+    Friend WithEvents DesktopShortcut_Chk As CheckBox
+    Friend WithEvents SkipTeamSPeak_chk As CheckBox
+    Friend WithEvents skipSumatraPDF_Chk As CheckBox
+    Friend WithEvents skipAVGFree_chk As CheckBox
+    Friend WithEvents Chk_AVGFree As CheckBox
+    Friend WithEvents SkipAvant_chk As CheckBox
+    Friend WithEvents Chk_Avant As CheckBox
+    Friend WithEvents SkipMP3Tag_Chk As CheckBox
+End Class

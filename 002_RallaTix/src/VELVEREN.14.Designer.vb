@@ -1,0 +1,67 @@
+Partial Class VELVEREN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Chk_Malwarebytes_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_AvastAntivirus_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_AVG_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_360TotalSecurity_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_KeePass_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_IObitMalwareFighter_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_GlassWire_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents PctBxExpandMainApps As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_Uplay_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_Steam_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_GOGGalaxy_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_EAApp_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_NvidiaPhysX_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_GOGGalaxy As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_EAApp As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_NvidiaPhysX As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Uplay As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Steam As System.Windows.Forms.CheckBox
+    Protected WithEvents PctBxPorableApps As System.Windows.Forms.PictureBox
+    Friend WithEvents PctBxExpandPortableApps As System.Windows.Forms.PictureBox
+    Friend WithEvents PctBxPortableApps As System.Windows.Forms.PictureBox
+    Protected WithEvents Lbl_PortableSoftwareHeader As System.Windows.Forms.Label
+    Friend WithEvents Chk_PortableWSUSOfflineUpdates_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableWindowsUpdateMiniTool_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableWindowsRepair_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableUltimateWindowsTweaker_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableTorBrowser_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableSysinternalsSuite_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableSubtitleWorkshop_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableRecuva_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableRogueKillerx86_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableSpeedyFox_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableRufus_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableOOShutUp_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableRKill_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableSpeccy_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableRogueKillerx64_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableASSSDBenchmark_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableComboFix_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableDOSBox_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableDesktopOK_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableAdwCleaner_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableCCleaner_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableDesktopOKx64_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableDefraggler_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableDShutdown_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableGeekUninstaller_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableKasperskyTDSSKiller_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableDDU_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableGPUZ_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableInSpectre_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableSpeccy As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableUltimateWindowsTweaker As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableAdwCleaner As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableTorBrowser As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableDOSBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableRufus As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableWSUSOfflineUpdates As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableRecuva As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableWindowsUpdateMiniTool As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableComboFix As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableWindowsRepair As System.Windows.Forms.CheckBox
+
+End Class

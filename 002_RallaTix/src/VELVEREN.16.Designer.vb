@@ -1,0 +1,51 @@
+Partial Class VELVEREN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_CreateDesktopShortcut As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_DeleteDesktopShortcuts As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_MinimizeWhenPerformingUpdates As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_MinimizeToTrayWhenMinimized As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_MinimizeToTrayWhenClosed As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_Options_Language As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Options_Language As System.Windows.Forms.ComboBox
+    Friend WithEvents Btn_Options_ResetAll As System.Windows.Forms.Button
+    Friend WithEvents Button_Options_Switches As System.Windows.Forms.Button
+    Friend WithEvents Btn_Options_Export As System.Windows.Forms.Button
+    Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_AutoCloseAppsBeforeUpdate As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_CreateRestorePoint As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_DisableAutoUpdatingAllApps As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_DisableLogFile As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_DisableRallaTixSelfUpdater As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_DisableSilentInstallOfApps As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_EnableRallaTixBetas As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_EnableVerboseLogging As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_DownloadOnlyMode As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_ITCacheMode As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_DontDeleteAppInstallers As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel_Main_UpdateStatus As System.Windows.Forms.Panel
+    Friend WithEvents RTB As System.Windows.Forms.RichTextBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_DownloadPathChange As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_LogSaveFolder As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_Install32BitWhenAvailable As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Redist2022x86 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Redist2022x86_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_Redist2022x64 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Redist2022x64_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_Freeplane_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_Freeplane As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_GitHubDesktop_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_GitHubDesktop As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_SpeedCrunch As CheckBox
+    Friend WithEvents Chk_SpeedCrunch_ICO As PictureBox
+    Friend WithEvents Chk_VisualStudioCode As CheckBox
+    Friend WithEvents Chk_VisualStudioCode_ICO As PictureBox
+    Friend WithEvents Chk_AnyDesk_ICO As PictureBox
+    Friend WithEvents Chk_AnyDesk As CheckBox
+End Class

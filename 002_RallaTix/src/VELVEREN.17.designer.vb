@@ -1,0 +1,56 @@
+Partial Class VELVEREN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Chk_VNCViewer As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_VNCViewer_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_VNCServer As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_VNCServer_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_Windscribe As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Windscribe_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_ImageGlass_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_ImageGlass As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_BitdefenderAR_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_BitdefenderAR As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableAeroAdmin_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableAeroAdmin As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableAnyDeskPortable_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableAnyDeskPortable As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_PortableBitdefenderUSB_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_PortableBitdefenderUSB As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_AuslogicsDiskDefrag_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_AuslogicsDiskDefrag As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_BleachBit_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_BleachBit As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Everything_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_Everything As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_SABnzbd_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_SABnzbd As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_WinaeroTweaker_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_WinaeroTweaker As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStrip_PortableAppReset As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator__UnderUninstallApp As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Chk_AdvancedUninstallerPRO_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_AdvancedUninstallerPRO As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_ShareX_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_ShareX As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Zotero_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_Zotero As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_OBSStudio As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_OBSStudio_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_MusicBrainzPicard As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_MusicBrainzPicard_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_Atom_ICO As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_Atom As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_AutoStartUpdateOnOpen As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_UpdatedAppColor As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_OutdatedAppColor As System.Windows.Forms.CheckBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_Options_DisableAutoCollapsingOfGroups As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_AppPanelBackcolor As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Options_AppendComputerNameToLog As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStrip_DisableAutoUpdatePerApp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator__UnderDisableAutoUpdatePerApp As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ChkBxCollapseMainSoftware As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBxCollapsePortableSoftware As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,1451 @@
+Imports Microsoft.Win32
+Imports System.ComponentModel
+Imports System.Text
+Imports NETWORKLIST
+Imports System.Management
+Imports IWshRuntimeLibrary
+
+Partial Public Class VELVEREN
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Walks every subkey of HKEY_LOCAL_MACHINE\KeyPath and tests each entry that has a DisplayName
+    ''' against the known programs below. OutPut selects the pass. "Outdated" handles entries below
+    ''' the known version: it paints the checkbox red, adds to AppsHKLM, and lists and ticks the
+    ''' entry unless ReScan is set. "Updated" handles entries at or above the known version: it
+    ''' paints the checkbox dark green and lists the entry unless ReScan is set. The method sets
+    ''' properties on RTB and the checkboxes directly, so it has to run on the thread that owns the
+    ''' form.
+    ''' </summary>
+    Sub CheckApps(KeyPath As String, OutPut As String)
+        ' On Error Resume Next covers the whole method, so any failing statement is skipped and
+        ' execution carries on with the next one. A missing DisplayVersion or a version string
+        ' that cannot be parsed does not stop the scan of the remaining entries. Code added here
+        ' will not raise its own errors either.
+        On Error Resume Next
+        'Make sure we re scanning the correct register
+        Dim Key As RegistryKey = Registry.LocalMachine.OpenSubKey(KeyPath, False)
+        Dim subkey As String
+        Dim RegKey As RegistryKey
+        ' Each name returned by GetSubKeyNames is opened as its own key on the next line.
+        For Each subkey In Key.GetSubKeyNames()
+            ' KeyPath is joined to the subkey name with no separator, so KeyPath must end with a
+            ' backslash. "SOFTWARE\...\Uninstall\" plus "Foo" gives "SOFTWARE\...\Uninstall\Foo".
+            ' Both keys are opened with writable set to False, so this method only reads the
+            ' registry.
+            RegKey = Registry.LocalMachine.OpenSubKey(KeyPath & subkey, False)
+            ' Entries without a DisplayName value are not judged at all. The counter x at the end
+            ' of the loop still grows by one for them, so x goes up once per subkey visited, not
+            ' once per program matched.
+            If RegKey.GetValueNames.Contains("DisplayName") Then
+                RTB.SelectionColor = Color.Black
+                ' From here on subkey holds the DisplayName text, not the registry key name, and
+                ' every name test below matches against it. For Each assigns the next key name at
+                ' the top of each pass, so overwriting subkey here does not disturb the walk over
+                ' GetSubKeyNames.
+                subkey = RegKey.GetValue("DisplayName")
+                Dim installedVersion As String = RegKey.GetValue("DisplayVersion")
+                ' Everything except digits and dots is removed. "2.1.0 beta" becomes "2.1.0" and
+                ' "3.5 build 12" becomes "3.512". Digits inside words are kept, so "10.0 (x64)"
+                ' becomes "10.064". If DisplayVersion is absent, GetValue returns Nothing and the
+                ' ToString call raises, which On Error Resume Next passes over.
+                installedVersion = System.Text.RegularExpressions.Regex.Replace(installedVersion.ToString(), "[^0-9.]", "")
+                ' extV applies the same filter to the display name. It serves programs whose
+                ' version appears only in their name: "Tool 1.71" gives "1.71". Every digit in the
+                ' name is kept, so "App 2 Suite 3.1" gives "23.1". Most checks that use extV print
+                ' only the name, because the version is already part of it.
+                Dim extV = System.Text.RegularExpressions.Regex.Replace(subkey.ToString(), "[^0-9.]", "")
+                ' Version accepts two to four dot-separated numeric parts. Stripped values such as
+                ' "", "7" or "1..2" make this constructor throw, and On Error Resume Next moves
+                ' past the assignment. Checks that use convertTeminVer compare Version objects
+                ' part by part as numbers, so 10.0 ranks above 9.5 and 1.10 above 1.9.
+                Dim convertTeminVer As Version = New Version(installedVersion)
+
+                ' The tests below are separate Ifs, not ElseIf, so one display name can satisfy
+                ' several of them and every matching block runs. String.Contains is a
+                ' case-sensitive substring test, so each ...Name value must match the
+                ' capitalization used in the registry.
+                If subkey.ToString.Contains(UTorrentName) Then
+                    ' In the "Outdated" pass the line is appended and the checkbox ticked only
+                    ' when ReScan is False. On a rescan the color and the AppsHKLM count still
+                    ' change, but the list text and the user's own ticks are left alone. Most
+                    ' blocks below follow this same pattern.
+                    If installedVersion < UTorrentVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Utorrent.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Utorrent.Checked = True
+                        ' AppsHKLM is never reset inside this method, so it accumulates across
+                        ' calls. Two calls that each find one outdated program raise it by 2.
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= UTorrentVer And OutPut = "Updated" Then
+                        If subkey.ToString.Contains(UTorrentName) And installedVersion >= UTorrentVer Then
+                            Chk_Utorrent.ForeColor = Color.DarkGreen
+                        End If
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' is64bit decides which number 7-Zip is judged by. When it is 1, the
+                ' DisplayVersion is compared; otherwise the number stripped from the display name
+                ' (extV) is compared.
+                If is64bit = 1 Then
+                    If subkey.ToString.Contains(SevenZipName) Then
+                        If installedVersion < SevenZipVer And OutPut = "Outdated" Then
+                            ' The outdated 7-Zip line is passed to updater.ReportProgress with 14
+                            ' as the progress value instead of being appended to RTB here. The
+                            ' updated line below still goes straight to RTB.
+                            If ReScan = False Then updater.ReportProgress(14, subkey & "  -  " & installedVersion)
+                            Chk_7Zip.ForeColor = Color.Red
+                            If ReScan = False Then Chk_7Zip.Checked = True
+                            AppsHKLM = AppsHKLM + 1
+                        ElseIf installedVersion >= SevenZipVer And OutPut = "Updated" Then
+                            Chk_7Zip.ForeColor = Color.DarkGreen
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        End If
+                    End If
+                Else
+                    ' On machines where is64bit is not 1, 7-Zip is judged by the version found in
+                    ' its display name, while the listed text still shows the DisplayVersion.
+                    If subkey.ToString.Contains(SevenZipName) Then
+                        If extV < SevenZipVer And OutPut = "Outdated" Then
+                            ' As in the other 7-Zip branch, the outdated line goes through
+                            ' updater.ReportProgress with 14 rather than RTB.AppendText.
+                            If ReScan = False Then updater.ReportProgress(14, subkey & "  -  " & installedVersion)
+                            Chk_7Zip.ForeColor = Color.Red
+                            If ReScan = False Then Chk_7Zip.Checked = True
+                            AppsHKLM = AppsHKLM + 1
+                        ElseIf extV >= SevenZipVer And OutPut = "Updated" Then
+                            Chk_7Zip.ForeColor = Color.DarkGreen
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        End If
+                    End If
+                End If
+                If subkey.ToString.Contains(AirName) Then
+                    ' Adobe AIR is compared as a Version against AirVerConverted, so multi-digit
+                    ' parts order numerically. "Not >=" treats anything that is not at or above
+                    ' the known version as outdated.
+                    If Not convertTeminVer >= AirVerConverted And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_AdobeAir.ForeColor = Color.Red
+                        If ReScan = False Then Chk_AdobeAir.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf convertTeminVer >= AirVerConverted And OutPut = "Updated" Then
+                        Chk_AdobeAir.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' Flash Player has one entry per browser type. Names containing "ActiveX" are
+                ' judged against FlashPlayerVer on Chk_AdobeFlashPlayer. The "Plugin" and "NP"
+                ' blocks that follow both feed Chk_AdobeFlashPlugin and use FlashPluginVer.
+                If subkey.ToString.Contains("Adobe Flash Player") And subkey.ToString.Contains("ActiveX") Then
+                    If installedVersion < FlashPlayerVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_AdobeFlashPlayer.ForeColor = Color.Red
+                        If ReScan = False Then Chk_AdobeFlashPlayer.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= FlashPlayerVer And OutPut = "Updated" Then
+                        Chk_AdobeFlashPlayer.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' This block and the "NP" block below share one checkbox. Each matching entry adds
+                ' to AppsHKLM on its own, so two outdated plugin entries count as two.
+                If subkey.ToString.Contains("Adobe Flash Player") And subkey.ToString.Contains("Plugin") Then
+                    If installedVersion < FlashPluginVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_AdobeFlashPlugin.ForeColor = Color.Red
+                        If ReScan = False Then Chk_AdobeFlashPlugin.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= FlashPluginVer And OutPut = "Updated" Then
+                        Chk_AdobeFlashPlugin.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains("Adobe Flash Player") And subkey.ToString.Contains("NP") Then
+                    If installedVersion < FlashPluginVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_AdobeFlashPlugin.ForeColor = Color.Red
+                        If ReScan = False Then Chk_AdobeFlashPlugin.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= FlashPluginVer And OutPut = "Updated" Then
+                        Chk_AdobeFlashPlugin.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' "Adobe Reader " keeps its trailing space, so the display name must have more
+                ' text after the word to match. Entries whose names also contain "Spelling" or
+                ' "Fonts" are not judged.
+                If subkey.ToString.Contains("Adobe Reader ") And Not subkey.ToString.Contains("Spelling") And Not subkey.ToString.Contains("Fonts") Then
+                    ' Reader is compared as a Version against ReaderVerConverted, so 11.0.10 ranks
+                    ' above 11.0.9.
+                    If Not convertTeminVer >= ReaderVerConverted And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_AdobeReader.ForeColor = Color.Red
+                        If ReScan = False Then Chk_AdobeReader.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf convertTeminVer >= ReaderVerConverted And OutPut = "Updated" Then
+                        Chk_AdobeReader.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(ShockWaveName) Then
+                    If installedVersion < ShockWaveVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_AdobeShockwave.ForeColor = Color.Red
+                        If ReScan = False Then Chk_AdobeShockwave.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= ShockWaveVer And OutPut = "Updated" Then
+                        Chk_AdobeShockwave.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' The version is taken from the display name, and only the name is listed because
+                ' it already carries the number.
+                If subkey.ToString.Contains(AnyVideoName) Then
+                    If extV < AnyVideoVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                        Chk_AnyVideoConverter.ForeColor = Color.Red
+                        If ReScan = False Then Chk_AnyVideoConverter.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf extV >= AnyVideoVer And OutPut = "Updated" Then
+                        Chk_AnyVideoConverter.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                    End If
+                End If
+                ' Entries whose names also contain "FF" or "LAME" are not judged against
+                ' AudacityVer.
+                If subkey.ToString.Contains(AudacityName) And Not subkey.ToString.Contains("FF") And Not subkey.ToString.Contains("LAME") Then
+                    If installedVersion < AudacityVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Audacity.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Audacity.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= AudacityVer And OutPut = "Updated" Then
+                        Chk_Audacity.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(AutoHotkeyName) Then
+                    If installedVersion < AutoHotkeyVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_autohotkey.ForeColor = Color.Red
+                        If ReScan = False Then Chk_autohotkey.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= AutoHotkeyVer And OutPut = "Updated" Then
+                        Chk_autohotkey.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(AvantBrowserName) Then
+                    If installedVersion < AvantBrowserVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Avant.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Avant.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= AvantBrowserVer And OutPut = "Updated" Then
+                        Chk_Avant.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(AVGName) Then
+                    ' AVG entries are judged only when the stripped DisplayVersion begins with
+                    ' AVGVer. With AVGVer "15.0", the version "15.0.6030" is checked and "14.0.4"
+                    ' is passed over in both passes.
+                    If installedVersion.ToString.StartsWith(AVGVer) Then
+                        If installedVersion < AVGVer And OutPut = "Outdated" Then
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                            Chk_AVGFree.ForeColor = Color.Red
+                            If ReScan = False Then Chk_AVGFree.Checked = True
+                            AppsHKLM = AppsHKLM + 1
+                        ElseIf installedVersion >= AVGVer And OutPut = "Updated" Then
+                            Chk_AVGFree.ForeColor = Color.DarkGreen
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        End If
+                    End If
+                End If
+                If subkey.ToString.Contains(CCleanerName) Then
+                    If installedVersion < CCleanerVer And OutPut = "Outdated" Then
+                        ' The outdated CCleaner line goes through updater.ReportProgress with 12
+                        ' as the progress value rather than being appended to RTB.
+                        If ReScan = False And OutPut = "Outdated" Then updater.ReportProgress(12, subkey & "  -  " & installedVersion)
+                        CHk_CCleaner.ForeColor = Color.Red
+                        ' This checkbox is ticked when FirstCheck is True, not keyed on ReScan. A
+                        ' rescan made while FirstCheck is still True ticks it again.
+                        If FirstCheck = True Then CHk_CCleaner.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= CCleanerVer And OutPut = "Updated" Then
+                        CHk_CCleaner.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(CDBurnerXPName) Then
+                    If installedVersion < CDBurnerXPVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_CDBurnerXP.ForeColor = Color.Red
+                        If ReScan = False Then Chk_CDBurnerXP.Checked = True
+                    ElseIf installedVersion >= CDBurnerXPVer And OutPut = "Updated" Then
+                        Chk_CDBurnerXP.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(ClassicShellName) Then
+                    If installedVersion < ClassicShellVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_ClassicShell.ForeColor = Color.Red
+                        If ReScan = False Then Chk_ClassicShell.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= ClassicShellVer And OutPut = "Updated" Then
+                        Chk_ClassicShell.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(SCCM2007TookitName) Then
+                    If installedVersion < SCCM2007TookitVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_SCCM2007Tookit.ForeColor = Color.Red
+                        If ReScan = False Then Chk_SCCM2007Tookit.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= SCCM2007TookitVer And OutPut = "Updated" Then
+                        Chk_SCCM2007Tookit.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(CoreFTPName) Then
+                    If installedVersion < CoreFTPVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_CoreFTP.ForeColor = Color.Red
+                        If ReScan = False Then Chk_CoreFTP.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= CoreFTPVer And OutPut = "Updated" Then
+                        Chk_CoreFTP.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' CPU-Z, like the other extV blocks, is judged by the number in its display name
+                ' and listed by name only.
+                If subkey.ToString.Contains(CPUZName) Then
+                    If extV < CPUZVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                        Chk_CPUZ.ForeColor = Color.Red
+                        If ReScan = False Then Chk_CPUZ.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf extV >= CPUZVer And OutPut = "Updated" Then
+                        Chk_CPUZ.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                    End If
+                End If
+                ' HWMonitor is judged by the number in its display name and listed by name only.
+                If subkey.ToString.Contains(HWMonitorName) Then
+                    If extV < HWMonitorVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                        Chk_HWMonitor.ForeColor = Color.Red
+                        If ReScan = False Then Chk_HWMonitor.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf extV >= HWMonitorVer And OutPut = "Updated" Then
+                        Chk_HWMonitor.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(DaemonName) Then
+                    If installedVersion < DaemonVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_DAEMONToolsLite.ForeColor = Color.Red
+                        If ReScan = False Then Chk_DAEMONToolsLite.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= DaemonVer And OutPut = "Updated" Then
+                        Chk_DAEMONToolsLite.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(DavMailName) Then
+                    If installedVersion < DavMailVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_DavMail.ForeColor = Color.Red
+                        If ReScan = False Then Chk_DavMail.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= DavMailVer And OutPut = "Updated" Then
+                        Chk_DavMail.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(DriverBootserName) Then
+                    If installedVersion < DriverBootserVer Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_DriverBooster.ForeColor = Color.Red
+                        If ReScan = False Then Chk_DriverBooster.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= DriverBootserVer And OutPut = "Updated" Then
+                        Chk_DriverBooster.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(EditPadLiteName) Then
+                    If installedVersion < EditPadLiteVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_EditPadLite.ForeColor = Color.Red
+                        If ReScan = False Then Chk_EditPadLite.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= EditPadLiteVer And OutPut = "Updated" Then
+                        Chk_EditPadLite.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' eMule has no version test. Any entry containing eMuleName turns its checkbox
+                ' dark green in either pass, is listed by name only in the "Updated" pass, and
+                ' never adds to AppsHKLM.
+                If subkey.ToString.Contains(eMuleName) Then
+                    Chk_eMule.ForeColor = Color.DarkGreen
+                    If ReScan = False And OutPut = "Updated" Then RTB.AppendText(subkey & Environment.NewLine)
+                End If
+                If subkey.ToString.Contains(EvernoteName) Then
+                    If installedVersion < EvernoteVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Evernote.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Evernote.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= EvernoteVer And OutPut = "Updated" Then
+                        Chk_Evernote.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(FeedDemonName) Then
+                    If installedVersion < FeedDemonVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_FeedDemon.ForeColor = Color.Red
+                        If ReScan = False Then Chk_FeedDemon.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= FeedDemonVer And OutPut = "Updated" Then
+                        Chk_FeedDemon.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(FileZillaName) Then
+                    If Not convertTeminVer >= FileZilaVerConvered Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_FileZilla.ForeColor = Color.Red
+                        If ReScan = False Then Chk_FileZilla.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf convertTeminVer >= FileZilaVerConvered And OutPut = "Updated" Then
+                        Chk_FileZilla.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(Foobar2000Name) Then
+                    If installedVersion < Foobar2000Ver And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Foobar2000.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Foobar2000.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= Foobar2000Ver And OutPut = "Updated" Then
+                        Chk_Foobar2000.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(FoxitReaderName) Then
+                    If installedVersion < FoxitReaderVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_FoxitReader.ForeColor = Color.Red
+                        If ReScan = False Then Chk_FoxitReader.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= FoxitReaderVer And OutPut = "Updated" Then
+                        Chk_FoxitReader.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(FreeDownloadManagerName) Then
+                    ' Free Download Manager is judged by the number stripped from its display
+                    ' name.
+                    If extV < FreeDownloadManagerVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                        Chk_FreeDownloadManager.ForeColor = Color.Red
+                        If ReScan = False Then Chk_FreeDownloadManager.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf extV >= FreeDownloadManagerVer And OutPut = "Updated" Then
+                        Chk_FreeDownloadManager.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(FTPRushName) Then
+                    If installedVersion < FTPRushVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_FTPRush.ForeColor = Color.Red
+                        If ReScan = False Then Chk_FTPRush.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= FTPRushVer And OutPut = "Updated" Then
+                        Chk_FTPRush.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(GimpName) Then
+                    If installedVersion < GimpVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Gimp.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Gimp.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= GimpVer And OutPut = "Updated" Then
+                        Chk_Gimp.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(GlaryUtilitiesName) Then
+                    ' Glary Utilities is compared as a Version against GlaryUtilitiesVerCoverted.
+                    If Not convertTeminVer >= GlaryUtilitiesVerCoverted And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_GlaryUtilities.ForeColor = Color.Red
+                        If ReScan = False Then Chk_GlaryUtilities.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf convertTeminVer >= GlaryUtilitiesVerCoverted And OutPut = "Updated" Then
+                        Chk_GlaryUtilities.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(GOMPlayerName) Then
+                    If installedVersion < GOMPlayerVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_GOMPlayer.ForeColor = Color.Red
+                        If ReScan = False Then Chk_GOMPlayer.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= GOMPlayerVer And OutPut = "Updated" Then
+                        Chk_GOMPlayer.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' Display names that also contain "Backup" are not judged as Chrome.
+                If subkey.ToString.Contains(ChromeName) And Not subkey.ToString.Contains("Backup") Then
+                    ' Chrome is compared as a Version, which keeps parts such as 40.0.2214.115 in
+                    ' numeric order.
+                    If Not convertTeminVer >= ChromeVerConverted And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_GoogleChrome.ForeColor = Color.Red
+                        If ReScan = False Then Chk_GoogleChrome.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf convertTeminVer >= ChromeVerConverted And OutPut = "Updated" Then
+                        Chk_GoogleChrome.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(GoogleEarthName) Then
+                    If installedVersion < GoogleEarthVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_GoogleEarth.ForeColor = Color.Red
+                        If ReScan = False Then Chk_GoogleEarth.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= GoogleEarthVer And OutPut = "Updated" Then
+                        Chk_GoogleEarth.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(HotspotName) Then
+                    If installedVersion < HotspotVer Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_HotspotShield.ForeColor = Color.Red
+                        If ReScan = False Then Chk_HotspotShield.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= HotspotVer And OutPut = "Updated" Then
+                        Chk_HotspotShield.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(IcloudName) Then
+                    If installedVersion < IcloudVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Icloud.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Icloud.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= IcloudVer And OutPut = "Updated" Then
+                        Chk_Icloud.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(ImgBurnName) Then
+                    If installedVersion < ImgBurnVer Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Imgburn.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Imgburn.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= ImgBurnVer And OutPut = "Updated" Then
+                        Chk_Imgburn.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(IrfanViewName) Then
+                    If installedVersion < IrfanViewVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_IrFanView.ForeColor = Color.Red
+                        If ReScan = False Then Chk_IrFanView.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= IrfanViewVer And OutPut = "Updated" Then
+                        Chk_IrFanView.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(iTunesName) Then
+                    If installedVersion < iTunesVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_AppleiTunes.ForeColor = Color.Red
+                        If ReScan = False Then Chk_AppleiTunes.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= iTunesVer And OutPut = "Updated" Then
+                        Chk_AppleiTunes.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' The 32-bit Java checkbox is used when is64bit is 0 or when the scanned key lies
+                ' under Wow6432Node, where 64-bit Windows lists 32-bit programs. Any other scan
+                ' fills the x64 checkbox. Scanning both registry views on a 64-bit machine
+                ' therefore sets both checkboxes.
+                If is64bit = 0 Or KeyPath.ToString.Contains("Wow6432Node") Then
+                    ' Names containing "Development Kit" are left out, so JDK entries are not
+                    ' judged as the runtime. This test uses subkey.Contains directly; it behaves
+                    ' the same as the ToString form used elsewhere.
+                    If subkey.ToString.Contains(JavaName) And Not subkey.Contains("Development Kit") Then
+                        If Not convertTeminVer >= JavaVerConvered And OutPut = "Outdated" Then
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                            Chk_OracleJavax86.ForeColor = Color.Red
+                            If ReScan = False Then Chk_OracleJavax86.Checked = True
+                            AppsHKLM = AppsHKLM + 1
+                        ElseIf convertTeminVer >= JavaVerConvered And OutPut = "Updated" Then
+                            Chk_OracleJavax86.ForeColor = Color.DarkGreen
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        End If
+                    End If
+                Else
+                    ' Same runtime test as above, routed to the x64 checkbox for keys outside
+                    ' Wow6432Node on a 64-bit machine.
+                    If subkey.ToString.Contains(JavaName) And Not subkey.Contains("Development Kit") Then
+                        If Not convertTeminVer >= JavaVerConvered And OutPut = "Outdated" Then
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                            Chk_OracleJavax64.ForeColor = Color.Red
+                            If ReScan = False Then Chk_OracleJavax64.Checked = True
+                            AppsHKLM = AppsHKLM + 1
+                        ElseIf convertTeminVer >= JavaVerConvered And OutPut = "Updated" Then
+                            Chk_OracleJavax64.ForeColor = Color.DarkGreen
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        End If
+                    End If
+                End If
+                ' Java 8 uses the same 32-bit/64-bit split with Java8Name and Java8VerConverted. A
+                ' display name that contains both JavaName and Java8Name is judged by both blocks.
+                If is64bit = 0 Or KeyPath.ToString.Contains("Wow6432Node") Then
+                    If subkey.ToString.Contains(Java8Name) And Not subkey.Contains("Development Kit") Then
+                        If Not convertTeminVer >= Java8VerConverted And OutPut = "Outdated" Then
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                            Chk_OracleJava8x86.ForeColor = Color.Red
+                            If ReScan = False Then Chk_OracleJava8x86.Checked = True
+                            AppsHKLM = AppsHKLM + 1
+                        ElseIf convertTeminVer >= Java8VerConverted And OutPut = "Updated" Then
+                            Chk_OracleJava8x86.ForeColor = Color.DarkGreen
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        End If
+                    End If
+                Else
+                    ' Java 8 entries outside Wow6432Node on a 64-bit machine fill the x64 Java 8
+                    ' checkbox.
+                    If subkey.ToString.Contains(Java8Name) And Not subkey.Contains("Development Kit") Then
+                        If Not convertTeminVer >= Java8VerConverted And OutPut = "Outdated" Then
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                            Chk_OracleJava8x64.ForeColor = Color.Red
+                            If ReScan = False Then Chk_OracleJava8x64.Checked = True
+                            AppsHKLM = AppsHKLM + 1
+                        ElseIf convertTeminVer >= Java8VerConverted And OutPut = "Updated" Then
+                            Chk_OracleJava8x64.ForeColor = Color.DarkGreen
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        End If
+                    End If
+                End If
+                If subkey.ToString.Contains(JetAudioName) Then
+                    If installedVersion < JetAudioVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_jetAudioBasic.ForeColor = Color.Red
+                        If ReScan = False Then Chk_jetAudioBasic.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= JetAudioVer And OutPut = "Updated" Then
+                        Chk_jetAudioBasic.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(KeePassName) Then
+                    If installedVersion < KeePassVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_KeePass.ForeColor = Color.Red
+                        If ReScan = False Then Chk_KeePass.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= KeePassVer And OutPut = "Updated" Then
+                        Chk_KeePass.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(KliteName) Then
+                    If Not convertTeminVer >= KliteVerConverted And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Klite.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Klite.Checked = True
+                    ElseIf convertTeminVer >= KliteVerConverted And OutPut = "Updated" Then
+                        Chk_Klite.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(LaunchyName) And OutPut = "Outdated" Then
+                    If extV < LaunchyVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                        Chk_Launchy.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Launchy.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf extV >= LaunchyVer And OutPut = "Updated" Then
+                        Chk_Launchy.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                    End If
+                End If
+                ' ToUpper makes the HELP exclusion ignore case, so help-pack entries of any
+                ' capitalization are skipped. The LibreOfficeName match itself stays
+                ' case-sensitive.
+                If subkey.ToString.Contains(LibreOfficeName) And Not subkey.ToString.ToUpper.Contains("HELP") Then
+                    If installedVersion < LibreOfficeVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_LibreOffice.ForeColor = Color.Red
+                        If ReScan = False Then Chk_LibreOffice.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= LibreOfficeVer And OutPut = "Updated" Then
+                        Chk_LibreOffice.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' MagicISO is judged by the number in its display name and listed by name only.
+                If subkey.ToString.Contains(MagicISOName) Then
+                    If extV < MagicISOVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                        Chk_MagicISOCHK.ForeColor = Color.Red
+                        If ReScan = False Then Chk_MagicISOCHK.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf extV >= MagicISOVer And OutPut = "Updated" Then
+                        Chk_MagicISOCHK.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(MalwarebytesAEName) Then
+                    If installedVersion < MalwarebytesAEVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_MalwareBytesAntiExploit.ForeColor = Color.Red
+                        If ReScan = False Then Chk_MalwareBytesAntiExploit.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= MalwarebytesAEVer And OutPut = "Updated" Then
+                        Chk_MalwareBytesAntiExploit.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' Display names containing "Exploit" are left to the Anti-Exploit block above, so
+                ' they are not also judged against MalwarebytesVer.
+                If subkey.ToString.Contains(MalwarebytesName) And Not subkey.ToString.Contains("Exploit") Then
+                    If installedVersion < MalwarebytesVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Malwarebytes.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Malwarebytes.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= MalwarebytesVer And OutPut = "Updated" Then
+                        Chk_Malwarebytes.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(MediaInfoName) Then
+                    If installedVersion < MediaInfoVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_MediaInfo.ForeColor = Color.Red
+                        If ReScan = False Then Chk_MediaInfo.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= MediaInfoVer And OutPut = "Updated" Then
+                        Chk_MediaInfo.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(MSEName) Then
+                    If installedVersion < MSEVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_MSEAntivirus.ForeColor = Color.Red
+                        If ReScan = False Then Chk_MSEAntivirus.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= MSEVer And OutPut = "Updated" Then
+                        Chk_MSEAntivirus.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' Entries whose uppercase name contains "SDK" are not judged as the Silverlight
+                ' runtime.
+                If subkey.ToString.Contains(SilverlightName) And Not subkey.ToString.ToUpper.Contains("SDK") Then
+                    If installedVersion < SilverlightVer And OutPut = "Outdated" Then
+                        ' As with CCleaner, the outdated line goes through updater.ReportProgress
+                        ' with 12 instead of RTB.
+                        If ReScan = False And OutPut = "Outdated" Then updater.ReportProgress(12, subkey & "  -  " & installedVersion)
+                        Chk_MSSilverlight.ForeColor = Color.Red
+                        ' The checkbox follows FirstCheck here, not ReScan.
+                        If FirstCheck = True Then Chk_MSSilverlight.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= SilverlightVer And OutPut = "Updated" Then
+                        Chk_MSSilverlight.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' Entries whose names contain "EXCEL" in any case are not judged as
+                ' WorldWideTelescope.
+                If subkey.ToString.Contains(WorldWideTelescopeName) And Not subkey.ToString.ToUpper.Contains("EXCEL") Then
+                    If installedVersion < WorldWideTelescopeVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_WorldWideTelescope.ForeColor = Color.Red
+                        If ReScan = False Then Chk_WorldWideTelescope.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= WorldWideTelescopeVer And OutPut = "Updated" Then
+                        Chk_WorldWideTelescope.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(FirefoxName) Then
+                    If Not convertTeminVer >= FirefoxVerConverted Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_MozillaFirefox.ForeColor = Color.Red
+                        If ReScan = False Then Chk_MozillaFirefox.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf convertTeminVer >= FirefoxVerConverted And OutPut = "Updated" Then
+                        Chk_MozillaFirefox.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(ThunderbirdName) Then
+                    ' Thunderbird is compared as a Version against ThunderbirdVerConvered.
+                    If Not convertTeminVer >= ThunderbirdVerConvered And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Thunderbird.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Thunderbird.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf convertTeminVer >= ThunderbirdVerConvered And OutPut = "Updated" Then
+                        Chk_Thunderbird.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' Mp3tag is judged by the number in its display name, but the listed text shows
+                ' the DisplayVersion.
+                If subkey.ToString.Contains(Mp3tagName) Then
+                    If extV < Mp3tagVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_MP3Tag.ForeColor = Color.Red
+                        If ReScan = False Then Chk_MP3Tag.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf extV >= Mp3tagVer And OutPut = "Updated" Then
+                        Chk_MP3Tag.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' MPC holds the text searched for in the display name.
+                If subkey.ToString.Contains(MPC) Then
+                    If installedVersion < MPCVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_MPC.ForeColor = Color.Red
+                        If ReScan = False Then Chk_MPC.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= MPCVer And OutPut = "Updated" Then
+                        Chk_MPC.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(NokiaPCName) Then
+                    If installedVersion < NokiaPCVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_NokiaPC.ForeColor = Color.Red
+                        If ReScan = False Then Chk_NokiaPC.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= NokiaPCVer And OutPut = "Updated" Then
+                        Chk_NokiaPC.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(NokiaOVIName) Then
+                    If installedVersion < NokiaOVIVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_NokiaOVI.ForeColor = Color.Red
+                        If ReScan = False Then Chk_NokiaOVI.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= NokiaOVIVer And OutPut = "Updated" Then
+                        Chk_NokiaOVI.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(NotepadPlusName) Then
+                    If installedVersion < NotepadPlusVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_NotePad.ForeColor = Color.Red
+                        If ReScan = False Then Chk_NotePad.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= NotepadPlusVer And OutPut = "Updated" Then
+                        Chk_NotePad.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(NoteTabLightName) Then
+                    If installedVersion < NotepadPlusVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        chk_NoteTabLight.ForeColor = Color.Red
+                        If ReScan = False Then chk_NoteTabLight.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= NotepadPlusVer And OutPut = "Updated" Then
+                        chk_NoteTabLight.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' Entries whose uppercase name contains "HELP" are skipped, as with LibreOffice.
+                If subkey.ToString.Contains(OpenOfficeName) And Not subkey.ToString.ToUpper.Contains("HELP") Then
+                    If installedVersion < OpenOfficeVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_OpenOffice.ForeColor = Color.Red
+                        If ReScan = False Then Chk_OpenOffice.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= OpenOfficeVer And OutPut = "Updated" Then
+                        Chk_OpenOffice.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' Display names that contain OperaName and also, in any case, "OPERATIONS", "SIBE"
+                ' or "PXE" are not judged as Opera.
+                If subkey.ToString.Contains(OperaName) And Not subkey.ToString.ToUpper.Contains("OPERATIONS") And Not subkey.ToString.ToUpper.Contains("SIBE") And Not subkey.ToString.ToUpper.Contains("PXE") Then
+                    If installedVersion < OperaVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Opera.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Opera.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= OperaVer And OutPut = "Updated" Then
+                        Chk_Opera.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' Entries whose names contain "GUEST" in any case are not judged against
+                ' VirtualBoxVer.
+                If subkey.ToString.Contains(VirtualBoxName) And Not subkey.ToString.ToUpper.Contains("GUEST") Then
+                    If installedVersion < VirtualBoxVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_VirtualBox.ForeColor = Color.Red
+                        If ReScan = False Then Chk_VirtualBox.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= VirtualBoxVer And OutPut = "Updated" Then
+                        Chk_VirtualBox.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(OriginName) Then
+                    If installedVersion < OriginVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Orgin.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Orgin.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= OriginVer And OutPut = "Updated" Then
+                        Chk_Orgin.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(owncloudName) Then
+                    If installedVersion < owncloudVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_OwnCloud.ForeColor = Color.Red
+                        If ReScan = False Then Chk_OwnCloud.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= owncloudVer And OutPut = "Updated" Then
+                        Chk_OwnCloud.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(PaintName) Then
+                    If installedVersion < PaintVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Paint.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Paint.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= PaintVer And OutPut = "Updated" Then
+                        Chk_Paint.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(PdfeditName) Then
+                    If installedVersion < PdfeditVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_PDFedit.ForeColor = Color.Red
+                        If ReScan = False Then Chk_PDFedit.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= PdfeditVer And OutPut = "Updated" Then
+                        Chk_PDFedit.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(PeaZipName) Then
+                    ' PeaZip is judged by the number in its display name and listed by name only.
+                    If extV < PeaZipVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                        Chk_PeaZip.ForeColor = Color.Red
+                        If ReScan = False Then Chk_PeaZip.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf extV >= PeaZipVer And OutPut = "Updated" Then
+                        Chk_PeaZip.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                    End If
+                End If
+                ' Entries whose names contain "UPLOAD" in any case are not judged as Picasa.
+                If subkey.ToString.Contains(PicasaName) And Not subkey.ToString.ToUpper.Contains("UPLOAD") Then
+                    If installedVersion < PicasaVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Picasa.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Picasa.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= PicasaVer And OutPut = "Updated" Then
+                        Chk_Picasa.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(PidginName) Then
+                    ' Pidgin is compared as a Version against PidginVerConverted.
+                    If Not convertTeminVer >= PidginVerConverted And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Pidgin.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Pidgin.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf convertTeminVer >= PidginVerConverted And OutPut = "Updated" Then
+                        Chk_Pidgin.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(PNotesName) Then
+                    If installedVersion < PNotesVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_PNotes.ForeColor = Color.Red
+                        If ReScan = False Then Chk_PNotes.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= PNotesVer And OutPut = "Updated" Then
+                        Chk_PNotes.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' PotPlayer has no version test. A matching entry is painted dark green in either
+                ' pass, listed by name only in the "Updated" pass, and never counted.
+                If subkey.ToString.Contains(PotPlayerName) Then
+                    Chk_PotPlayer.ForeColor = Color.DarkGreen
+                    If ReScan = False And OutPut = "Updated" Then RTB.AppendText(subkey & Environment.NewLine)
+                End If
+                If subkey.ToString.Contains(ProcessHackerName) Then
+                    If installedVersion < ProcessHackerVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_ProcessHacker.ForeColor = Color.Red
+                        If ReScan = False Then Chk_ProcessHacker.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= ProcessHackerVer And OutPut = "Updated" Then
+                        Chk_ProcessHacker.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(PureSyncName) Then
+                    If Not convertTeminVer >= PureSyncVerConverted Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_PureSync.ForeColor = Color.Red
+                        If ReScan = False Then Chk_PureSync.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf convertTeminVer >= PureSyncVerConverted And OutPut = "Updated" Then
+                        Chk_PureSync.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(PuTTYName) Then
+                    If installedVersion < PuTTYVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Putty.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Putty.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= PuTTYVer And OutPut = "Updated" Then
+                        Chk_Putty.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(qBittorrentName) Then
+                    If installedVersion < qBittorrentVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_QBTorrent.ForeColor = Color.Red
+                        If ReScan = False Then Chk_QBTorrent.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= qBittorrentVer And OutPut = "Updated" Then
+                        Chk_QBTorrent.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(QuicktimeName) Then
+                    If installedVersion < QuicktimeVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_AppleQuicktime.ForeColor = Color.Red
+                        If ReScan = False Then Chk_AppleQuicktime.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= QuicktimeVer And OutPut = "Updated" Then
+                        Chk_AppleQuicktime.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(RealPlayerName) Then
+                    If installedVersion < RealPlayerVer Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_RealPlayer.ForeColor = Color.Red
+                        If ReScan = False Then Chk_RealPlayer.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= RealPlayerVer And OutPut = "Updated" Then
+                        Chk_RealPlayer.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(RevoName) Then
+                    If installedVersion < RevoVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Revo.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Revo.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= RevoVer And OutPut = "Updated" Then
+                        Chk_Revo.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(SafariName) Then
+                    If installedVersion < SafariVer Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Safari.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Safari.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= SafariVer And OutPut = "Updated" Then
+                        Chk_Safari.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(SamsungKies3Name) Then
+                    If installedVersion < SamsungKies3Ver And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_SamsungKies.ForeColor = Color.Red
+                        If ReScan = False Then Chk_SamsungKies.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= SamsungKies3Ver And OutPut = "Updated" Then
+                        Chk_SamsungKies.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(SandboxieName) Then
+                    If installedVersion < SandboxieVer Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        CHk_SanBoxie.ForeColor = Color.Red
+                        If ReScan = False Then CHk_SanBoxie.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= SandboxieVer And OutPut = "Updated" Then
+                        CHk_SanBoxie.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' Skype is compared as a Version against SkypeVerConverted.
+                If subkey.ToString.Contains(SkypeName) Then
+                    If Not convertTeminVer >= SkypeVerConverted And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        CHk_MSSype.ForeColor = Color.Red
+                        If ReScan = False Then CHk_MSSype.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf convertTeminVer >= SkypeVerConverted And OutPut = "Updated" Then
+                        CHk_MSSype.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(SMPlayerName) Then
+                    If installedVersion < SMPlayerVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_SMPlayer.ForeColor = Color.Red
+                        If ReScan = False Then Chk_SMPlayer.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= SMPlayerVer And OutPut = "Updated" Then
+                        Chk_SMPlayer.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(SonyPCName) Then
+                    If installedVersion < SonyPCVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_SonyPC.ForeColor = Color.Red
+                        If ReScan = False Then Chk_SonyPC.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= SonyPCVer And OutPut = "Updated" Then
+                        Chk_SonyPC.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(SpybotName) Then
+                    If installedVersion < SpybotVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Spybot.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Spybot.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= SpybotVer And OutPut = "Updated" Then
+                        Chk_Spybot.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(StartupDelayerName) Then
+                    If installedVersion < StartupDelayerVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_StartupDelayer.ForeColor = Color.Red
+                        If ReScan = False Then Chk_StartupDelayer.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= StartupDelayerVer And OutPut = "Updated" Then
+                        Chk_StartupDelayer.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' Steam has no version test. It is painted dark green in either pass and listed
+                ' with its DisplayVersion only in the "Updated" pass.
+                If subkey.ToString.Contains(SteamName) Then
+                    Chk_Steam.ForeColor = Color.DarkGreen
+                    If ReScan = False And OutPut = "Updated" Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                End If
+                If subkey.ToString.Contains(SumatraPDFName) Then
+                    If installedVersion < SumatraPDFVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_SumatraPDF.ForeColor = Color.Red
+                        If ReScan = False Then Chk_SumatraPDF.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= SumatraPDFVer And OutPut = "Updated" Then
+                        Chk_SumatraPDF.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(SuperAntiSpywareName) Then
+                    If installedVersion < SuperAntiSpywareVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_SUPERAntiSpyware.ForeColor = Color.Red
+                        If ReScan = False Then Chk_SUPERAntiSpyware.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= SuperAntiSpywareVer And OutPut = "Updated" Then
+                        Chk_SUPERAntiSpyware.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(TeamSpeakName) Then
+                    If installedVersion < TeamSpeakVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_TeamSpeak.ForeColor = Color.Red
+                        If ReScan = False Then Chk_TeamSpeak.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= TeamSpeakVer And OutPut = "Updated" Then
+                        Chk_TeamSpeak.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(TeamVeiwerName) Then
+                    If Not convertTeminVer >= TeamVeiwerVerConverted Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_TeamViewer.ForeColor = Color.Red
+                        If ReScan = False Then Chk_TeamViewer.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf convertTeminVer >= TeamVeiwerVerConverted And OutPut = "Updated" Then
+                        Chk_TeamViewer.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' TeraCopy is judged by the number in its display name and listed by name only.
+                If subkey.ToString.Contains(TeraCopyName) Then
+                    If extV < TeraCopyVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                        Chk_TeraCopy.ForeColor = Color.Red
+                        If ReScan = False Then Chk_TeraCopy.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf extV >= TeraCopyVer And OutPut = "Updated" Then
+                        Chk_TeraCopy.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(TortoiseSVNName) Then
+                    If installedVersion < TortoiseSVNVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_TortoiseSVN.ForeColor = Color.Red
+                        If ReScan = False Then Chk_TortoiseSVN.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= TortoiseSVNVer And OutPut = "Updated" Then
+                        Chk_TortoiseSVN.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(SimpleSystemTweakerName) Then
+                    If installedVersion < SimpleSystemTweakerVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_SimpleSystemTweaker.ForeColor = Color.Red
+                        If ReScan = False Then Chk_SimpleSystemTweaker.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= SimpleSystemTweakerVer And OutPut = "Updated" Then
+                        Chk_SimpleSystemTweaker.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(WindowsRepairName) Then
+                    If installedVersion < WindowsRepairVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_WindowsRepair.ForeColor = Color.Red
+                        If ReScan = False Then Chk_WindowsRepair.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= WindowsRepairVer And OutPut = "Updated" Then
+                        Chk_WindowsRepair.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(UPlayName) Then
+                    If installedVersion < UPlayVer Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Uplay.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Uplay.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= UPlayVer And OutPut = "Updated" Then
+                        Chk_Uplay.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(UncheckyName) Then
+                    If installedVersion < UncheckyVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Unchecky.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Unchecky.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= UncheckyVer And OutPut = "Updated" Then
+                        Chk_Unchecky.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(VLCName) Then
+                    If installedVersion < VLCVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_VLCPlayer.ForeColor = Color.Red
+                        If ReScan = False Then Chk_VLCPlayer.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= VLCVer And OutPut = "Updated" Then
+                        Chk_VLCPlayer.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(VuzeName) Then
+                    If installedVersion < VuzeVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Vuze.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Vuze.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= VuzeVer And OutPut = "Updated" Then
+                        Chk_Vuze.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' WhoCrashed is judged by the number in its display name and listed by name only.
+                If subkey.ToString.Contains(WhoCrashedName) Then
+                    If extV < WhoCrashedVer Then
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                        Chk_WhoCrashed.ForeColor = Color.Red
+                        If ReScan = False Then Chk_WhoCrashed.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf extV >= WhoCrashedVer And OutPut = "Updated" Then
+                        Chk_WhoCrashed.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(WinampName) Then
+                    If installedVersion < WinampVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_WinAMP.ForeColor = Color.Red
+                        If ReScan = False Then Chk_WinAMP.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= WinampVer And OutPut = "Updated" Then
+                        Chk_WinAMP.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' WinDirStat is judged by the number in its display name and listed by name only.
+                If subkey.ToString.Contains(WinDirStatName) Then
+                    If extV < WinDirStatVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                        chk_WinDirStat.ForeColor = Color.Red
+                        If ReScan = False Then chk_WinDirStat.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf extV >= WinDirStatVer And OutPut = "Updated" Then
+                        chk_WinDirStat.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
+                    End If
+                End If
+                ' WinRAR is judged only on calls made while subfold is True. Otherwise WinRAR
+                ' entries under this KeyPath are passed over in both passes.
+                If subfold = True Then
+                    If subkey.ToString.Contains(WinRARName) Then
+                        If installedVersion < WinRARVer And OutPut = "Outdated" Then
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                            Chk_Winrar.ForeColor = Color.Red
+                            If ReScan = False Then Chk_Winrar.Checked = True
+                            AppsHKLM = AppsHKLM + 1
+                        ElseIf installedVersion >= WinRARVer And OutPut = "Updated" Then
+                            Chk_Winrar.ForeColor = Color.DarkGreen
+                            If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        End If
+                    End If
+                End If
+                If subkey.ToString.Contains(WinSCPName) Then
+                    If installedVersion < WinSCPVer Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_WinSCP.ForeColor = Color.Red
+                        If ReScan = False Then Chk_WinSCP.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= WinSCPVer And OutPut = "Updated" Then
+                        Chk_WinSCP.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(WinUAEName) Then
+                    If installedVersion < WinUAEVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_WinUAE.ForeColor = Color.Red
+                        If ReScan = False Then Chk_WinUAE.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= WinUAEVer And OutPut = "Updated" Then
+                        Chk_WinUAE.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                If subkey.ToString.Contains(WireSharkName) Then
+                    If installedVersion < WireSharkVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Wireshark.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Wireshark.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= WireSharkVer And OutPut = "Updated" Then
+                        Chk_Wireshark.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' Wise Registry Cleaner is judged by the number in its display name, but the
+                ' listed text shows the DisplayVersion.
+                If subkey.ToString.Contains(WiseRegistryCleanerName) Then
+                    If extV < WiseRegistryCleanerVer Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_WiseRegistryCleaner.ForeColor = Color.Red
+                        If ReScan = False Then Chk_WiseRegistryCleaner.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf extV >= WiseRegistryCleanerVer And OutPut = "Updated" Then
+                        Chk_WiseRegistryCleaner.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+                ' The Yahoo! Messenger name is matched as a literal string with no version test.
+                ' It is painted dark green in either pass and listed by name only in the "Updated"
+                ' pass.
+                If subkey.ToString.Contains("Yahoo! Messenger") Then
+                    Chk_YahooMessenger.ForeColor = Color.DarkGreen
+                    If ReScan = False And OutPut = "Updated" Then RTB.AppendText(subkey & Environment.NewLine)
+                End If
+                If subkey.ToString.Contains(ZonerPhotoName) Then
+                    If installedVersion < ZonerPhotoVer And OutPut = "Outdated" Then
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                        Chk_Zoner.ForeColor = Color.Red
+                        If ReScan = False Then Chk_Zoner.Checked = True
+                        AppsHKLM = AppsHKLM + 1
+                    ElseIf installedVersion >= ZonerPhotoVer And OutPut = "Updated" Then
+                        Chk_Zoner.ForeColor = Color.DarkGreen
+                        If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
+                    End If
+                End If
+
+            End If
+            'Add 1 to counter 'x'
+            x = x + 1
+        Next
+    End Sub
+End Class

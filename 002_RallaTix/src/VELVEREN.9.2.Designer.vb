@@ -1,0 +1,50 @@
+Partial Class VELVEREN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SkipSamsungKIES_CHK As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipQTorrect_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipPotPlayer_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipOrgin_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipNokiaPC_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipNokiaOVI_CHk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipKlite_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipHWMonitor_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipDAEMON_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipCPU_Z_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipiCloud_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipCoreFTP_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipNoteTab_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipGlary_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipFTPRush_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipLaunchy_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipFreeDM_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipMagicISO_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipEditPad_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipDavMail_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipGIMP_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipLibreOffice_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipOpenOffice_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipFooBar_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipMediaInfo_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipCDBurnerXP_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipIrFanView_chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipMediaPC_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipPaintNET_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipNotepadplus_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipMSE_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipMalwareBytes_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipEvernote_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipOpera_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipFileZilla_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipFoxit_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipKeePass_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipAudacity_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipFeedDemon_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipGoogleEarth_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipIMGBurn_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents Skip7Zip_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipWinDirStat_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipSMPlayer_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipPureSync_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipWhoCrashed_Chk As System.Windows.Forms.CheckBox
+End Class

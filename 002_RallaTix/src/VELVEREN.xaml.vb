@@ -1,0 +1,5 @@
+Partial Public Class VELVEREN
+    Inherits System.Windows.Forms.Form
+
+
+End Class
