@@ -157,8 +157,6 @@ Partial Public Class VELVEREN
         check(True)
     End Sub
 
-    Private Declare Function SHChangeNotify Lib "Shell32.dll" (ByVal wEventID As Int32, ByVal uFlags As Int32, ByVal dwItem1 As Int32, ByVal dwItem2 As Int32) As Int32
-
     Public Sub check(ByVal NoTextOutput As Boolean)
 
         If NoTextOutput = True Then Variables.ReScan = True

@@ -262,7 +262,7 @@ Partial Public Class VELVEREN
         End If
         ' Cleanup runs before the tray check, so the temp and installer folders are emptied even
         ' when the app keeps running in the tray.
-        DeleteFolderContent(TempFolder)
+        FileSystemUtil.DeleteFolderContent(TempFolder)
         If Chk_Options_MinimizeToTrayWhenClosed.Checked Then
             SysTray.Icon = Me.Icon
             Me.Hide()

@@ -31,14 +31,6 @@ Partial Public Class VELVEREN
     ''' </summary>
     Private _installationInfoCollection As List(Of InstallationInfo)
     Private _LocalMachineInfo As CurrentMachineInfo
-    Private SevenDesktop As String
-    Private XPDesktop As String
-    ''' <summary>
-    ''' Declared As Object, so every member used on it is resolved at run time. A misspelt member or
-    ''' a wrong argument count fails with an exception when that line runs, not at compile time.
-    ''' Using it this way requires Option Strict Off.
-    ''' </summary>
-    Dim winRoot As Object
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -197,4 +189,66 @@ Partial Public Class VELVEREN
     ''' matter if a string parameter were added.
     ''' </summary>
     Private Declare Function SHChangeNotify Lib "Shell32.dll" (ByVal wEventID As Integer, ByVal uFlags As Integer, ByVal dwItem1 As Integer, ByVal dwItem2 As Integer) As Integer
+
+    ''' <summary>
+    ''' The facts of this machine, read on first use.
+    ''' </summary>
+    Friend ReadOnly Property LocalMachineInfo As CurrentMachineInfo
+        Get
+            If _LocalMachineInfo Is Nothing Then _LocalMachineInfo = New CurrentMachineInfo
+            Return _LocalMachineInfo
+        End Get
+    End Property
+
+    Private Sub Log(ByVal text As String)
+        Logger.Write(text)
+    End Sub
+
+    ''' <summary>
+    ''' Greys out every app whose scanning is disabled (Tag "DisableAppScan"): struck through,
+    ''' black and unticked.
+    ''' </summary>
+    Sub DisableSkippedAppsCheckbox()
+        For Each GroupBox As Control In FlowLayoutPanel_AppsMain.Controls
+            For Each App As Control In GroupBox.Controls
+                If TypeOf App Is CheckBox AndAlso App.Tag = "DisableAppScan" Then
+                    App.Font = New Font(App.Font, FontStyle.Strikeout)
+                    App.ForeColor = Color.Black
+                    DirectCast(App, CheckBox).Checked = False
+                End If
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Ticks each outdated app that RallaTix.ini lists for automatic install (a line holds the
+    ''' check box's name; lines with ";" are comments) and unticks each app whose auto-update is
+    ''' disabled (Tag "DisableAutoAppCheck").
+    ''' </summary>
+    Sub AutoCheckApps()
+        Dim appListPath As String = My.Application.Info.DirectoryPath & "\RallaTix.ini"
+        Dim lines As New List(Of String)
+        If System.IO.File.Exists(appListPath) Then
+            For Each line As String In System.IO.File.ReadAllLines(appListPath)
+                If Not line.Contains(";") Then lines.Add(line.Trim.ToUpper)
+            Next
+        End If
+        For Each GroupBox As Control In FlowLayoutPanel_AppsMain.Controls
+            For Each App As Control In GroupBox.Controls
+                If TypeOf App Is CheckBox Then
+                    If App.ForeColor = OutdatedColor AndAlso lines.Contains(App.Name.ToUpper) Then DirectCast(App, CheckBox).Checked = True
+                    If App.Tag = "DisableAutoAppCheck" Then DirectCast(App, CheckBox).Checked = False
+                End If
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Describes the download options, with the download folder now in use.
+    ''' </summary>
+    Sub SetToolTips()
+        ToolTip.SetToolTip(Chk_Options_DownloadPathChange, String.Format("{0} {1}", Translate("ToolTip_ChangeDownloadPath"), DownloadPath))
+        ToolTip.SetToolTip(Chk_Options_DownloadOnlyMode, Translate("ToolTip_DownloadOnlyModeDescription"))
+        ToolTip.SetToolTip(Chk_Options_ITCacheMode, Translate("ToolTip_ItProCacheModeDescription"))
+    End Sub
 End Class

@@ -23,6 +23,11 @@ Module Variables
 
     Public KillPrograms As Boolean
     Public DebugMode As Boolean
+    ' The text typed at the password prompt
+    Public Passcode As String = ""
+    Public is64bit As Integer = 0
+    Public Win8orHigher As Boolean
+    Public XPorLower As Boolean
     Public check As Integer
     Public commonupdate As Integer
     Public optionalupdate As Integer
@@ -656,6 +661,8 @@ Module Variables
 
     'Version Converted for comparing purposes
     Public AirVerConverted As New Version
+    Public ReaderVerConverted As New Version
+    Public JavaVerConvered As New Version
     ''' <summary>
     ''' Like every field in this block, this starts as New Version, which is 0.0 with Build and
     ''' Revision unset (-1). A version that was never converted therefore compares lower than any

@@ -4,21 +4,16 @@ Imports Microsoft.Win32
 Module globalmodule
 
     Public updatebuttonclicked = 0
+    ' Counter and flag of the HKLM scan (CheckApps)
+    Public x As Integer
+    Public subfold As Boolean
     Public ipaddresstosring As String
 
     ' Set if a software update is available
     Public updateavaiableinteger As Integer = 0
 
-    ' Set if a common update is needed after a software update
-    ' Also set if reader needs update
-    Public commonupdate As Integer = 0
-    ' Set if a optional update is needed after a software update
-    Public optionalupdate As Integer = 0
 
-    Public news As String
     Public RallaTixVersion As String
-    Public LogPath As String
-    Public UpdateNeeded As String
 
 
     ' Set if Windows update is needed or not (define if the user is running Vista and above
@@ -34,28 +29,15 @@ Module globalmodule
     ' This is necessary to add the finished.log to avoid a loop patching
     Public JRE6INSTALLED As Integer = 0
 
-    ' Set when the update is finished
-    Public check As Integer = 0
 
     ' Set if the updates are automatically applied
     Public autoclose As Integer = 0
 
-    ' Flag used by setup.exe to decide to move the CMD to the startup menu
-    Public openrallatixnet As Integer = 0
 
-    Public is64bit As Integer = 0
 
-    ' Sets if the updates have already been applied
-    Public updateapplied As Integer = 0
-    Public optionalupdateapplied As Integer = 0
-
-    ' Set if the updates are automatically applied
-    Public runsilently As Integer = 0
 
     Private adobefound As Integer = 0
-    Public acrobatfound As Integer = 0
 
-    Public appleapsupport As Integer = 0
 
     'Reader alt download is used to switch/ set the adobe reader download server for download
     Public ReaderAltDownload As Integer = 0
@@ -92,16 +74,9 @@ Module globalmodule
     Public powerisochecked As Integer = 0
     Public yahoomsnchecked As Integer = 0
     Public thunderbirdchecked As Integer = 0
-    Public autoupdateswitch As Integer = 0
     Public wiresharkchecked As Integer = 0
 
-    Public count As Integer = 0
 
-    ' Optional Flags
-    Public firstcriticalupdatescan As Integer = 0
-    Public firstoptionalupdatescan As Integer = 0
-    Public secondcriticalupdatescan As Integer = 0
-    Public secondoptionalupdatescan As Integer = 0
 
     Public applychrome As Integer = 0
     Public applyreader As Integer = 0
@@ -134,121 +109,140 @@ Module globalmodule
     Public skipskype As Integer = 0
     Public skipccleaner As Integer = 0
 
+    Public unchecked_CCleaner As Integer = 0
+    Public unchecked_chrome As Integer = 0
+    Public unchecked_skype As Integer = 0
+    Public unchecked_itunes As Integer = 0
+    Public unchecked_quicktime As Integer = 0
+    Public unchecked_javax64 As Integer = 0
+    Public unchecked_javax86 As Integer = 0
+    Public unchecked_Firefox As Integer = 0
+    Public unchecked_shockwave As Integer = 0
+    Public unchecked_air As Integer = 0
+    Public unchecked_FlashPlayer As Integer = 0
+    Public unchecked_FlashPlugin As Integer = 0
+    Public unchecked_Reader As Integer = 0
+
     ' Software versions and names
-    Public ChromeName As String
-    Public ChromeVer As String
     Public ReaderName As String
     Public ReaderVer As String
     Public FlashPluginName As String
     Public FlashPluginVer As String
     Public FlashPlayerName As String
     Public FlashPlayerVer As String
-    Public AirName As String
-    Public AirVer As String
     Public ShockWaveName As String
     Public ShockWaveVer As String
-    Public FirefoxName As String
-    Public FirefoxVer As String
     Public JavaName As String
     Public JavaVer As String
     Public JavaX64Name As String
     Public JavaX64Ver As String
     Public QuicktimeName As String
     Public QuicktimeVer As String
-    Public iTunesName As String
-    Public iTunesVer As String
     Public SilverlightName As String
     Public SilverlightVer As String
-    Public SkypeName As String
-    Public SkypeVer As String
-    Public CCleanerName As String
-    Public CCleanerVer As String
-    Public SevenZipName As String
-    Public SevenZipVer As String
     Public FeedDemonName As String
     Public FeedDemonVer As String
     Public SafariName As String
     Public SafariVer As String
-    Public ImgBurnName As String
-    Public ImgBurnVer As String
-    Public FileZillaName As String
-    Public FileZillaVer As String
-    Public VLCName As String
-    Public VLCVer As String
-    Public PidginName As String
-    Public PidginVer As String
-    Public GoogleEarthName As String
-    Public GoogleEarthVer As String
     Public PicasaName As String
     Public PicasaVer As String
-    Public MalwarebytesName As String
-    Public MalwarebytesVer As String
-    Public FoxitReaderName As String
-    Public FoxitReaderVer As String
-    Public OperaName As String
-    Public OperaVer As String
-    Public SpybotName As String
-    Public SpybotVer As String
     Public SpeccyName As String
     Public SpeccyVer As String
     Public DefragglerName As String
     Public DefragglerVer As String
-    Public WinRARName As String
-    Public WinRARVer As String
-    Public NotepadPlusName As String
-    Public NotepadPlusVer As String
     Public PowerISOName As String
     Public PowerISOVer As String
-    Public ThunderbirdName As String
-    Public ThunderbirdVer As String
-    Public WireSharkName As String
-    Public WireSharkVer As String
+    Public AnyVideoName As String
+    Public AnyVideoVer As String
+    Public AuslogicsDiskName As String
+    Public AuslogicsDiskVer As String
+    Public AvantBrowserName As String
+    Public AvantBrowserVer As String
+    Public CDisplayExName As String
+    Public CDisplayExVer As String
+    Public DaemonName As String
+    Public DaemonVer As String
+    Public FTPRushName As String
+    Public FTPRushVer As String
+    Public FreeDownloadManagerName As String
+    Public FreeDownloadManagerVer As String
+    Public GoogleDesktopName As String
+    Public GoogleDesktopVer As String
+    Public GoogleSketchUpName As String
+    Public GoogleSketchUpVer As String
+    Public InpaintName As String
+    Public InpaintVer As String
+    Public LaunchyName As String
+    Public LaunchyVer As String
+    Public MSEName As String
+    Public MSEVer As String
+    Public MacriumReflectFreeName As String
+    Public MacriumReflectFreeVer As String
+    Public MagicISOName As String
+    Public MagicISOVer As String
+    Public MalwarebytesAEName As String
+    Public MalwarebytesAEVer As String
+    Public NokiaOVIName As String
+    Public NokiaOVIVer As String
+    Public NokiaPCName As String
+    Public NokiaPCVer As String
+    Public RealPlayerName As String
+    Public RealPlayerVer As String
+    Public SCCM2007TookitName As String
+    Public SCCM2007TookitVer As String
+    Public SandboxieName As String
+    Public SandboxieVer As String
+    Public StartupDelayerName As String
+    Public StartupDelayerVer As String
+    Public UTorrentName As String
+    Public UTorrentVer As String
+    Public VuzeName As String
+    Public VuzeVer As String
+    Public JavaNameOld As String
+    Public JavaVerOld As String
 
     Public ReaderDownload As String
     Public FlashPluginDownload As String
     Public FlashAXDownload As String
     Public FlashPlugin64BitDownload As String
     Public FlashAX64BitDownload As String
-    Public AirDownload As String
     Public ShockWaveDownload As String
-    Public FirefoxDownload As String
     Public JavaDownload As String
     Public JavaX64Download As String
     Public QuicktimeDownload As String
-    Public iTunesDownload As String
-    Public iTunes64BitDownload As String
     Public SilverLightDownload As String
     Public SilverLight64BitDownload As String
-    Public SkypeDownload As String
-    Public ChromeDownload As String
-    Public CCleanerDownload As String
-    Public SevenZipDownload As String
-    Public AudacityDownload As String
     Public DefragglerDownload As String
-    Public DropboxDownload As String
     Public FeedDemonDownload As String
-    Public FileZillaDownload As String
-    Public FoxitReaderDownload As String
-    Public EarthDownload As String
-    Public ImgburnDownload As String
-    Public KeePassDownload As String
-    Public MalwarebytesDownload As String
     Public MSEDownload As String
     Public MSE64BitDownload As String
-    Public NotepadDownload As String
-    Public OperaDownload As String
     Public picasaDownload As String
-    Public PidginDownload As String
     Public PowerISODownload As String
     Public RealPlayerDownload As String
     Public SafariDownload As String
     Public SpeccyDownload As String
-    Public SpybotDownload As String
-    Public ThunderbirdDownload As String
-    Public VLCDownload As String
-    Public WinRARDownload As String
-    Public WinRAR64BitDownload As String
     Public YahooMSGDownload As String
-    Public WireSharkDownload As String
+    Public AnyVideoDownload As String
+    Public AuslogicsDiskDownload As String
+    Public AvantBrowserDownload As String
+    Public CDisplayExDownload As String
+    Public DaemonDownload As String
+    Public FTPRushDownload As String
+    Public FreeDownloadManagerDownload As String
+    Public GoogleDesktopDownload As String
+    Public GoogleSketchUpDownload As String
+    Public InpaintDownload As String
+    Public LaunchyDownload As String
+    Public MacriumReflectFreeDownload As String
+    Public MagicISODownload As String
+    Public MalwarebytesAEDownload As String
+    Public NokiaOVIDownload As String
+    Public NokiaPCDownload As String
+    Public SCCM2007TookitDownload As String
+    Public SandboxieDownload As String
+    Public StartupDelayerDownload As String
+    Public UTorrentDownload As String
+    Public VuzeDownload As String
+    Public ASCDownload As String
 
 End Module
