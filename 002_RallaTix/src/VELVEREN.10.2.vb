@@ -19,6 +19,7 @@ Partial Public Class VELVEREN
     Dim winRoot = Environment.GetEnvironmentVariable("SystemRoot") & "\system32\"
 
     Public Sub New()
+        resMan = My.Resources.ResourceManager
         InitializeComponent()
     End Sub
 
@@ -29,7 +30,7 @@ Partial Public Class VELVEREN
         ' The button's own caption holds the toggle state, so changing either caption text breaks
         ' the toggle.
         If SelectPhone.Text = "Check All" Then
-            For Each P As Control In AppPanel.Controls
+            For Each P As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf P Is CheckBox Then
                     ' Only boxes still Black are checked, and the legend defines Black as not
                     ' installed. Tag is compared late-bound, so an untagged box never matches
@@ -41,7 +42,7 @@ Partial Public Class VELVEREN
             Next
             SelectPhone.Text = "Un-Check All"
         Else
-            For Each P As Control In AppPanel.Controls
+            For Each P As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf P Is CheckBox Then
                     ' Unchecking ignores ForeColor, so it also clears phone boxes that were
                     ' checked by hand.
@@ -57,7 +58,7 @@ Partial Public Class VELVEREN
     'Selects all optional programs for Security
     Private Sub SelectSecurity_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SelectSecurity.Click
         If SelectSecurity.Text = "Check All" Then
-            For Each P As Control In AppPanel.Controls
+            For Each P As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf P Is CheckBox Then
                     If (DirectCast(P, CheckBox).Checked = False) And (DirectCast(P, CheckBox).Tag = "Security") And (DirectCast(P, CheckBox).ForeColor = Color.Black) Then
                         DirectCast(P, CheckBox).Checked = True
@@ -66,7 +67,7 @@ Partial Public Class VELVEREN
             Next
             SelectSecurity.Text = "Un-Check All"
         Else
-            For Each P As Control In AppPanel.Controls
+            For Each P As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf P Is CheckBox Then
                     If (DirectCast(P, CheckBox).Checked = True) And (DirectCast(P, CheckBox).Tag = "Security") Then
                         DirectCast(P, CheckBox).Checked = False
@@ -86,7 +87,7 @@ Partial Public Class VELVEREN
         Dim SearchText As String = InputBox("Program Name Contains", "Search Programs", "", -1, -1).ToUpper()
         ' The list is cleared once so that entries from all the listings below accumulate
         ' together.
-        ListView2.Items.Clear()
+        ListView_Uninstall.Items.Clear()
         ListPrograms("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\", False, False, SearchText)
         ' On 64-bit Windows, Wow6432Node holds the uninstall entries of 32-bit programs, so it is
         ' read only when is64bit is 1.
@@ -106,7 +107,7 @@ Partial Public Class VELVEREN
 
     Private Sub Label1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If SelectCommon.Text = "(Select All)" Then
-            For Each P As Control In AppPanel.Controls
+            For Each P As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf P Is CheckBox Then
                     ' Everything except DarkGreen, which means already updated, is selected.
                     ' Outdated Red entries and not-installed Black entries are both included.
@@ -117,7 +118,7 @@ Partial Public Class VELVEREN
             Next
             SelectCommon.Text = "(Un-Select All)"
         Else
-            For Each P As Control In AppPanel.Controls
+            For Each P As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf P Is CheckBox Then
                     If DirectCast(P, CheckBox).Checked = True Then
                         DirectCast(P, CheckBox).Checked = False
@@ -274,7 +275,7 @@ Partial Public Class VELVEREN
 
     'minimizes to system tray when program is being checked/downloaded
     Public Sub SysTraySub()
-        If MinimizeToTray_CHK.Checked = True Then
+        If Chk_Options_MinimizeToTrayWhenMinimized.Checked = True Then
             ' Resize also fires for ordinary resizing, so only an actual minimize with the option
             ' checked sends the form to the tray.
             If Me.WindowState = FormWindowState.Minimized Then
@@ -292,7 +293,7 @@ Partial Public Class VELVEREN
     Public Sub SysTraySubUpdate()
         ' Unlike SysTraySub, this hides the form whatever its window state. The balloon text set
         ' here also stays in place for later tray balloons.
-        If MinimizeToTrayUpdates_CHK.Checked = True Then
+        If Chk_Options_MinimizeWhenPerformingUpdates.Checked = True Then
             SysTray.Icon = Me.Icon
             SysTray.BalloonTipText = "RallaTix is now performing any needed updates"
             Hide()
@@ -351,7 +352,7 @@ Partial Public Class VELVEREN
 
         ' The flag is set only after the work above, so the prompt is always shown once before
         ' silent runs begin.
-        If RestorePoint_CHK.Checked = True Then
+        If Chk_Options_CreateRestorePoint.Checked = True Then
             RestorePointCreate = True
         End If
     End Sub
@@ -590,7 +591,7 @@ Partial Public Class VELVEREN
             If updater.IsBusy = False Then
                 BTN.Show()
             End If
-            AppPanel.Show()
+            FlowLayoutPanel_AppsMain.Show()
         End If
     End Sub
 
@@ -706,7 +707,7 @@ Partial Public Class VELVEREN
         If updater.IsBusy = True Or Winupdate.IsBusy = True Then
             MsgBox("Please wait until updates are complete to Re-Check", MsgBoxStyle.Information, "Please Wait")
         Else
-            For Each P As Control In AppPanel.Controls
+            For Each P As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf P Is CheckBox Then
                     ' Every box is reset to Black before check(False) recolors it. The Black
                     ' filter in the Check All handlers and the DarkGreen filter in select-all

@@ -73,7 +73,7 @@ Partial Public Class VELVEREN
                 If updater.CancellationPending = False Then
                     Try
                         ' Report Progress 16 = Program Installing
-                        If Me.DisableSilentInstallCheckbox.Checked = True Then
+                        If Me.Chk_Options_DisableSilentInstallOfApps.Checked = True Then
                             updater.ReportProgress(CInt("16"), "Installing " & AppName & " Manually")
                             ProcessSwitch = ""
                         Else
@@ -128,7 +128,7 @@ Partial Public Class VELVEREN
                     updater.ReportProgress(CInt("16"), "Skipping " & AppName & " since update process is cancelling")
                 End If
                 Try
-                    If Me.DeleteIconsCheckbox.Checked = True Then
+                    If Me.Chk_Options_DeleteDesktopShortcuts.Checked = True Then
                         If My.Computer.FileSystem.FileExists(SevenDesktop & Shortcut & ".Lnk") Then My.Computer.FileSystem.DeleteFile(SevenDesktop & Shortcut & ".Lnk")
                         If My.Computer.FileSystem.FileExists(XPDesktop & Shortcut & ".Lnk") Then My.Computer.FileSystem.DeleteFile(XPDesktop & Shortcut & ".Lnk")
                         If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.Desktop & "\" & Shortcut & ".Lnk") Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Desktop & "\" & Shortcut & ".Lnk")
@@ -196,13 +196,13 @@ Partial Public Class VELVEREN
                 Variables.UpdatedAppsSorted.Sort()
                 RTB.Text = ""
                 If Variables.DebugMode = True Then RTB.AppendText("Local definition file being used" & System.Environment.NewLine & System.Environment.NewLine)
-                For Each ctrl As Control In AppPanel.Controls
+                For Each ctrl As Control In FlowLayoutPanel_AppsMain.Controls
                     If TypeOf ctrl Is CheckBox And ctrl.ForeColor = Color.DarkGreen Then
                         CType(ctrl, CheckBox).Checked = False
                     End If
                 Next
 
-                For Each ctrl As Control In AppPanel.Controls
+                For Each ctrl As Control In FlowLayoutPanel_AppsMain.Controls
                     If TypeOf ctrl Is CheckBox Then
                         If CType(ctrl, CheckBox).Checked = True Then
                             Variables.AppsToInstall += 1
@@ -256,13 +256,13 @@ Partial Public Class VELVEREN
 
 
                 If Variables.DebugMode = True Then RTB.AppendText("Local definition file being used" & System.Environment.NewLine & System.Environment.NewLine)
-                For Each ctrl As Control In AppPanel.Controls
+                For Each ctrl As Control In FlowLayoutPanel_AppsMain.Controls
                     If TypeOf ctrl Is CheckBox And ctrl.ForeColor = Color.DarkGreen Then
                         CType(ctrl, CheckBox).Checked = False
                     End If
                 Next
 
-                For Each ctrl As Control In AppPanel.Controls
+                For Each ctrl As Control In FlowLayoutPanel_AppsMain.Controls
                     If TypeOf ctrl Is CheckBox Then
                         If CType(ctrl, CheckBox).Checked = True Then
                             Variables.AppsToInstall += 1
@@ -288,7 +288,7 @@ Partial Public Class VELVEREN
 
         End If
 
-        For Each ctrl As Control In AppPanel.Controls
+        For Each ctrl As Control In FlowLayoutPanel_AppsMain.Controls
             If TypeOf ctrl Is CheckBox And ctrl.ForeColor = Color.DarkGreen Then
                 CType(ctrl, CheckBox).Checked = False
             End If
@@ -435,9 +435,9 @@ Partial Public Class VELVEREN
     End Sub
     Sub SelfUpdate()
 
-        If Me.EnableBeta_Chk.Checked Then
+        If Me.Chk_Options_EnableRallaTixBetas.Checked Then
             If My.Application.Info.Version.ToString() < Variables.RallaTixBetaVersion Then updater.ReportProgress(12, Variables.UpdateNeeded & System.Environment.NewLine)
-            If Command().ToUpper.ToString.Contains("/AUTO") Or Command().ToUpper.ToString.Contains("/S") = True And Me.DisableAutoUpdate_CHK.Checked = False Then
+            If Command().ToUpper.ToString.Contains("/AUTO") Or Command().ToUpper.ToString.Contains("/S") = True And Me.Chk_Options_DisableRallaTixSelfUpdater.Checked = False Then
                 Variables.runsilently = 1
                 If My.Application.Info.Version.ToString() < Variables.RallaTixBetaVersion And Variables.PMPCAUTOUPDATE = True Then
                     IO.Directory.CreateDirectory(path)
@@ -447,7 +447,7 @@ Partial Public Class VELVEREN
                     Threading.Thread.Sleep(100)
                     End
                 End If
-            ElseIf My.Application.Info.Version.ToString() < Variables.RallaTixBetaVersion And Me.DisableAutoUpdate_CHK.Checked = False Then
+            ElseIf My.Application.Info.Version.ToString() < Variables.RallaTixBetaVersion And Me.Chk_Options_DisableRallaTixSelfUpdater.Checked = False Then
                 If Variables.PMPCAUTOUPDATE = True Then
                     If Not IO.Directory.Exists(path) Then
                         IO.Directory.CreateDirectory(path)
@@ -460,7 +460,7 @@ Partial Public Class VELVEREN
 
         Else
             If My.Application.Info.Version.ToString() < Variables.RallaTixProVersion Then updater.ReportProgress(12, Variables.UpdateNeeded & System.Environment.NewLine)
-            If Command().ToUpper.ToString.Contains("/AUTO") Or Command().ToUpper.ToString.Contains("/S") = True And Me.DisableAutoUpdate_CHK.Checked = False Then
+            If Command().ToUpper.ToString.Contains("/AUTO") Or Command().ToUpper.ToString.Contains("/S") = True And Me.Chk_Options_DisableRallaTixSelfUpdater.Checked = False Then
                 Variables.runsilently = 1
                 If My.Application.Info.Version.ToString() < Variables.RallaTixProVersion And Variables.PMPCAUTOUPDATE = True Then
                     IO.Directory.CreateDirectory(path)
@@ -470,7 +470,7 @@ Partial Public Class VELVEREN
                     Threading.Thread.Sleep(100)
                     End
                 End If
-            ElseIf My.Application.Info.Version.ToString() < Variables.RallaTixProVersion And Me.DisableAutoUpdate_CHK.Checked = False Then
+            ElseIf My.Application.Info.Version.ToString() < Variables.RallaTixProVersion And Me.Chk_Options_DisableRallaTixSelfUpdater.Checked = False Then
                 If Variables.PMPCAUTOUPDATE = True Then
                     If Not IO.Directory.Exists(path) Then
                         IO.Directory.CreateDirectory(path)

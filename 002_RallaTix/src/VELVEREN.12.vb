@@ -27,14 +27,14 @@ Partial Public Class VELVEREN
         ' SecurityException when write access is denied. The SetValue calls below run before the
         ' Nothing check further down, so they need the key to be present already.
         myKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\RallaTix\Options", True)
-        If DeleteIconsCheckbox.Checked = True Then myKey.SetValue("RemoveIcons", "1")
-        If DisableSilentInstallCheckbox.Checked = True Then myKey.SetValue("ManualInstallSoftware", "1")
+        If Chk_Options_DeleteDesktopShortcuts.Checked = True Then myKey.SetValue("RemoveIcons", "1")
+        If Chk_Options_DisableSilentInstallOfApps.Checked = True Then myKey.SetValue("ManualInstallSoftware", "1")
         If AutoRunWindowsUpdates.Checked = True Then myKey.SetValue("AutoRunWindowsUpdates", "1")
-        If CHK_KillPrograms.Checked = True Then myKey.SetValue("KillPrograms", "1")
+        If Chk_Options_AutoCloseAppsBeforeUpdate.Checked = True Then myKey.SetValue("KillPrograms", "1")
         ' KillPrograms follows the box in both states and is not read back from the registry like
         ' the options further down.
-        If CHK_KillPrograms.Checked = True Then KillPrograms = True Else KillPrograms = False
-        If EnableBeta_Chk.Checked = True Then myKey.SetValue("EnableBeta", "1")
+        If Chk_Options_AutoCloseAppsBeforeUpdate.Checked = True Then KillPrograms = True Else KillPrograms = False
+        If Chk_Options_EnableRallaTixBetas.Checked = True Then myKey.SetValue("EnableBeta", "1")
         If Disableinitialwindowsupdatescan_chk.Checked = True Then myKey.SetValue("DisableInitialScan", "1")
         If SkipAdobeReader_Chk.Checked = True Then myKey.SetValue("SkipAdobeReader", "1")
         If SkipAdobeFlashActiveX_CHK.Checked Then myKey.SetValue("SkipAdobeFlashPlugin", "1")
@@ -54,17 +54,17 @@ Partial Public Class VELVEREN
         If SkipCCleaner_CHK.Checked = True Then myKey.SetValue("SkipPiriformCCleaner", "1")
         ' This value is negative: "1" means automatic updating is off, and the read-back turns it
         ' into PMPCAUTOUPDATE = False.
-        If DisableAutoUpdate_CHK.Checked = True Then myKey.SetValue("AutoUpdateDisabled", "1")
-        If MinimizeToTray_CHK.Checked = True Then myKey.SetValue("MinimizeToTray", "1")
-        If MinimizeToTrayUpdates_CHK.Checked = True Then myKey.SetValue("MinimizeToTrayUpdates", "1")
+        If Chk_Options_DisableRallaTixSelfUpdater.Checked = True Then myKey.SetValue("AutoUpdateDisabled", "1")
+        If Chk_Options_MinimizeToTrayWhenMinimized.Checked = True Then myKey.SetValue("MinimizeToTray", "1")
+        If Chk_Options_MinimizeWhenPerformingUpdates.Checked = True Then myKey.SetValue("MinimizeToTrayUpdates", "1")
         ' The names AutoUpdateDisabled, MinimizeToTray, KeepContent, MinimizeToTrayUpdates,
         ' RestorePoint and DisableLogs are read back later in this method, so a rename has to be
         ' made in both places.
-        If RestorePoint_CHK.Checked = True Then myKey.SetValue("RestorePoint", "1")
-        If DisableLogs_CHK.Checked Then myKey.SetValue("DisableLogs", "1")
+        If Chk_Options_CreateRestorePoint.Checked = True Then myKey.SetValue("RestorePoint", "1")
+        If Chk_Options_DisableLogFile.Checked Then myKey.SetValue("DisableLogs", "1")
         If CHK_Restart.Checked Then myKey.SetValue("AlwaysRestart", "1")
         If CHK_Shutdown.Checked Then myKey.SetValue("AlwaysShutdown", "1")
-        If Chk_KeepContent.Checked Then myKey.SetValue("KeepContent", "1")
+        If Chk_Options_DontDeleteAppInstallers.Checked Then myKey.SetValue("KeepContent", "1")
         If Skip7Zip_Chk.Checked Then myKey.SetValue("Skip7Zip", "1")
         If SkipAudacity_Chk.Checked Then myKey.SetValue("SkipAudacity", "1")
         If SkipAutoHotKey_Chk.Checked Then myKey.SetValue("SkipAutoHotkey", "1")
@@ -183,11 +183,11 @@ Partial Public Class VELVEREN
             If myKey.GetValue("restorepoint") = "1" Then RestorePointCreate = True Else RestorePointCreate = False
             If myKey.GetValue("DisableLogs") = "1" Then DisableLogs = True Else DisableLogs = False
             ' The drop-down text is stored as shown, with no check against a list of languages.
-            myKey.SetValue("Language", LanguageDropDown.Text)
+            myKey.SetValue("Language", ComboBox_Options_Language.Text)
             ' Language is assigned before the definitions are reloaded, so anything read during
             ' GetDefinitions sees the new choice. The reload happens only when LanguageChange is
             ' set.
-            Language = LanguageDropDown.Text
+            Language = ComboBox_Options_Language.Text
             If LanguageChange = True Then GetDefinitions()
             ' DirectoryExists returns False for Nothing or an empty path. With the box checked but
             ' no existing folder, nothing is written and any stored LogSaveLocation is kept.

@@ -35,7 +35,7 @@ Partial Public Class VELVEREN
             Text = "RallaTix Updater " & My.Application.Info.Version.ToString & " - Stable"
         End If
 
-        LanguageDropDown.Text = "English"
+        ComboBox_Options_Language.Text = "English"
 
         If My.Computer.FileSystem.FileExists(path & "\RallaTixUpdaterBeta.exe") Then My.Computer.FileSystem.DeleteFile(path & "\RallaTixUpdaterBeta.exe")
         If My.Computer.FileSystem.FileExists(path & "\RallaTixUpdater.exe") Then My.Computer.FileSystem.DeleteFile(path & "\RallaTixUpdater.exe")
@@ -65,20 +65,15 @@ Partial Public Class VELVEREN
         Try
             ' Navigation errors are ignored so that a failed page load never stops the form from
             ' loading.
-            WebBrowser1.Navigate(WebsiteURL)
+            WebBrowser_RallaTix.Navigate(WebsiteURL)
         Catch ex As Exception
         End Try
-        If DisableInitialScan Then
-            updatelbl.Text = "Check Windows updates"
-        Else
-            winupdateload.RunWorkerAsync()
-        End If
         If is64bit = 1 Then
-            operatingsystem.Text = operatingsystem.Text & My.Computer.Info.OSFullName & " x64"
+            LblOsName.Text = LblOsName.Text & My.Computer.Info.OSFullName & " x64"
         Else
-            operatingsystem.Text = operatingsystem.Text & My.Computer.Info.OSFullName & " x86"
+            LblOsName.Text = LblOsName.Text & My.Computer.Info.OSFullName & " x86"
         End If
-        iplabel.Text = iplabel.Text & My.Computer.Name
+        LblHostname.Text = LblHostname.Text & My.Computer.Name
         check(False)
         FirstCheck = False
         AutoCheckApps()
@@ -94,7 +89,7 @@ Partial Public Class VELVEREN
             Dim PrimaryScreenHeight As Integer = Screen.PrimaryScreen.WorkingArea.Height - 515
             With Me
                 .Location = New Point(PrimaryScreenWidth, PrimaryScreenHeight)
-                BTN.PerformClick()
+                BtnPerformUpdates.PerformClick()
             End With
         End If
         ' This matches any argument text containing "/S", in any case.
@@ -103,7 +98,7 @@ Partial Public Class VELVEREN
             ShowInTaskbar = False
             autoupdateswitch = 1
             runsilently = 1
-            BTN.PerformClick()
+            BtnPerformUpdates.PerformClick()
         End If
         ' /UPDATE is honoured only when neither /AUTO nor /S is given. In that case it starts the
         ' Windows update worker with the progress timer.

@@ -6,7 +6,7 @@ Partial Public Class VELVEREN
     ''' <summary>
     ''' Reads the definitions feed and copies each recognised element into its field or form
     ''' control. Nothing is cleared first, so a field whose element is absent from the feed keeps
-    ''' its previous value. LanguageDropDown and is64bit are tested per element during the read and
+    ''' its previous value. ComboBox_Options_Language and is64bit are tested per element during the read and
     ''' must already hold their final values.
     ''' </summary>
     Sub GetDefinitions()
@@ -1001,21 +1001,21 @@ Partial Public Class VELVEREN
                         WinUAEVer = reader.ReadInnerXml.ToString()
                     End If
 
-                    ' LanguageDropDown.Text is compared against each language name exactly, so at
+                    ' ComboBox_Options_Language.Text is compared against each language name exactly, so at
                     ' most one of these four runs. Any other selection, Dutch and Spanish
                     ' included, leaves ReaderDownload with its earlier value. The dropdown is read
                     ' for every element, so the language must be chosen before this method runs,
                     ' and changing it later has no effect until the feed is read again.
-                    If LanguageDropDown.Text = "German" And reader.Name = "ReaderDownload_DE" Then
+                    If ComboBox_Options_Language.Text = "German" And reader.Name = "ReaderDownload_DE" Then
                         ReaderDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "French" And reader.Name = "ReaderDownload_FR" Then
+                    If ComboBox_Options_Language.Text = "French" And reader.Name = "ReaderDownload_FR" Then
                         ReaderDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Japanese" And reader.Name = "ReaderDownload_JP" Then
+                    If ComboBox_Options_Language.Text = "Japanese" And reader.Name = "ReaderDownload_JP" Then
                         ReaderDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "English" And reader.Name = "ReaderDownload" Then
+                    If ComboBox_Options_Language.Text = "English" And reader.Name = "ReaderDownload" Then
                         ReaderDownload = reader.ReadInnerXml.ToString()
                     End If
                     ' The plugin, ActiveX and 64-bit Flash links each go to their own field. No
@@ -1041,23 +1041,23 @@ Partial Public Class VELVEREN
                     ' Six language names map to six Firefox elements, with Dutch reading the _DA
                     ' element and Spanish the _es-ES one. Any other dropdown text leaves
                     ' FirefoxDownload unchanged.
-                    If LanguageDropDown.Text = "English" And reader.Name = "FirefoxDownload" Then
+                    If ComboBox_Options_Language.Text = "English" And reader.Name = "FirefoxDownload" Then
                         FirefoxDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Dutch" And reader.Name = "FirefoxDownload_DA" Then
+                    If ComboBox_Options_Language.Text = "Dutch" And reader.Name = "FirefoxDownload_DA" Then
                         FirefoxDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "French" And reader.Name = "FirefoxDownload_FR" Then
+                    If ComboBox_Options_Language.Text = "French" And reader.Name = "FirefoxDownload_FR" Then
                         FirefoxDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "German" And reader.Name = "FirefoxDownload_DE" Then
+                    If ComboBox_Options_Language.Text = "German" And reader.Name = "FirefoxDownload_DE" Then
                         FirefoxDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Japanese" And reader.Name = "FirefoxDownload_JP" Then
+                    If ComboBox_Options_Language.Text = "Japanese" And reader.Name = "FirefoxDownload_JP" Then
                         FirefoxDownload = reader.ReadInnerXml.ToString()
                     End If
 
-                    If LanguageDropDown.Text = "Spanish" And reader.Name = "FirefoxDownload_es-ES" Then
+                    If ComboBox_Options_Language.Text = "Spanish" And reader.Name = "FirefoxDownload_es-ES" Then
                         FirefoxDownload = reader.ReadInnerXml.ToString()
                     End If
 
@@ -1218,43 +1218,43 @@ Partial Public Class VELVEREN
                     End If
                     ' Each supported language name picks one MSE element below. Dropdown text not
                     ' listed leaves MSEDownload unchanged.
-                    If LanguageDropDown.Text = "English" And reader.Name = "MSEDownload" Then
+                    If ComboBox_Options_Language.Text = "English" And reader.Name = "MSEDownload" Then
                         MSEDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Dutch" And reader.Name = "MSEDownload_DA" Then
+                    If ComboBox_Options_Language.Text = "Dutch" And reader.Name = "MSEDownload_DA" Then
                         MSEDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "French" And reader.Name = "MSEDownload_FR" Then
+                    If ComboBox_Options_Language.Text = "French" And reader.Name = "MSEDownload_FR" Then
                         MSEDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "German" And reader.Name = "MSEDownload_DA" Then
+                    If ComboBox_Options_Language.Text = "German" And reader.Name = "MSEDownload_DA" Then
                         MSEDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Japanese" And reader.Name = "MSEDownload_JP" Then
+                    If ComboBox_Options_Language.Text = "Japanese" And reader.Name = "MSEDownload_JP" Then
                         MSEDownload = reader.ReadInnerXml.ToString()
                     End If
 
-                    If LanguageDropDown.Text = "Spanish" And reader.Name = "MSEDownload_es-ES" Then
+                    If ComboBox_Options_Language.Text = "Spanish" And reader.Name = "MSEDownload_es-ES" Then
                         MSEDownload = reader.ReadInnerXml.ToString()
                     End If
                     ' The 64-bit MSE link is chosen by language alone; is64bit plays no part. It
                     ' goes to its own field rather than overwriting MSEDownload.
-                    If LanguageDropDown.Text = "English" And reader.Name = "MSE64BitDownload" Then
+                    If ComboBox_Options_Language.Text = "English" And reader.Name = "MSE64BitDownload" Then
                         MSE64BitDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Dutch" And reader.Name = "MSE64BitDownload_DA" Then
+                    If ComboBox_Options_Language.Text = "Dutch" And reader.Name = "MSE64BitDownload_DA" Then
                         MSE64BitDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "French" And reader.Name = "MSE64BitDownload_FR" Then
+                    If ComboBox_Options_Language.Text = "French" And reader.Name = "MSE64BitDownload_FR" Then
                         MSE64BitDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "German" And reader.Name = "MSE64BitDownload_DE" Then
+                    If ComboBox_Options_Language.Text = "German" And reader.Name = "MSE64BitDownload_DE" Then
                         MSE64BitDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Japanese" And reader.Name = "MSE64BitDownload_JP" Then
+                    If ComboBox_Options_Language.Text = "Japanese" And reader.Name = "MSE64BitDownload_JP" Then
                         MSE64BitDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Spanish" And reader.Name = "MSE64BitDownload_es-ES" Then
+                    If ComboBox_Options_Language.Text = "Spanish" And reader.Name = "MSE64BitDownload_es-ES" Then
                         MSE64BitDownload = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "NotepadDownload" Then
@@ -1297,22 +1297,22 @@ Partial Public Class VELVEREN
                     ' TeamViewer's Dutch and Japanese elements end in _NL and _JA, while the
                     ' Firefox and Thunderbird ones end in _DA and _JP. Each element name here must
                     ' match the feed exactly.
-                    If LanguageDropDown.Text = "English" And reader.Name = "TeamVeiwerDownload" Then
+                    If ComboBox_Options_Language.Text = "English" And reader.Name = "TeamVeiwerDownload" Then
                         TeamVeiwerDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Dutch" And reader.Name = "TeamVeiwerDownload_NL" Then
+                    If ComboBox_Options_Language.Text = "Dutch" And reader.Name = "TeamVeiwerDownload_NL" Then
                         TeamVeiwerDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "French" And reader.Name = "TeamVeiwerDownload_FR" Then
+                    If ComboBox_Options_Language.Text = "French" And reader.Name = "TeamVeiwerDownload_FR" Then
                         TeamVeiwerDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "German" And reader.Name = "TeamVeiwerDownload_DE" Then
+                    If ComboBox_Options_Language.Text = "German" And reader.Name = "TeamVeiwerDownload_DE" Then
                         TeamVeiwerDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Japanese" And reader.Name = "TeamVeiwerDownload_JA" Then
+                    If ComboBox_Options_Language.Text = "Japanese" And reader.Name = "TeamVeiwerDownload_JA" Then
                         TeamVeiwerDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Spanish" And reader.Name = "TeamVeiwerDownload_es-ES" Then
+                    If ComboBox_Options_Language.Text = "Spanish" And reader.Name = "TeamVeiwerDownload_es-ES" Then
                         TeamVeiwerDownload = reader.ReadInnerXml.ToString()
                     End If
 
@@ -1328,22 +1328,22 @@ Partial Public Class VELVEREN
                     End If
                     ' Thunderbird uses the same suffixes as Firefox. Text outside the six names
                     ' leaves ThunderbirdDownload unchanged.
-                    If LanguageDropDown.Text = "English" And reader.Name = "ThunderbirdDownload" Then
+                    If ComboBox_Options_Language.Text = "English" And reader.Name = "ThunderbirdDownload" Then
                         ThunderbirdDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Dutch" And reader.Name = "ThunderbirdDownload_DA" Then
+                    If ComboBox_Options_Language.Text = "Dutch" And reader.Name = "ThunderbirdDownload_DA" Then
                         ThunderbirdDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "French" And reader.Name = "ThunderbirdDownload_FR" Then
+                    If ComboBox_Options_Language.Text = "French" And reader.Name = "ThunderbirdDownload_FR" Then
                         ThunderbirdDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "German" And reader.Name = "ThunderbirdDownload_DE" Then
+                    If ComboBox_Options_Language.Text = "German" And reader.Name = "ThunderbirdDownload_DE" Then
                         ThunderbirdDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Japanese" And reader.Name = "ThunderbirdDownload_JP" Then
+                    If ComboBox_Options_Language.Text = "Japanese" And reader.Name = "ThunderbirdDownload_JP" Then
                         ThunderbirdDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If LanguageDropDown.Text = "Spanish" And reader.Name = "ThunderbirdDownload_es-ES" Then
+                    If ComboBox_Options_Language.Text = "Spanish" And reader.Name = "ThunderbirdDownload_es-ES" Then
                         ThunderbirdDownload = reader.ReadInnerXml.ToString()
                     End If
 

@@ -41,7 +41,7 @@ Partial Public Class VELVEREN
 
     Private Sub TextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SoftwareSearch.KeyDown
         If e.KeyCode = Keys.Enter Then
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox Then
                     DirectCast(current, CheckBox).BackColor = Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(246, Byte), Integer))
                     If DirectCast(current, CheckBox).Text.ToUpper.Contains(SoftwareSearch.Text.ToUpper) Then
@@ -50,7 +50,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
             Next
-            Me.ActiveControl = AppPanel
+            Me.ActiveControl = FlowLayoutPanel_AppsMain
             SoftwareSearch.Text = "Search Apps"
         End If
     End Sub
@@ -97,12 +97,12 @@ Partial Public Class VELVEREN
     End Sub
 
     Private Sub AppPanel_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles AppPanel.MouseEnter
-        Me.ActiveControl = AppPanel
+        Me.ActiveControl = FlowLayoutPanel_AppsMain
     End Sub
 
     Private Sub SelectCommon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectCommon.Click
         If SelectCommon.Text = "Check All" Then
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = False And current.Tag = "Common" And DirectCast(current, CheckBox).ForeColor = Color.Black Then
                     DirectCast(current, CheckBox).Checked = True
                 End If
@@ -110,7 +110,7 @@ Partial Public Class VELVEREN
             SelectCommon.Text = "Un-Check All"
 
         Else
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = True And current.Tag = "Common" Then
                     DirectCast(current, CheckBox).Checked = False
                 End If
@@ -125,7 +125,7 @@ Partial Public Class VELVEREN
 
     Private Sub SelectUtilities_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectUtilities.Click
         If SelectUtilities.Text = "Check All" Then
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = False And current.Tag = "Utilities" And DirectCast(current, CheckBox).ForeColor = Color.Black Then
                     DirectCast(current, CheckBox).Checked = True
                 End If
@@ -133,7 +133,7 @@ Partial Public Class VELVEREN
             SelectUtilities.Text = "Un-Check All"
 
         Else
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = True And current.Tag = "Utilities" Then
                     DirectCast(current, CheckBox).Checked = False
                 End If
@@ -144,7 +144,7 @@ Partial Public Class VELVEREN
 
     Private Sub SelectDeveloper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectDeveloper.Click
         If SelectDeveloper.Text = "Check All" Then
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = False And current.Tag = "Developer" And DirectCast(current, CheckBox).ForeColor = Color.Black Then
                     DirectCast(current, CheckBox).Checked = True
                 End If
@@ -152,7 +152,7 @@ Partial Public Class VELVEREN
             SelectDeveloper.Text = "Un-Check All"
 
         Else
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = True And current.Tag = "Developer" Then
                     DirectCast(current, CheckBox).Checked = False
                 End If
@@ -163,7 +163,7 @@ Partial Public Class VELVEREN
 
     Private Sub SelectMediaTools_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectMediaTools.Click
         If SelectMediaTools.Text = "Check All" Then
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = False And current.Tag = "MediaTools" And DirectCast(current, CheckBox).ForeColor = Color.Black Then
                     DirectCast(current, CheckBox).Checked = True
                 End If
@@ -171,7 +171,7 @@ Partial Public Class VELVEREN
             SelectMediaTools.Text = "Un-Check All"
 
         Else
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = True And current.Tag = "MediaTools" Then
                     DirectCast(current, CheckBox).Checked = False
                 End If
@@ -182,7 +182,7 @@ Partial Public Class VELVEREN
 
     Private Sub Label16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectGraphics.Click
         If SelectGraphics.Text = "Check All" Then
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = False And current.Tag = "Graphics" And DirectCast(current, CheckBox).ForeColor = Color.Black Then
                     DirectCast(current, CheckBox).Checked = True
                 End If
@@ -190,7 +190,7 @@ Partial Public Class VELVEREN
             SelectGraphics.Text = "Un-Check All"
 
         Else
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = True And current.Tag = "Graphics" Then
                     DirectCast(current, CheckBox).Checked = False
                 End If
@@ -201,7 +201,7 @@ Partial Public Class VELVEREN
 
     Private Sub SelectMultimedia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectMultimedia.Click
         If SelectMultimedia.Text = "Check All" Then
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = False And current.Tag = "Multimedia" And DirectCast(current, CheckBox).ForeColor = Color.Black Then
                     DirectCast(current, CheckBox).Checked = True
                 End If
@@ -209,7 +209,7 @@ Partial Public Class VELVEREN
             SelectMultimedia.Text = "Un-Check All"
 
         Else
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = True And current.Tag = "Multimedia" Then
                     DirectCast(current, CheckBox).Checked = False
                 End If
@@ -220,7 +220,7 @@ Partial Public Class VELVEREN
 
     Private Sub SelectBrowsers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectBrowsers.Click
         If SelectBrowsers.Text = "Check All" Then
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = False And current.Tag = "Browsers" And DirectCast(current, CheckBox).ForeColor = Color.Black Then
                     DirectCast(current, CheckBox).Checked = True
                 End If
@@ -228,7 +228,7 @@ Partial Public Class VELVEREN
             SelectBrowsers.Text = "Un-Check All"
 
         Else
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = True And current.Tag = "Browsers" Then
                     DirectCast(current, CheckBox).Checked = False
                 End If
@@ -239,14 +239,14 @@ Partial Public Class VELVEREN
 
     Private Sub SelectMessaging_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectMessaging.Click
         If SelectMessaging.Text = "Check All" Then
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = False And current.Tag = "Messaging" And DirectCast(current, CheckBox).ForeColor = Color.Black Then
                     DirectCast(current, CheckBox).Checked = True
                 End If
             Next
             SelectMessaging.Text = "Un-Check All"
         Else
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = True And current.Tag = "Messaging" Then
                     DirectCast(current, CheckBox).Checked = False
                 End If
@@ -257,7 +257,7 @@ Partial Public Class VELVEREN
 
     Private Sub SelectSharing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectSharing.Click
         If SelectSharing.Text = "Check All" Then
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = False And current.Tag = "Sharing" And DirectCast(current, CheckBox).ForeColor = Color.Black Then
                     DirectCast(current, CheckBox).Checked = True
                 End If
@@ -265,7 +265,7 @@ Partial Public Class VELVEREN
             SelectSharing.Text = "Un-Check All"
 
         Else
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = True And current.Tag = "Sharing" Then
                     DirectCast(current, CheckBox).Checked = False
                 End If
@@ -276,7 +276,7 @@ Partial Public Class VELVEREN
 
     Private Sub Label9_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectMiscellaneous.Click
         If SelectMiscellaneous.Text = "Check All" Then
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = False And current.Tag = "Miscellaneous" And DirectCast(current, CheckBox).ForeColor = Color.Black Then
                     DirectCast(current, CheckBox).Checked = True
                 End If
@@ -284,7 +284,7 @@ Partial Public Class VELVEREN
             SelectMiscellaneous.Text = "Un-Check All"
 
         Else
-            For Each current As Control In AppPanel.Controls
+            For Each current As Control In FlowLayoutPanel_AppsMain.Controls
                 If TypeOf (current) Is CheckBox AndAlso DirectCast(current, CheckBox).Checked = True And current.Tag = "Miscellaneous" Then
                     DirectCast(current, CheckBox).Checked = False
                 End If
