@@ -1,0 +1,34 @@
+''' <summary>
+''' Starts the main form as the program does: Windows authentication, the stand-in feed beside
+''' the program, and DEBUG answered at the password prompt that the local feed brings up.
+''' </summary>
+Friend Module TestStart
+
+    Friend Function OpenMainForm() As RallaTix.VELVEREN
+        AppDomain.CurrentDomain.SetPrincipalPolicy(Security.Principal.PrincipalPolicy.WindowsPrincipal)
+        Threading.Thread.CurrentPrincipal = New Security.Principal.WindowsPrincipal(Security.Principal.WindowsIdentity.GetCurrent())
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub() AnswerPrompt("DEBUG")
+        answer.Start()
+        Dim form As New RallaTix.VELVEREN()
+        form.Show()
+        Application.DoEvents()
+        answer.Stop()
+        Return form
+    End Function
+
+    ''' <summary>
+    ''' Types the text into an open prompt (a form with a text box and an accept button) and
+    ''' accepts it, as a user would.
+    ''' </summary>
+    Friend Sub AnswerPrompt(text As String)
+        For Each prompt As Form In Application.OpenForms.Cast(Of Form).ToList
+            Dim box As TextBox = prompt.Controls.OfType(Of TextBox).FirstOrDefault
+            If box IsNot Nothing AndAlso prompt.AcceptButton IsNot Nothing Then
+                box.Text = text
+                prompt.AcceptButton.PerformClick()
+            End If
+        Next
+    End Sub
+
+End Module
