@@ -39,6 +39,20 @@ Partial Public Class DefinitionReader
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Reads the definitions file into the fields of Variables: each element sets the field of the
+    ''' same name, with its non-breaking spaces made regular ones. Elements without such a field are
+    ''' passed over.
+    ''' </summary>
+    Public Shared Sub ReadDefinitionFile(definitionPath As String)
+        For Each element As XElement In XDocument.Load(definitionPath).Root.Descendants
+            Dim field As Reflection.FieldInfo = GetType(Variables).GetField(element.Name.LocalName)
+            If field IsNot Nothing AndAlso Not element.HasElements AndAlso (field.FieldType Is GetType(String) OrElse field.FieldType.IsPrimitive) Then
+                field.SetValue(Nothing, Convert.ChangeType(element.Value.Replace(UNBREAKABLE_SPACE, REGULAR_SPACE), field.FieldType))
+            End If
+        Next
+    End Sub
+
 #End Region
 
 End Class

@@ -153,7 +153,7 @@ Partial Public Class VELVEREN
 
     'Checks boolean and flags the program as unchecked
     Private Sub CHk_MSSype_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
-        If CHk_MSSype.Checked = False Then
+        If Chk_MSSkype.Checked = False Then
             unchecked_skype = 1
         End If
     End Sub
@@ -167,7 +167,7 @@ Partial Public Class VELVEREN
 
     'Checks boolean and flags the program as unchecked
     Private Sub Chk_AppleiTunes_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
-        If Chk_AppleiTunes.Checked = False Then
+        If Chk_iTunes.Checked = False Then
             unchecked_itunes = 1
         End If
     End Sub

@@ -85,29 +85,17 @@ Partial Public Class VELVEREN
                     If reader.Name = "FirefoxLabel" Then
                         Chk_MozillaFirefox.Text = reader.ReadInnerXml.ToString()
                     End If
-                    If reader.Name = "JavaLabel" Then
-                        Chk_OracleJavax86.Text = reader.ReadInnerXml.ToString()
-                    End If
-                    If reader.Name = "JavaX64Label" Then
-                        Chk_OracleJavax64.Text = reader.ReadInnerXml.ToString()
-                    End If
                     If reader.Name = "Java8Label" Then
-                        Chk_OracleJava8x86.Text = reader.ReadInnerXml.ToString()
+                        Chk_Java8x86.Text = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "Java8X64Label" Then
-                        Chk_OracleJava8x64.Text = reader.ReadInnerXml.ToString()
-                    End If
-                    If reader.Name = "QuicktimeLabel" Then
-                        Chk_AppleQuicktime.Text = reader.ReadInnerXml.ToString()
+                        Chk_Java8x64.Text = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "iTunesLabel" Then
-                        Chk_AppleiTunes.Text = reader.ReadInnerXml.ToString()
-                    End If
-                    If reader.Name = "SilverLightLabel" Then
-                        Chk_MSSilverlight.Text = reader.ReadInnerXml.ToString()
+                        Chk_iTunes.Text = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "SkypeLabel" Then
-                        CHk_MSSype.Text = reader.ReadInnerXml.ToString()
+                        Chk_MSSkype.Text = reader.ReadInnerXml.ToString()
 
                     End If
                     If reader.Name = "ChromeLabel" Then
@@ -116,11 +104,6 @@ Partial Public Class VELVEREN
                     End If
                     If reader.Name = "CCleanerLabel" Then
                         CHk_CCleaner.Text = reader.ReadInnerXml.ToString()
-                    End If
-                    ' VersionDate goes straight into rallatixlabel as text and is never parsed as
-                    ' a date, so any text the feed holds is shown.
-                    If reader.Name = "VersionDate" Then
-                        rallatixlabel.Text = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "ReaderName" Then
                         ReaderName = reader.ReadInnerXml.ToString()
@@ -1634,6 +1617,14 @@ Partial Public Class VELVEREN
 
             End Select
         End While
+        ' The current definitions: each field of Variables that the feed names. In debug mode the
+        ' file is the one beside the program; otherwise it is downloaded to the working folder.
+        Dim definitionFile As String = My.Application.Info.DirectoryPath & "\definitions.xml"
+        If DebugMode = False Then
+            definitionFile = System.IO.Path.Combine(FileSystemUtil.GetWorkingFolder, "definitions.xml")
+            DefinitionReader.DownloadDefinitionFile(definitionFile)
+        End If
+        DefinitionReader.ReadDefinitionFile(definitionFile)
     End Sub
 
 End Class

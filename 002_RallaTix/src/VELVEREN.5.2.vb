@@ -253,11 +253,11 @@ Partial Public Class VELVEREN
                     If installedVersion.ToString.StartsWith(AVGVer) Then
                         If installedVersion < AVGVer And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                            Chk_AVGFree.ForeColor = Color.Red
-                            If ReScan = False Then Chk_AVGFree.Checked = True
+                            Chk_AVG.ForeColor = Color.Red
+                            If ReScan = False Then Chk_AVG.Checked = True
                             AppsHKLM = AppsHKLM + 1
                         ElseIf installedVersion >= AVGVer And OutPut = "Updated" Then
-                            Chk_AVGFree.ForeColor = Color.DarkGreen
+                            Chk_AVG.ForeColor = Color.DarkGreen
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
@@ -337,11 +337,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(HWMonitorName) Then
                     If extV < HWMonitorVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
-                        Chk_HWMonitor.ForeColor = Color.Red
-                        If ReScan = False Then Chk_HWMonitor.Checked = True
+                        Chk_CPUIDHWMonitor.ForeColor = Color.Red
+                        If ReScan = False Then Chk_CPUIDHWMonitor.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= HWMonitorVer And OutPut = "Updated" Then
-                        Chk_HWMonitor.ForeColor = Color.DarkGreen
+                        Chk_CPUIDHWMonitor.ForeColor = Color.DarkGreen
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
@@ -581,11 +581,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(iTunesName) Then
                     If installedVersion < iTunesVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_AppleiTunes.ForeColor = Color.Red
-                        If ReScan = False Then Chk_AppleiTunes.Checked = True
+                        Chk_iTunes.ForeColor = Color.Red
+                        If ReScan = False Then Chk_iTunes.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= iTunesVer And OutPut = "Updated" Then
-                        Chk_AppleiTunes.ForeColor = Color.DarkGreen
+                        Chk_iTunes.ForeColor = Color.DarkGreen
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -629,11 +629,11 @@ Partial Public Class VELVEREN
                     If subkey.ToString.Contains(Java8Name) And Not subkey.Contains("Development Kit") Then
                         If Not convertTeminVer >= Java8VerConverted And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                            Chk_OracleJava8x86.ForeColor = Color.Red
-                            If ReScan = False Then Chk_OracleJava8x86.Checked = True
+                            Chk_Java8x86.ForeColor = Color.Red
+                            If ReScan = False Then Chk_Java8x86.Checked = True
                             AppsHKLM = AppsHKLM + 1
                         ElseIf convertTeminVer >= Java8VerConverted And OutPut = "Updated" Then
-                            Chk_OracleJava8x86.ForeColor = Color.DarkGreen
+                            Chk_Java8x86.ForeColor = Color.DarkGreen
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
@@ -643,11 +643,11 @@ Partial Public Class VELVEREN
                     If subkey.ToString.Contains(Java8Name) And Not subkey.Contains("Development Kit") Then
                         If Not convertTeminVer >= Java8VerConverted And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                            Chk_OracleJava8x64.ForeColor = Color.Red
-                            If ReScan = False Then Chk_OracleJava8x64.Checked = True
+                            Chk_Java8x64.ForeColor = Color.Red
+                            If ReScan = False Then Chk_Java8x64.Checked = True
                             AppsHKLM = AppsHKLM + 1
                         ElseIf convertTeminVer >= Java8VerConverted And OutPut = "Updated" Then
-                            Chk_OracleJava8x64.ForeColor = Color.DarkGreen
+                            Chk_Java8x64.ForeColor = Color.DarkGreen
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
@@ -1137,11 +1137,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(SkypeName) Then
                     If Not convertTeminVer >= SkypeVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        CHk_MSSype.ForeColor = Color.Red
-                        If ReScan = False Then CHk_MSSype.Checked = True
+                        Chk_MSSkype.ForeColor = Color.Red
+                        If ReScan = False Then Chk_MSSkype.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= SkypeVerConverted And OutPut = "Updated" Then
-                        CHk_MSSype.ForeColor = Color.DarkGreen
+                        Chk_MSSkype.ForeColor = Color.DarkGreen
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If

@@ -22,8 +22,8 @@ Partial Public Class VELVEREN
         ' The x86 and x64 boxes are separate controls with separate names. Each needs its own
         ' line even when both open the same page, and removing one line leaves that box
         ' without a link. The same holds for the other paired x86/x64 and 32/64 entries below.
-        If app.Name = "Chk_OracleJava8x86" Then Process.Start("http://www.oracle.com/technetwork/java/javase/overview/index.html")
-        If app.Name = "Chk_OracleJava8x64" Then Process.Start("http://www.oracle.com/technetwork/java/javase/overview/index.html")
+        If app.Name = "Chk_Java8x86" Then Process.Start("http://www.oracle.com/technetwork/java/javase/overview/index.html")
+        If app.Name = "Chk_Java8x64" Then Process.Start("http://www.oracle.com/technetwork/java/javase/overview/index.html")
         If app.Name = "Chk_Brave" Then Process.Start("https://brave.com/")
         If app.Name = "Chk_Waterfox" Then Process.Start("https://www.waterfoxproject.org/")
         If app.Name = "Chk_GoogleChrome" Then Process.Start("https://www.google.com/chrome/browser/features.html")
@@ -48,7 +48,7 @@ Partial Public Class VELVEREN
         If app.Name = "Chk_MP3Tag" Then Process.Start("https://www.mp3tag.de/en/index.html")
         If app.Name = "Chk_GOMPlayer" Then Process.Start("http://player.gomlab.com/")
         If app.Name = "Chk_MediaInfo" Then Process.Start("https://mediaarea.net/en/MediaInfo")
-        If app.Name = "Chk_AppleiTunes" Then Process.Start("https://itunes.apple.com")
+        If app.Name = "Chk_iTunes" Then Process.Start("https://itunes.apple.com")
         If app.Name = "Chk_jetAudioBasic" Then Process.Start("http://www.jetaudio.com/")
         If app.Name = "Chk_MPC" Then Process.Start("https://github.com/clsid2/mpc-hc")
         If app.Name = "Chk_Klite" Then Process.Start("https://www.codecguide.com/download_k-lite_codec_pack_mega.htm")
@@ -125,7 +125,7 @@ Partial Public Class VELVEREN
         If app.Name = "Chk_HWiNFO32" Then Process.Start("https://www.hwinfo.com/")
         If app.Name = "Chk_CrystalDiskMark" Then Process.Start("https://crystalmark.info/software/CrystalDiskMark/manual-en")
         If app.Name = "Chk_HWiNFO64" Then Process.Start("https://www.hwinfo.com/")
-        If app.Name = "Chk_HWMonitor" Then Process.Start("https://www.cpuid.com/softwares/hwmonitor.html")
+        If app.Name = "Chk_CPUIDHWMonitor" Then Process.Start("https://www.cpuid.com/softwares/hwmonitor.html")
         If app.Name = "Chk_CrystalDiskInfo" Then Process.Start("https://crystalmark.info/software/CrystalDiskInfo/index-e.html")
         If app.Name = "Chk_CPUZ" Then Process.Start("https://www.cpuid.com/softwares/cpu-z.html")
         If app.Name = "Chk_MSIAfterburner" Then Process.Start("https://www.msi.com/page/afterburner")
@@ -167,7 +167,7 @@ Partial Public Class VELVEREN
         If app.Name = "Chk_Mumble" Then Process.Start("https://www.mumble.com/")
         ' The prefix casing and the spelling of this name must stay exactly as the control's
         ' Name for the comparison to succeed.
-        If app.Name = "CHk_MSSype" Then Process.Start("https://www.skype.com/")
+        If app.Name = "Chk_MSSkype" Then Process.Start("https://www.skype.com/")
         If app.Name = "Chk_Pidgin" Then Process.Start("https://www.pidgin.im/")
         If app.Name = "Chk_Atom" Then Process.Start("https://atom.io/")
         If app.Name = "Chk_Brackets" Then Process.Start("http://brackets.io/")

@@ -7,6 +7,8 @@ Friend Module TestStart
     Friend Function OpenMainForm() As RallaTix.VELVEREN
         AppDomain.CurrentDomain.SetPrincipalPolicy(Security.Principal.PrincipalPolicy.WindowsPrincipal)
         Threading.Thread.CurrentPrincipal = New Security.Principal.WindowsPrincipal(Security.Principal.WindowsIdentity.GetCurrent())
+        ' Each form stands for a new start of the program: its first scan.
+        RallaTix.Variables.FirstCheck = True
         Dim answer As New Timer With {.Interval = 200}
         AddHandler answer.Tick, Sub() AnswerPrompt("DEBUG")
         answer.Start()
@@ -29,6 +31,22 @@ Friend Module TestStart
                 prompt.AcceptButton.PerformClick()
             End If
         Next
+    End Sub
+
+    Private Const UninstallKey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\"
+
+    ''' <summary>
+    ''' Registers an installed program as an installer would (its Uninstall entry).
+    ''' </summary>
+    Friend Sub RegisterApp(hive As Microsoft.Win32.RegistryKey, key As String, displayName As String, version As String)
+        Using entry = hive.CreateSubKey(UninstallKey & key)
+            entry.SetValue("DisplayName", displayName)
+            entry.SetValue("DisplayVersion", version)
+        End Using
+    End Sub
+
+    Friend Sub UnregisterApp(hive As Microsoft.Win32.RegistryKey, key As String)
+        hive.DeleteSubKeyTree(UninstallKey & key, False)
     End Sub
 
 End Module
