@@ -59,6 +59,9 @@ Partial Public Class VELVEREN
         GetDefinitions()
         ConvertDefVersions()
         RenameOther()
+        ' The app names are final now: each app panel is laid out in name order, icon beside box.
+        ControlSorter.Sort(Panel_MainApps)
+        ControlSorter.Sort(Panel_PortableApps)
         TotalUpdates.Start()
         FirstOptionsCheck = False
         SelfUpdate()

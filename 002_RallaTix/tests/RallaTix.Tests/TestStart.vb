@@ -7,6 +7,8 @@ Friend Module TestStart
     Friend Function OpenMainForm() As RallaTix.VELVEREN
         AppDomain.CurrentDomain.SetPrincipalPolicy(Security.Principal.PrincipalPolicy.WindowsPrincipal)
         Threading.Thread.CurrentPrincipal = New Security.Principal.WindowsPrincipal(Security.Principal.WindowsIdentity.GetCurrent())
+        ' A new process starts with FirstOptionsCheck set; the Load handler of an earlier form cleared it.
+        RallaTix.Variables.FirstOptionsCheck = True
         Dim answer As New Timer With {.Interval = 200}
         AddHandler answer.Tick, Sub() AnswerPrompt("DEBUG")
         answer.Start()
