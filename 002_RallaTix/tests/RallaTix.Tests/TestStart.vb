@@ -7,8 +7,9 @@ Friend Module TestStart
     Friend Function OpenMainForm() As RallaTix.VELVEREN
         AppDomain.CurrentDomain.SetPrincipalPolicy(Security.Principal.PrincipalPolicy.WindowsPrincipal)
         Threading.Thread.CurrentPrincipal = New Security.Principal.WindowsPrincipal(Security.Principal.WindowsIdentity.GetCurrent())
-        ' Each form stands for a new start of the program: its first scan.
+        ' Each form stands for a new start of the program: its first scan, its first options check.
         RallaTix.Variables.FirstCheck = True
+        RallaTix.Variables.FirstOptionsCheck = True
         Dim answer As New Timer With {.Interval = 200}
         AddHandler answer.Tick, Sub() AnswerPrompt("DEBUG")
         answer.Start()
