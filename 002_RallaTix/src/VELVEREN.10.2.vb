@@ -14,9 +14,10 @@ Partial Public Class VELVEREN
     Dim XPDesktop As String = "C:\Documents and Settings\All Users\Desktop\"
     ''' <summary>
     ''' SystemRoot is typically "C:\Windows", which gives "C:\Windows\system32\" with the trailing
-    ''' backslash that ToolsStart relies on.
+    ''' backslash that ToolsStart relies on. The backslashes become the system's separator (no
+    ''' change on Windows), so the programs started from it are found on other systems too.
     ''' </summary>
-    Dim winRoot = Environment.GetEnvironmentVariable("SystemRoot") & "\system32\"
+    Dim winRoot = (Environment.GetEnvironmentVariable("SystemRoot") & "\system32\").Replace("\"c, IO.Path.DirectorySeparatorChar)
 
     Public Sub New()
         resMan = My.Resources.ResourceManager
@@ -81,10 +82,15 @@ Partial Public Class VELVEREN
 #End Region
 
     'Lists the installed programs whose name contains the search text
-    Private Sub FilterByProgramNameToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FilterByProgramNameToolStripMenuItem.Click, LblSearch.Click, PIC_Search.Click
-        ' Cancel on the InputBox yields an empty string, which is still passed on as the search
-        ' text. Upper-casing is applied once here for all three listings.
-        Dim SearchText As String = InputBox("Program Name Contains", "Search Programs", "", -1, -1).ToUpper()
+    Private Sub FilterByProgramNameToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FilterByProgramNameToolStripMenuItem.Click, LblSearch.Click, PIC_Search.Click, Button_Uninstaller_Search.Click, Label_Uninstaller_Search.Click, PctBxSearch.Click
+        ' The search box holds the text; when it is empty the InputBox asks for it. Upper-casing
+        ' is applied once here for all three listings.
+        Dim SearchText As String = TxtBxSearchCriteria.Text.ToUpper()
+        If SearchText = "" Then SearchText = InputBox(Translate("Msg_ProgramNameContains"), "Search Programs", "", -1, -1).ToUpper()
+        If SearchText.Length < 3 Then
+            MsgBox(Translate("Msg_PleaseTypeAtLeast3Char"), MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         ' The list is cleared once so that entries from all the listings below accumulate
         ' together.
         ListView_Uninstall.Items.Clear()
@@ -95,6 +101,7 @@ Partial Public Class VELVEREN
             ListPrograms("SOFTWARE\Wow6432Node\Microsoft\Windows\CurrentVersion\Uninstall\", False, False, SearchText)
         End If
         ListPrograms("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\", True, True, SearchText)
+        If ListView_Uninstall.Items.Count = 0 Then MsgBox(String.Format("{0} {1}", Translate("Msg_NoAppContains"), SearchText), MsgBoxStyle.Information)
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click

@@ -84,7 +84,7 @@ Partial Public Class VELVEREN
         End If
     End Sub
 
-    Private Sub ListView_Uninstall_Resize(sender As Object, e As EventArgs)
+    Private Sub ListView_Uninstall_Resize(sender As Object, e As EventArgs) Handles ListView_Uninstall.Resize
         ' Errors are ignored, so a missing column index does not throw during a resize. Example:
         ' width 600 gives 200, 120, 150 and 100.
         On Error Resume Next

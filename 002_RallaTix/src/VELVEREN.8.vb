@@ -404,6 +404,9 @@ Partial Public Class VELVEREN
 
         End If
 
+        ' The list is read again, so the deleted entries leave it.
+        ListView_Uninstall.Clear()
+        ListPrograms()
     End Sub
 
     ''' <summary>

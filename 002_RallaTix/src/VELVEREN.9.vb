@@ -24,7 +24,7 @@ Partial Public Class VELVEREN
                         Uninstall = Uninstall.ToString().Replace("MsiExec.exe", "")
                     End If
                     Dim StartInfo As New ProcessStartInfo
-                    StartInfo.FileName = "msiexec.exe"
+                    StartInfo.FileName = winRoot + "msiexec.exe"
                     ' /qb shows a basic progress UI without prompts, and /norestart stops the
                     ' package from rebooting the machine partway through the list.
                     StartInfo.Arguments = Uninstall + " /qb /norestart"
