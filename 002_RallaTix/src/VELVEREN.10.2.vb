@@ -422,7 +422,7 @@ Partial Public Class VELVEREN
 
     End Sub
 
-    Private Sub Button1_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_CMDLINE.Click
+    Private Sub Button1_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_CMDLINE.Click, Button_Options_Switches.Click
         MsgBox("RallaTix Options:" & Environment.NewLine & Environment.NewLine & "The /auto switch - Will automatically run common updates and allow the user to see the program running." & Environment.NewLine & Environment.NewLine & "The /s switch - This switch will run RallaTix hidden in the background and apply needed common updates." & Environment.NewLine & Environment.NewLine & "The /update switch - This switch will run Windows updates automatically. This can be used with the /auto or /s switch.", MsgBoxStyle.Information, "Command-Line Options")
     End Sub
 

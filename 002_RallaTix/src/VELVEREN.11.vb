@@ -165,7 +165,6 @@ Partial Public Class VELVEREN
             Dim BackColorDialog As New ColorDialog
             If BackColorDialog.ShowDialog = DialogResult.OK Then
                 Chk_Options_AppPanelBackcolor.ForeColor = BackColorDialog.Color
-                OutdatedColor = BackColorDialog.Color
                 My.Settings.AppPanelBackcolor = BackColorDialog.Color
                 My.Settings.Save()
                 For Each MainAppsGroupBox As Control In FlowLayoutPanel_AppsMain.Controls

@@ -44,6 +44,8 @@ Partial Public Class VELVEREN
             ' Chr(34) quotes the file path so that spaces in it survive.
             startprocess(winRoot & "reg.exe", " import " & Chr(34) & My.Application.Info.DirectoryPath & "\RallaTix.settings" & Chr(34), True, True)
         End If
+        ' The options are read before the cache is cleared, so that KeepContent is already known.
+        StartupOptions()
         Try
             ' Failing to delete the cache only shows a message, and loading continues.
             If Directory.Exists(path) And KeepContent = False Then My.Computer.FileSystem.DeleteDirectory(path, FileIO.DeleteDirectoryOption.DeleteAllContents)
@@ -55,7 +57,6 @@ Partial Public Class VELVEREN
         If IntPtr.Size = 8 Then
             is64bit = 1
         End If
-        StartupOptions()
         GetDefinitions()
         ConvertDefVersions()
         RenameOther()

@@ -112,7 +112,7 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("MinimizeToTrayUpdates") = "1" Then
                     Chk_Options_MinimizeWhenPerformingUpdates.Checked = True
                 End If
-                If RegistryOptionsPath.GetValue("RemoveIcons") = "1" Then
+                If RegistryOptionsPath.GetValue("KillPrograms") = "1" Then
                     Chk_Options_AutoCloseAppsBeforeUpdate.Checked = True
                 End If
                 If RegistryOptionsPath.GetValue("AutoUpdateDisabled") = "1" Then
@@ -120,6 +120,7 @@ Partial Public Class VELVEREN
                 End If
                 If RegistryOptionsPath.GetValue("DisableLogs") = "1" Then
                     Chk_Options_DisableLogFile.Checked = True
+                    DisableLogs = True
                 End If
                 If RegistryOptionsPath.GetValue("EnableVerboseLogging") = "1" Then
                     Chk_Options_EnableVerboseLogging.Checked = True
@@ -159,11 +160,18 @@ Partial Public Class VELVEREN
                         PortableAppPath = My.Computer.FileSystem.SpecialDirectories.Desktop
                     Catch ex As Exception
                         Log($"Cannot get the path of the user’s desktop folder: {ex.Message}")
-                        PortableAppPath = RegistryOptionsPath.GetValue("NotSet")
+                        PortableAppPath = "NotSet"
                     End Try
                 Else
                     PortableAppPath = RegistryOptionsPath.GetValue("PortableAppPath")
                     Log($"Using portable App path from the registry: {PortableAppPath}")
+                End If
+
+                'Set the download folder chosen on the Options tab (the IT Pro cache folder ticks its mode)
+                If RegistryOptionsPath.GetValue("DownloadPath") IsNot Nothing Then
+                    DownloadPath = RegistryOptionsPath.GetValue("DownloadPath")
+                    Chk_Options_DownloadPathChange.Text = String.Format("{0}: {1}", Translate("Cache"), DownloadPath)
+                    If DownloadPath = Application.StartupPath & "\RallaTixITProCache" Then Chk_Options_ITCacheMode.Checked = True
                 End If
 
                 Dim RegistrylogPath As Object = RegistryOptionsPath.GetValue("LogPath")
@@ -1559,6 +1567,8 @@ Partial Public Class VELVEREN
                 End
             End If
         End Try
+        SetToolTips()
+        ITCacheFirstCheckDone = 1
     End Sub
 #End Region
 

@@ -237,9 +237,30 @@ Partial Public Class VELVEREN
     End Sub
 
     ''' <summary>
-    ''' Fires on every language selection change, but does nothing while FirstOptionsCheck is True.
+    ''' Fires on every language selection change and every change of an option box that Options()
+    ''' saves, but does nothing while FirstOptionsCheck is True.
     ''' </summary>
-    Private Sub CombinedOptions(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBox_Options_Language.SelectedIndexChanged
+    Private Sub CombinedOptions(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBox_Options_Language.SelectedIndexChanged, _
+        Chk_Options_DeleteDesktopShortcuts.CheckedChanged, _
+        Chk_Options_DisableSilentInstallOfApps.CheckedChanged, _
+        Chk_Options_AutoCloseAppsBeforeUpdate.CheckedChanged, _
+        Chk_Options_EnableRallaTixBetas.CheckedChanged, _
+        Chk_Options_DisableRallaTixSelfUpdater.CheckedChanged, _
+        Chk_Options_MinimizeToTrayWhenMinimized.CheckedChanged, _
+        Chk_Options_MinimizeWhenPerformingUpdates.CheckedChanged, _
+        Chk_Options_CreateRestorePoint.CheckedChanged, _
+        Chk_Options_DisableLogFile.CheckedChanged, _
+        Chk_Options_DontDeleteAppInstallers.CheckedChanged, _
+        Chk_Options_MinimizeToTrayWhenClosed.CheckedChanged, _
+        Chk_Options_EnableVerboseLogging.CheckedChanged, _
+        Chk_Options_DownloadOnlyMode.CheckedChanged, _
+        Chk_Options_Install32BitWhenAvailable.CheckedChanged, _
+        Chk_Options_AutoStartUpdateOnOpen.CheckedChanged, _
+        Chk_Options_DisableAutoCollapsingOfGroups.CheckedChanged, _
+        Chk_Options_DisableAutoUpdatingAllApps.CheckedChanged, _
+        Chk_Options_AppendComputerNameToLog.CheckedChanged, _
+        Chk_Options_CreateDesktopShortcut.CheckedChanged, _
+        Chk_Options_LogSaveFolder.CheckedChanged
         If FirstOptionsCheck = False Then
             AutoOptionalSW = False
             Dim oRegistryKey As Microsoft.Win32.RegistryKey
@@ -251,12 +272,10 @@ Partial Public Class VELVEREN
                 ' Creates the Options key on first use so that later option writes have a key to
                 ' go into.
                 oRegistryKey.CreateSubKey("RallaTix\Options")
-            Else
-                oRegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
             End If
+            oRegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\RallaTix\Options", True)
             If (oRegistryKey.GetValue("Language") = ComboBox_Options_Language.Text) = False Then
-                ' LanguageChange is only ever set to True here, never cleared, so a later matching
-                ' selection does not undo it.
+                ' Options() clears LanguageChange once the definitions are read again.
                 LanguageChange = True
             End If
             Options()

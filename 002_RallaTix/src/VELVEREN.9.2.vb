@@ -55,7 +55,7 @@ Partial Public Class VELVEREN
         End If
     End Sub
 
-    Private Sub BTN_Export_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Export.Click
+    Private Sub BTN_Export_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Export.Click, Btn_Options_Export.Click
         Dim fbd As FolderBrowserDialog = New FolderBrowserDialog()
         fbd.ShowDialog()
         Dim result = fbd.SelectedPath

@@ -238,7 +238,7 @@ Partial Public Class VELVEREN
         End If
     End Sub
 
-    Private Sub VELVEREN_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub VELVEREN_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' When maximized or minimized, RestoreBounds gives the normal-window size and position, so
         ' the layout that is saved is never the maximized or minimized one.
         If Me.WindowState = FormWindowState.Normal Then

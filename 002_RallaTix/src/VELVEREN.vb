@@ -201,6 +201,10 @@ Partial Public Class VELVEREN
     End Property
 
     Private Sub Log(ByVal text As String)
+        ' The log options (folder, file name, no log file) reach the logger here.
+        Logger.DisableLogFile = DisableLogs
+        Logger.RallaTixLogFolder = RallaTixLogFolder
+        Logger.RallaTixLogFile = RallaTixLogFile
         Logger.Write(text)
     End Sub
 
