@@ -131,6 +131,87 @@ Partial Public Class VELVEREN
         Button_Scheduler_Delete.Enabled = False
 
     End Sub
+
+    ''' <summary>
+    ''' The six groups of option buttons on the scheduler tab. Each needs one choice before a save.
+    ''' </summary>
+    Private Function ScheduleGroups() As GroupBox()
+        Return {GroupBox_Scheduler_Frequency, GroupBox_Scheduler_AMPM, GroupBox_Scheduler_LoggedIn, GroupBox_Scheduler_RunASAP, GroupBox_Scheduler_Enabled, GroupBox_Scheduler_Visibility}
+    End Function
+
+    ''' <summary>
+    ''' Registers the task "RallaTix" from the choices on the tab, in the form GetScheduleTask reads
+    ''' back: the interval button's Tag is the number of days, the mode button's Tag the argument.
+    ''' </summary>
+    Private Sub Button_Scheduler_SaveCustom_Click(sender As Object, e As EventArgs) Handles Button_Scheduler_SaveCustom.Click
+        For Each Group As GroupBox In ScheduleGroups()
+            If Not Group.Controls.OfType(Of RadioButton).Any(Function(rb) rb.Checked) Then
+                MsgBox(Translate("Msg_PleaseVerifyAll6Radio"), MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+        Next
+        If ComboBox1.Text = "" Then
+            MsgBox(Translate("Msg_SelectAnHour"), MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+
+        ' 12 AM is hour 0 and 12 PM hour 12, the reverse of what GetScheduleTask shows.
+        Dim RunHour As Integer = CInt(ComboBox1.Text) Mod 12
+        If RB_PM.Checked = True Then RunHour += 12
+        Dim Interval As RadioButton = GroupBox_Scheduler_Frequency.Controls.OfType(Of RadioButton).First(Function(rb) rb.Checked)
+        Dim Mode As RadioButton = If(RB_SilentMode.Checked, RB_SilentMode, RB_VisibleMode)
+
+        Using tService As New TaskService
+            Dim td As TaskDefinition = tService.NewTask
+            td.RegistrationInfo.Description = Translate("Task_Description")
+            td.Triggers.Add(New DailyTrigger With {.DaysInterval = CShort(Interval.Tag), .StartBoundary = Date.Today.AddHours(RunHour)})
+            td.Actions.Add(New ExecAction(Application.ExecutablePath, Mode.Tag))
+            td.Settings.StartWhenAvailable = RB_ASAPTRUE.Checked
+            td.Settings.Enabled = RB_TaskTrue.Checked
+            If RB_SYSTEM.Checked = True Then
+                tService.RootFolder.RegisterTaskDefinition("RallaTix", td, TaskCreation.CreateOrUpdate, "SYSTEM", Nothing, TaskLogonType.ServiceAccount)
+            Else
+                tService.RootFolder.RegisterTaskDefinition("RallaTix", td, TaskCreation.CreateOrUpdate, Security.Principal.WindowsIdentity.GetCurrent.Name, Nothing, TaskLogonType.InteractiveToken)
+            End If
+        End Using
+        MsgBox(Translate("Msg_ScheduleCreateSuccessfully"), MsgBoxStyle.Information)
+        GetScheduleTask()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the recommended schedule: every week at 12 PM, silent, as SYSTEM, run when available,
+    ''' enabled.
+    ''' </summary>
+    Private Sub Button_SaveSuggestedSchedule_Click(sender As Object, e As EventArgs) Handles Button_SaveSuggestedSchedule.Click
+        RB_1Week.Checked = True
+        ComboBox1.Text = "12"
+        RB_PM.Checked = True
+        RB_SYSTEM.Checked = True
+        RB_ASAPTRUE.Checked = True
+        RB_TaskTrue.Checked = True
+        RB_SilentMode.Checked = True
+        Button_Scheduler_SaveCustom_Click(sender, e)
+    End Sub
+
+    ''' <summary>Unchecks every option button and the hour. The saved task is left as it is.</summary>
+    Private Sub Button_Scheduler_Clear_Click(sender As Object, e As EventArgs) Handles Button_Scheduler_Clear.Click
+        For Each Group As GroupBox In ScheduleGroups()
+            For Each rb As RadioButton In Group.Controls.OfType(Of RadioButton)
+                rb.Checked = False
+            Next
+        Next
+        ComboBox1.SelectedIndex = -1
+    End Sub
+
+    ''' <summary>Removes the task "RallaTix"; the labels then show N/A.</summary>
+    Private Sub Button_Scheduler_Delete_Click(sender As Object, e As EventArgs) Handles Button_Scheduler_Delete.Click
+        Using tService As New TaskService
+            tService.RootFolder.DeleteTask("RallaTix", False)
+        End Using
+        MsgBox(Translate("Msg_SuccessfullyRemoveTask"), MsgBoxStyle.Information)
+        GetScheduleTask()
+    End Sub
+
     Private Sub ViewWindowsUpdatesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViewWindowsUpdatesToolStripMenuItem.Click, Label_Uninstaller_ShowUpdates.Click, Button_Uninstaller_ShowUpdates.Click
         ' ListView.Clear removes columns as well as items. That is why ListPrograms() adds the
         ' headers again each time. Calling it without clearing first would duplicate every column.
