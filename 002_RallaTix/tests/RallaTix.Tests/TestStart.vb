@@ -40,6 +40,8 @@ Friend Module TestStart
     ''' Registers an installed program as an installer would (its Uninstall entry).
     ''' </summary>
     Friend Sub RegisterApp(hive As Microsoft.Win32.RegistryKey, key As String, displayName As String, version As String)
+        ' A 64-bit Windows always has the 32-bit view's Uninstall key, which the scan reads too.
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Wow6432Node\Microsoft\Windows\CurrentVersion\Uninstall").Close()
         Using entry = hive.CreateSubKey(UninstallKey & key)
             entry.SetValue("DisplayName", displayName)
             entry.SetValue("DisplayVersion", version)
