@@ -196,13 +196,13 @@ Partial Public Class VELVEREN
                 Variables.UpdatedAppsSorted.Sort()
                 RTB.Text = ""
                 If Variables.DebugMode = True Then RTB.AppendText("Local definition file being used" & System.Environment.NewLine & System.Environment.NewLine)
-                For Each ctrl As Control In FlowLayoutPanel_AppsMain.Controls
-                    If TypeOf ctrl Is CheckBox And ctrl.ForeColor = Color.DarkGreen Then
+                For Each ctrl As Control In Panel_MainApps.Controls
+                    If TypeOf ctrl Is CheckBox And ctrl.ForeColor = UpdatedColor Then
                         CType(ctrl, CheckBox).Checked = False
                     End If
                 Next
 
-                For Each ctrl As Control In FlowLayoutPanel_AppsMain.Controls
+                For Each ctrl As Control In Panel_MainApps.Controls
                     If TypeOf ctrl Is CheckBox Then
                         If CType(ctrl, CheckBox).Checked = True Then
                             Variables.AppsToInstall += 1
@@ -256,13 +256,13 @@ Partial Public Class VELVEREN
 
 
                 If Variables.DebugMode = True Then RTB.AppendText("Local definition file being used" & System.Environment.NewLine & System.Environment.NewLine)
-                For Each ctrl As Control In FlowLayoutPanel_AppsMain.Controls
-                    If TypeOf ctrl Is CheckBox And ctrl.ForeColor = Color.DarkGreen Then
+                For Each ctrl As Control In Panel_MainApps.Controls
+                    If TypeOf ctrl Is CheckBox And ctrl.ForeColor = UpdatedColor Then
                         CType(ctrl, CheckBox).Checked = False
                     End If
                 Next
 
-                For Each ctrl As Control In FlowLayoutPanel_AppsMain.Controls
+                For Each ctrl As Control In Panel_MainApps.Controls
                     If TypeOf ctrl Is CheckBox Then
                         If CType(ctrl, CheckBox).Checked = True Then
                             Variables.AppsToInstall += 1
@@ -288,8 +288,8 @@ Partial Public Class VELVEREN
 
         End If
 
-        For Each ctrl As Control In FlowLayoutPanel_AppsMain.Controls
-            If TypeOf ctrl Is CheckBox And ctrl.ForeColor = Color.DarkGreen Then
+        For Each ctrl As Control In Panel_MainApps.Controls
+            If TypeOf ctrl Is CheckBox And ctrl.ForeColor = UpdatedColor Then
                 CType(ctrl, CheckBox).Checked = False
             End If
         Next

@@ -72,14 +72,14 @@ Partial Public Class VELVEREN
                     ' blocks below follow this same pattern.
                     If installedVersion < UTorrentVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Utorrent.ForeColor = Color.Red
+                        Chk_Utorrent.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Utorrent.Checked = True
                         ' AppsHKLM is never reset inside this method, so it accumulates across
                         ' calls. Two calls that each find one outdated program raise it by 2.
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= UTorrentVer And OutPut = "Updated" Then
                         If subkey.ToString.Contains(UTorrentName) And installedVersion >= UTorrentVer Then
-                            Chk_Utorrent.ForeColor = Color.DarkGreen
+                            Chk_Utorrent.ForeColor = UpdatedColor
                         End If
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -94,11 +94,11 @@ Partial Public Class VELVEREN
                             ' as the progress value instead of being appended to RTB here. The
                             ' updated line below still goes straight to RTB.
                             If ReScan = False Then updater.ReportProgress(14, subkey & "  -  " & installedVersion)
-                            Chk_7Zip.ForeColor = Color.Red
+                            Chk_7Zip.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_7Zip.Checked = True
                             AppsHKLM = AppsHKLM + 1
                         ElseIf installedVersion >= SevenZipVer And OutPut = "Updated" Then
-                            Chk_7Zip.ForeColor = Color.DarkGreen
+                            Chk_7Zip.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
@@ -110,11 +110,11 @@ Partial Public Class VELVEREN
                             ' As in the other 7-Zip branch, the outdated line goes through
                             ' updater.ReportProgress with 14 rather than RTB.AppendText.
                             If ReScan = False Then updater.ReportProgress(14, subkey & "  -  " & installedVersion)
-                            Chk_7Zip.ForeColor = Color.Red
+                            Chk_7Zip.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_7Zip.Checked = True
                             AppsHKLM = AppsHKLM + 1
                         ElseIf extV >= SevenZipVer And OutPut = "Updated" Then
-                            Chk_7Zip.ForeColor = Color.DarkGreen
+                            Chk_7Zip.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
@@ -125,11 +125,11 @@ Partial Public Class VELVEREN
                     ' the known version as outdated.
                     If Not convertTeminVer >= AirVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_AdobeAir.ForeColor = Color.Red
+                        Chk_AdobeAir.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AdobeAir.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= AirVerConverted And OutPut = "Updated" Then
-                        Chk_AdobeAir.ForeColor = Color.DarkGreen
+                        Chk_AdobeAir.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -139,11 +139,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains("Adobe Flash Player") And subkey.ToString.Contains("ActiveX") Then
                     If installedVersion < FlashPlayerVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_AdobeFlashPlayer.ForeColor = Color.Red
+                        Chk_AdobeFlashPlayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AdobeFlashPlayer.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= FlashPlayerVer And OutPut = "Updated" Then
-                        Chk_AdobeFlashPlayer.ForeColor = Color.DarkGreen
+                        Chk_AdobeFlashPlayer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -152,22 +152,22 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains("Adobe Flash Player") And subkey.ToString.Contains("Plugin") Then
                     If installedVersion < FlashPluginVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_AdobeFlashPlugin.ForeColor = Color.Red
+                        Chk_AdobeFlashPlugin.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AdobeFlashPlugin.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= FlashPluginVer And OutPut = "Updated" Then
-                        Chk_AdobeFlashPlugin.ForeColor = Color.DarkGreen
+                        Chk_AdobeFlashPlugin.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains("Adobe Flash Player") And subkey.ToString.Contains("NP") Then
                     If installedVersion < FlashPluginVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_AdobeFlashPlugin.ForeColor = Color.Red
+                        Chk_AdobeFlashPlugin.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AdobeFlashPlugin.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= FlashPluginVer And OutPut = "Updated" Then
-                        Chk_AdobeFlashPlugin.ForeColor = Color.DarkGreen
+                        Chk_AdobeFlashPlugin.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -179,22 +179,22 @@ Partial Public Class VELVEREN
                     ' above 11.0.9.
                     If Not convertTeminVer >= ReaderVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_AdobeReader.ForeColor = Color.Red
+                        Chk_AdobeReader.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AdobeReader.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= ReaderVerConverted And OutPut = "Updated" Then
-                        Chk_AdobeReader.ForeColor = Color.DarkGreen
+                        Chk_AdobeReader.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(ShockWaveName) Then
                     If installedVersion < ShockWaveVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_AdobeShockwave.ForeColor = Color.Red
+                        Chk_AdobeShockwave.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AdobeShockwave.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= ShockWaveVer And OutPut = "Updated" Then
-                        Chk_AdobeShockwave.ForeColor = Color.DarkGreen
+                        Chk_AdobeShockwave.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -203,11 +203,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(AnyVideoName) Then
                     If extV < AnyVideoVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
-                        Chk_AnyVideoConverter.ForeColor = Color.Red
+                        Chk_AnyVideoConverter.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AnyVideoConverter.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= AnyVideoVer And OutPut = "Updated" Then
-                        Chk_AnyVideoConverter.ForeColor = Color.DarkGreen
+                        Chk_AnyVideoConverter.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
@@ -216,33 +216,33 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(AudacityName) And Not subkey.ToString.Contains("FF") And Not subkey.ToString.Contains("LAME") Then
                     If installedVersion < AudacityVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Audacity.ForeColor = Color.Red
+                        Chk_Audacity.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Audacity.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= AudacityVer And OutPut = "Updated" Then
-                        Chk_Audacity.ForeColor = Color.DarkGreen
+                        Chk_Audacity.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(AutoHotkeyName) Then
                     If installedVersion < AutoHotkeyVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_autohotkey.ForeColor = Color.Red
+                        Chk_autohotkey.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_autohotkey.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= AutoHotkeyVer And OutPut = "Updated" Then
-                        Chk_autohotkey.ForeColor = Color.DarkGreen
+                        Chk_autohotkey.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(AvantBrowserName) Then
                     If installedVersion < AvantBrowserVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Avant.ForeColor = Color.Red
+                        Chk_Avant.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Avant.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= AvantBrowserVer And OutPut = "Updated" Then
-                        Chk_Avant.ForeColor = Color.DarkGreen
+                        Chk_Avant.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -253,11 +253,11 @@ Partial Public Class VELVEREN
                     If installedVersion.ToString.StartsWith(AVGVer) Then
                         If installedVersion < AVGVer And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                            Chk_AVG.ForeColor = Color.Red
+                            Chk_AVG.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_AVG.Checked = True
                             AppsHKLM = AppsHKLM + 1
                         ElseIf installedVersion >= AVGVer And OutPut = "Updated" Then
-                            Chk_AVG.ForeColor = Color.DarkGreen
+                            Chk_AVG.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
@@ -267,56 +267,56 @@ Partial Public Class VELVEREN
                         ' The outdated CCleaner line goes through updater.ReportProgress with 12
                         ' as the progress value rather than being appended to RTB.
                         If ReScan = False And OutPut = "Outdated" Then updater.ReportProgress(12, subkey & "  -  " & installedVersion)
-                        CHk_CCleaner.ForeColor = Color.Red
+                        CHk_CCleaner.ForeColor = OutdatedColor
                         ' This checkbox is ticked when FirstCheck is True, not keyed on ReScan. A
                         ' rescan made while FirstCheck is still True ticks it again.
                         If FirstCheck = True Then CHk_CCleaner.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= CCleanerVer And OutPut = "Updated" Then
-                        CHk_CCleaner.ForeColor = Color.DarkGreen
+                        CHk_CCleaner.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(CDBurnerXPName) Then
                     If installedVersion < CDBurnerXPVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_CDBurnerXP.ForeColor = Color.Red
+                        Chk_CDBurnerXP.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_CDBurnerXP.Checked = True
                     ElseIf installedVersion >= CDBurnerXPVer And OutPut = "Updated" Then
-                        Chk_CDBurnerXP.ForeColor = Color.DarkGreen
+                        Chk_CDBurnerXP.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(ClassicShellName) Then
                     If installedVersion < ClassicShellVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_ClassicShell.ForeColor = Color.Red
+                        Chk_ClassicShell.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_ClassicShell.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= ClassicShellVer And OutPut = "Updated" Then
-                        Chk_ClassicShell.ForeColor = Color.DarkGreen
+                        Chk_ClassicShell.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SCCM2007TookitName) Then
                     If installedVersion < SCCM2007TookitVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_SCCM2007Tookit.ForeColor = Color.Red
+                        Chk_SCCM2007Tookit.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SCCM2007Tookit.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= SCCM2007TookitVer And OutPut = "Updated" Then
-                        Chk_SCCM2007Tookit.ForeColor = Color.DarkGreen
+                        Chk_SCCM2007Tookit.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(CoreFTPName) Then
                     If installedVersion < CoreFTPVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_CoreFTP.ForeColor = Color.Red
+                        Chk_CoreFTP.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_CoreFTP.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= CoreFTPVer And OutPut = "Updated" Then
-                        Chk_CoreFTP.ForeColor = Color.DarkGreen
+                        Chk_CoreFTP.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -325,11 +325,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(CPUZName) Then
                     If extV < CPUZVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
-                        Chk_CPUZ.ForeColor = Color.Red
+                        Chk_CPUZ.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_CPUZ.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= CPUZVer And OutPut = "Updated" Then
-                        Chk_CPUZ.ForeColor = Color.DarkGreen
+                        Chk_CPUZ.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
@@ -337,55 +337,55 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(HWMonitorName) Then
                     If extV < HWMonitorVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
-                        Chk_CPUIDHWMonitor.ForeColor = Color.Red
+                        Chk_CPUIDHWMonitor.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_CPUIDHWMonitor.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= HWMonitorVer And OutPut = "Updated" Then
-                        Chk_CPUIDHWMonitor.ForeColor = Color.DarkGreen
+                        Chk_CPUIDHWMonitor.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(DaemonName) Then
                     If installedVersion < DaemonVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_DAEMONToolsLite.ForeColor = Color.Red
+                        Chk_DAEMONToolsLite.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_DAEMONToolsLite.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= DaemonVer And OutPut = "Updated" Then
-                        Chk_DAEMONToolsLite.ForeColor = Color.DarkGreen
+                        Chk_DAEMONToolsLite.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(DavMailName) Then
                     If installedVersion < DavMailVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_DavMail.ForeColor = Color.Red
+                        Chk_DavMail.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_DavMail.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= DavMailVer And OutPut = "Updated" Then
-                        Chk_DavMail.ForeColor = Color.DarkGreen
+                        Chk_DavMail.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(DriverBootserName) Then
                     If installedVersion < DriverBootserVer Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_DriverBooster.ForeColor = Color.Red
+                        Chk_DriverBooster.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_DriverBooster.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= DriverBootserVer And OutPut = "Updated" Then
-                        Chk_DriverBooster.ForeColor = Color.DarkGreen
+                        Chk_DriverBooster.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(EditPadLiteName) Then
                     If installedVersion < EditPadLiteVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_EditPadLite.ForeColor = Color.Red
+                        Chk_EditPadLite.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_EditPadLite.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= EditPadLiteVer And OutPut = "Updated" Then
-                        Chk_EditPadLite.ForeColor = Color.DarkGreen
+                        Chk_EditPadLite.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -393,61 +393,61 @@ Partial Public Class VELVEREN
                 ' dark green in either pass, is listed by name only in the "Updated" pass, and
                 ' never adds to AppsHKLM.
                 If subkey.ToString.Contains(eMuleName) Then
-                    Chk_eMule.ForeColor = Color.DarkGreen
+                    Chk_eMule.ForeColor = UpdatedColor
                     If ReScan = False And OutPut = "Updated" Then RTB.AppendText(subkey & Environment.NewLine)
                 End If
                 If subkey.ToString.Contains(EvernoteName) Then
                     If installedVersion < EvernoteVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Evernote.ForeColor = Color.Red
+                        Chk_Evernote.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Evernote.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= EvernoteVer And OutPut = "Updated" Then
-                        Chk_Evernote.ForeColor = Color.DarkGreen
+                        Chk_Evernote.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(FeedDemonName) Then
                     If installedVersion < FeedDemonVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_FeedDemon.ForeColor = Color.Red
+                        Chk_FeedDemon.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_FeedDemon.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= FeedDemonVer And OutPut = "Updated" Then
-                        Chk_FeedDemon.ForeColor = Color.DarkGreen
+                        Chk_FeedDemon.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(FileZillaName) Then
                     If Not convertTeminVer >= FileZilaVerConvered Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_FileZilla.ForeColor = Color.Red
+                        Chk_FileZilla.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_FileZilla.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= FileZilaVerConvered And OutPut = "Updated" Then
-                        Chk_FileZilla.ForeColor = Color.DarkGreen
+                        Chk_FileZilla.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(Foobar2000Name) Then
                     If installedVersion < Foobar2000Ver And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Foobar2000.ForeColor = Color.Red
+                        Chk_Foobar2000.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Foobar2000.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= Foobar2000Ver And OutPut = "Updated" Then
-                        Chk_Foobar2000.ForeColor = Color.DarkGreen
+                        Chk_Foobar2000.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(FoxitReaderName) Then
                     If installedVersion < FoxitReaderVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_FoxitReader.ForeColor = Color.Red
+                        Chk_FoxitReader.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_FoxitReader.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= FoxitReaderVer And OutPut = "Updated" Then
-                        Chk_FoxitReader.ForeColor = Color.DarkGreen
+                        Chk_FoxitReader.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -456,33 +456,33 @@ Partial Public Class VELVEREN
                     ' name.
                     If extV < FreeDownloadManagerVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
-                        Chk_FreeDownloadManager.ForeColor = Color.Red
+                        Chk_FreeDownloadManager.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_FreeDownloadManager.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= FreeDownloadManagerVer And OutPut = "Updated" Then
-                        Chk_FreeDownloadManager.ForeColor = Color.DarkGreen
+                        Chk_FreeDownloadManager.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(FTPRushName) Then
                     If installedVersion < FTPRushVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_FTPRush.ForeColor = Color.Red
+                        Chk_FTPRush.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_FTPRush.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= FTPRushVer And OutPut = "Updated" Then
-                        Chk_FTPRush.ForeColor = Color.DarkGreen
+                        Chk_FTPRush.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(GimpName) Then
                     If installedVersion < GimpVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Gimp.ForeColor = Color.Red
+                        Chk_Gimp.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Gimp.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= GimpVer And OutPut = "Updated" Then
-                        Chk_Gimp.ForeColor = Color.DarkGreen
+                        Chk_Gimp.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -490,22 +490,22 @@ Partial Public Class VELVEREN
                     ' Glary Utilities is compared as a Version against GlaryUtilitiesVerCoverted.
                     If Not convertTeminVer >= GlaryUtilitiesVerCoverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_GlaryUtilities.ForeColor = Color.Red
+                        Chk_GlaryUtilities.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_GlaryUtilities.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= GlaryUtilitiesVerCoverted And OutPut = "Updated" Then
-                        Chk_GlaryUtilities.ForeColor = Color.DarkGreen
+                        Chk_GlaryUtilities.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(GOMPlayerName) Then
                     If installedVersion < GOMPlayerVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_GOMPlayer.ForeColor = Color.Red
+                        Chk_GOMPlayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_GOMPlayer.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= GOMPlayerVer And OutPut = "Updated" Then
-                        Chk_GOMPlayer.ForeColor = Color.DarkGreen
+                        Chk_GOMPlayer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -515,77 +515,77 @@ Partial Public Class VELVEREN
                     ' numeric order.
                     If Not convertTeminVer >= ChromeVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_GoogleChrome.ForeColor = Color.Red
+                        Chk_GoogleChrome.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_GoogleChrome.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= ChromeVerConverted And OutPut = "Updated" Then
-                        Chk_GoogleChrome.ForeColor = Color.DarkGreen
+                        Chk_GoogleChrome.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(GoogleEarthName) Then
                     If installedVersion < GoogleEarthVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_GoogleEarth.ForeColor = Color.Red
+                        Chk_GoogleEarth.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_GoogleEarth.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= GoogleEarthVer And OutPut = "Updated" Then
-                        Chk_GoogleEarth.ForeColor = Color.DarkGreen
+                        Chk_GoogleEarth.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(HotspotName) Then
                     If installedVersion < HotspotVer Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_HotspotShield.ForeColor = Color.Red
+                        Chk_HotspotShield.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_HotspotShield.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= HotspotVer And OutPut = "Updated" Then
-                        Chk_HotspotShield.ForeColor = Color.DarkGreen
+                        Chk_HotspotShield.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(IcloudName) Then
                     If installedVersion < IcloudVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Icloud.ForeColor = Color.Red
+                        Chk_Icloud.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Icloud.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= IcloudVer And OutPut = "Updated" Then
-                        Chk_Icloud.ForeColor = Color.DarkGreen
+                        Chk_Icloud.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(ImgBurnName) Then
                     If installedVersion < ImgBurnVer Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Imgburn.ForeColor = Color.Red
+                        Chk_Imgburn.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Imgburn.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= ImgBurnVer And OutPut = "Updated" Then
-                        Chk_Imgburn.ForeColor = Color.DarkGreen
+                        Chk_Imgburn.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(IrfanViewName) Then
                     If installedVersion < IrfanViewVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_IrFanView.ForeColor = Color.Red
+                        Chk_IrFanView.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_IrFanView.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= IrfanViewVer And OutPut = "Updated" Then
-                        Chk_IrFanView.ForeColor = Color.DarkGreen
+                        Chk_IrFanView.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(iTunesName) Then
                     If installedVersion < iTunesVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_iTunes.ForeColor = Color.Red
+                        Chk_iTunes.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_iTunes.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= iTunesVer And OutPut = "Updated" Then
-                        Chk_iTunes.ForeColor = Color.DarkGreen
+                        Chk_iTunes.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -600,11 +600,11 @@ Partial Public Class VELVEREN
                     If subkey.ToString.Contains(JavaName) And Not subkey.Contains("Development Kit") Then
                         If Not convertTeminVer >= JavaVerConvered And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                            Chk_OracleJavax86.ForeColor = Color.Red
+                            Chk_OracleJavax86.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_OracleJavax86.Checked = True
                             AppsHKLM = AppsHKLM + 1
                         ElseIf convertTeminVer >= JavaVerConvered And OutPut = "Updated" Then
-                            Chk_OracleJavax86.ForeColor = Color.DarkGreen
+                            Chk_OracleJavax86.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
@@ -614,11 +614,11 @@ Partial Public Class VELVEREN
                     If subkey.ToString.Contains(JavaName) And Not subkey.Contains("Development Kit") Then
                         If Not convertTeminVer >= JavaVerConvered And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                            Chk_OracleJavax64.ForeColor = Color.Red
+                            Chk_OracleJavax64.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_OracleJavax64.Checked = True
                             AppsHKLM = AppsHKLM + 1
                         ElseIf convertTeminVer >= JavaVerConvered And OutPut = "Updated" Then
-                            Chk_OracleJavax64.ForeColor = Color.DarkGreen
+                            Chk_OracleJavax64.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
@@ -629,11 +629,11 @@ Partial Public Class VELVEREN
                     If subkey.ToString.Contains(Java8Name) And Not subkey.Contains("Development Kit") Then
                         If Not convertTeminVer >= Java8VerConverted And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                            Chk_Java8x86.ForeColor = Color.Red
+                            Chk_Java8x86.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_Java8x86.Checked = True
                             AppsHKLM = AppsHKLM + 1
                         ElseIf convertTeminVer >= Java8VerConverted And OutPut = "Updated" Then
-                            Chk_Java8x86.ForeColor = Color.DarkGreen
+                            Chk_Java8x86.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
@@ -643,11 +643,11 @@ Partial Public Class VELVEREN
                     If subkey.ToString.Contains(Java8Name) And Not subkey.Contains("Development Kit") Then
                         If Not convertTeminVer >= Java8VerConverted And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                            Chk_Java8x64.ForeColor = Color.Red
+                            Chk_Java8x64.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_Java8x64.Checked = True
                             AppsHKLM = AppsHKLM + 1
                         ElseIf convertTeminVer >= Java8VerConverted And OutPut = "Updated" Then
-                            Chk_Java8x64.ForeColor = Color.DarkGreen
+                            Chk_Java8x64.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
@@ -655,43 +655,43 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(JetAudioName) Then
                     If installedVersion < JetAudioVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_jetAudioBasic.ForeColor = Color.Red
+                        Chk_jetAudioBasic.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_jetAudioBasic.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= JetAudioVer And OutPut = "Updated" Then
-                        Chk_jetAudioBasic.ForeColor = Color.DarkGreen
+                        Chk_jetAudioBasic.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(KeePassName) Then
                     If installedVersion < KeePassVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_KeePass.ForeColor = Color.Red
+                        Chk_KeePass.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_KeePass.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= KeePassVer And OutPut = "Updated" Then
-                        Chk_KeePass.ForeColor = Color.DarkGreen
+                        Chk_KeePass.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(KliteName) Then
                     If Not convertTeminVer >= KliteVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Klite.ForeColor = Color.Red
+                        Chk_Klite.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Klite.Checked = True
                     ElseIf convertTeminVer >= KliteVerConverted And OutPut = "Updated" Then
-                        Chk_Klite.ForeColor = Color.DarkGreen
+                        Chk_Klite.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(LaunchyName) And OutPut = "Outdated" Then
                     If extV < LaunchyVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
-                        Chk_Launchy.ForeColor = Color.Red
+                        Chk_Launchy.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Launchy.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= LaunchyVer And OutPut = "Updated" Then
-                        Chk_Launchy.ForeColor = Color.DarkGreen
+                        Chk_Launchy.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
@@ -701,11 +701,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(LibreOfficeName) And Not subkey.ToString.ToUpper.Contains("HELP") Then
                     If installedVersion < LibreOfficeVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_LibreOffice.ForeColor = Color.Red
+                        Chk_LibreOffice.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_LibreOffice.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= LibreOfficeVer And OutPut = "Updated" Then
-                        Chk_LibreOffice.ForeColor = Color.DarkGreen
+                        Chk_LibreOffice.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -713,22 +713,22 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(MagicISOName) Then
                     If extV < MagicISOVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
-                        Chk_MagicISOCHK.ForeColor = Color.Red
+                        Chk_MagicISOCHK.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MagicISOCHK.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= MagicISOVer And OutPut = "Updated" Then
-                        Chk_MagicISOCHK.ForeColor = Color.DarkGreen
+                        Chk_MagicISOCHK.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(MalwarebytesAEName) Then
                     If installedVersion < MalwarebytesAEVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_MalwareBytesAntiExploit.ForeColor = Color.Red
+                        Chk_MalwareBytesAntiExploit.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MalwareBytesAntiExploit.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= MalwarebytesAEVer And OutPut = "Updated" Then
-                        Chk_MalwareBytesAntiExploit.ForeColor = Color.DarkGreen
+                        Chk_MalwareBytesAntiExploit.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -737,33 +737,33 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(MalwarebytesName) And Not subkey.ToString.Contains("Exploit") Then
                     If installedVersion < MalwarebytesVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Malwarebytes.ForeColor = Color.Red
+                        Chk_Malwarebytes.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Malwarebytes.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= MalwarebytesVer And OutPut = "Updated" Then
-                        Chk_Malwarebytes.ForeColor = Color.DarkGreen
+                        Chk_Malwarebytes.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(MediaInfoName) Then
                     If installedVersion < MediaInfoVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_MediaInfo.ForeColor = Color.Red
+                        Chk_MediaInfo.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MediaInfo.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= MediaInfoVer And OutPut = "Updated" Then
-                        Chk_MediaInfo.ForeColor = Color.DarkGreen
+                        Chk_MediaInfo.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(MSEName) Then
                     If installedVersion < MSEVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_MSEAntivirus.ForeColor = Color.Red
+                        Chk_MSEAntivirus.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MSEAntivirus.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= MSEVer And OutPut = "Updated" Then
-                        Chk_MSEAntivirus.ForeColor = Color.DarkGreen
+                        Chk_MSEAntivirus.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -774,12 +774,12 @@ Partial Public Class VELVEREN
                         ' As with CCleaner, the outdated line goes through updater.ReportProgress
                         ' with 12 instead of RTB.
                         If ReScan = False And OutPut = "Outdated" Then updater.ReportProgress(12, subkey & "  -  " & installedVersion)
-                        Chk_MSSilverlight.ForeColor = Color.Red
+                        Chk_MSSilverlight.ForeColor = OutdatedColor
                         ' The checkbox follows FirstCheck here, not ReScan.
                         If FirstCheck = True Then Chk_MSSilverlight.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= SilverlightVer And OutPut = "Updated" Then
-                        Chk_MSSilverlight.ForeColor = Color.DarkGreen
+                        Chk_MSSilverlight.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -788,22 +788,22 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(WorldWideTelescopeName) And Not subkey.ToString.ToUpper.Contains("EXCEL") Then
                     If installedVersion < WorldWideTelescopeVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_WorldWideTelescope.ForeColor = Color.Red
+                        Chk_WorldWideTelescope.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WorldWideTelescope.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= WorldWideTelescopeVer And OutPut = "Updated" Then
-                        Chk_WorldWideTelescope.ForeColor = Color.DarkGreen
+                        Chk_WorldWideTelescope.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(FirefoxName) Then
                     If Not convertTeminVer >= FirefoxVerConverted Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_MozillaFirefox.ForeColor = Color.Red
+                        Chk_MozillaFirefox.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MozillaFirefox.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= FirefoxVerConverted And OutPut = "Updated" Then
-                        Chk_MozillaFirefox.ForeColor = Color.DarkGreen
+                        Chk_MozillaFirefox.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -811,11 +811,11 @@ Partial Public Class VELVEREN
                     ' Thunderbird is compared as a Version against ThunderbirdVerConvered.
                     If Not convertTeminVer >= ThunderbirdVerConvered And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Thunderbird.ForeColor = Color.Red
+                        Chk_Thunderbird.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Thunderbird.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= ThunderbirdVerConvered And OutPut = "Updated" Then
-                        Chk_Thunderbird.ForeColor = Color.DarkGreen
+                        Chk_Thunderbird.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -824,11 +824,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(Mp3tagName) Then
                     If extV < Mp3tagVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_MP3Tag.ForeColor = Color.Red
+                        Chk_MP3Tag.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MP3Tag.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= Mp3tagVer And OutPut = "Updated" Then
-                        Chk_MP3Tag.ForeColor = Color.DarkGreen
+                        Chk_MP3Tag.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -836,55 +836,55 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(MPC) Then
                     If installedVersion < MPCVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_MPC.ForeColor = Color.Red
+                        Chk_MPC.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MPC.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= MPCVer And OutPut = "Updated" Then
-                        Chk_MPC.ForeColor = Color.DarkGreen
+                        Chk_MPC.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(NokiaPCName) Then
                     If installedVersion < NokiaPCVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_NokiaPC.ForeColor = Color.Red
+                        Chk_NokiaPC.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_NokiaPC.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= NokiaPCVer And OutPut = "Updated" Then
-                        Chk_NokiaPC.ForeColor = Color.DarkGreen
+                        Chk_NokiaPC.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(NokiaOVIName) Then
                     If installedVersion < NokiaOVIVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_NokiaOVI.ForeColor = Color.Red
+                        Chk_NokiaOVI.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_NokiaOVI.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= NokiaOVIVer And OutPut = "Updated" Then
-                        Chk_NokiaOVI.ForeColor = Color.DarkGreen
+                        Chk_NokiaOVI.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(NotepadPlusName) Then
                     If installedVersion < NotepadPlusVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_NotePad.ForeColor = Color.Red
+                        Chk_NotePad.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_NotePad.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= NotepadPlusVer And OutPut = "Updated" Then
-                        Chk_NotePad.ForeColor = Color.DarkGreen
+                        Chk_NotePad.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(NoteTabLightName) Then
                     If installedVersion < NotepadPlusVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        chk_NoteTabLight.ForeColor = Color.Red
+                        chk_NoteTabLight.ForeColor = OutdatedColor
                         If ReScan = False Then chk_NoteTabLight.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= NotepadPlusVer And OutPut = "Updated" Then
-                        chk_NoteTabLight.ForeColor = Color.DarkGreen
+                        chk_NoteTabLight.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -892,11 +892,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(OpenOfficeName) And Not subkey.ToString.ToUpper.Contains("HELP") Then
                     If installedVersion < OpenOfficeVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_OpenOffice.ForeColor = Color.Red
+                        Chk_OpenOffice.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_OpenOffice.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= OpenOfficeVer And OutPut = "Updated" Then
-                        Chk_OpenOffice.ForeColor = Color.DarkGreen
+                        Chk_OpenOffice.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -905,11 +905,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(OperaName) And Not subkey.ToString.ToUpper.Contains("OPERATIONS") And Not subkey.ToString.ToUpper.Contains("SIBE") And Not subkey.ToString.ToUpper.Contains("PXE") Then
                     If installedVersion < OperaVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Opera.ForeColor = Color.Red
+                        Chk_Opera.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Opera.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= OperaVer And OutPut = "Updated" Then
-                        Chk_Opera.ForeColor = Color.DarkGreen
+                        Chk_Opera.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -918,55 +918,55 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(VirtualBoxName) And Not subkey.ToString.ToUpper.Contains("GUEST") Then
                     If installedVersion < VirtualBoxVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_VirtualBox.ForeColor = Color.Red
+                        Chk_VirtualBox.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_VirtualBox.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= VirtualBoxVer And OutPut = "Updated" Then
-                        Chk_VirtualBox.ForeColor = Color.DarkGreen
+                        Chk_VirtualBox.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(OriginName) Then
                     If installedVersion < OriginVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Orgin.ForeColor = Color.Red
+                        Chk_Orgin.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Orgin.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= OriginVer And OutPut = "Updated" Then
-                        Chk_Orgin.ForeColor = Color.DarkGreen
+                        Chk_Orgin.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(owncloudName) Then
                     If installedVersion < owncloudVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_OwnCloud.ForeColor = Color.Red
+                        Chk_OwnCloud.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_OwnCloud.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= owncloudVer And OutPut = "Updated" Then
-                        Chk_OwnCloud.ForeColor = Color.DarkGreen
+                        Chk_OwnCloud.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(PaintName) Then
                     If installedVersion < PaintVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Paint.ForeColor = Color.Red
+                        Chk_Paint.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Paint.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= PaintVer And OutPut = "Updated" Then
-                        Chk_Paint.ForeColor = Color.DarkGreen
+                        Chk_Paint.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(PdfeditName) Then
                     If installedVersion < PdfeditVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_PDFedit.ForeColor = Color.Red
+                        Chk_PDFedit.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_PDFedit.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= PdfeditVer And OutPut = "Updated" Then
-                        Chk_PDFedit.ForeColor = Color.DarkGreen
+                        Chk_PDFedit.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -974,11 +974,11 @@ Partial Public Class VELVEREN
                     ' PeaZip is judged by the number in its display name and listed by name only.
                     If extV < PeaZipVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
-                        Chk_PeaZip.ForeColor = Color.Red
+                        Chk_PeaZip.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_PeaZip.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= PeaZipVer And OutPut = "Updated" Then
-                        Chk_PeaZip.ForeColor = Color.DarkGreen
+                        Chk_PeaZip.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
@@ -986,11 +986,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(PicasaName) And Not subkey.ToString.ToUpper.Contains("UPLOAD") Then
                     If installedVersion < PicasaVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Picasa.ForeColor = Color.Red
+                        Chk_Picasa.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Picasa.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= PicasaVer And OutPut = "Updated" Then
-                        Chk_Picasa.ForeColor = Color.DarkGreen
+                        Chk_Picasa.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -998,138 +998,138 @@ Partial Public Class VELVEREN
                     ' Pidgin is compared as a Version against PidginVerConverted.
                     If Not convertTeminVer >= PidginVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Pidgin.ForeColor = Color.Red
+                        Chk_Pidgin.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Pidgin.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= PidginVerConverted And OutPut = "Updated" Then
-                        Chk_Pidgin.ForeColor = Color.DarkGreen
+                        Chk_Pidgin.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(PNotesName) Then
                     If installedVersion < PNotesVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_PNotes.ForeColor = Color.Red
+                        Chk_PNotes.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_PNotes.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= PNotesVer And OutPut = "Updated" Then
-                        Chk_PNotes.ForeColor = Color.DarkGreen
+                        Chk_PNotes.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 ' PotPlayer has no version test. A matching entry is painted dark green in either
                 ' pass, listed by name only in the "Updated" pass, and never counted.
                 If subkey.ToString.Contains(PotPlayerName) Then
-                    Chk_PotPlayer.ForeColor = Color.DarkGreen
+                    Chk_PotPlayer.ForeColor = UpdatedColor
                     If ReScan = False And OutPut = "Updated" Then RTB.AppendText(subkey & Environment.NewLine)
                 End If
                 If subkey.ToString.Contains(ProcessHackerName) Then
                     If installedVersion < ProcessHackerVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_ProcessHacker.ForeColor = Color.Red
+                        Chk_ProcessHacker.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_ProcessHacker.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= ProcessHackerVer And OutPut = "Updated" Then
-                        Chk_ProcessHacker.ForeColor = Color.DarkGreen
+                        Chk_ProcessHacker.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(PureSyncName) Then
                     If Not convertTeminVer >= PureSyncVerConverted Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_PureSync.ForeColor = Color.Red
+                        Chk_PureSync.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_PureSync.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= PureSyncVerConverted And OutPut = "Updated" Then
-                        Chk_PureSync.ForeColor = Color.DarkGreen
+                        Chk_PureSync.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(PuTTYName) Then
                     If installedVersion < PuTTYVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Putty.ForeColor = Color.Red
+                        Chk_Putty.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Putty.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= PuTTYVer And OutPut = "Updated" Then
-                        Chk_Putty.ForeColor = Color.DarkGreen
+                        Chk_Putty.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(qBittorrentName) Then
                     If installedVersion < qBittorrentVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_QBTorrent.ForeColor = Color.Red
+                        Chk_QBTorrent.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_QBTorrent.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= qBittorrentVer And OutPut = "Updated" Then
-                        Chk_QBTorrent.ForeColor = Color.DarkGreen
+                        Chk_QBTorrent.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(QuicktimeName) Then
                     If installedVersion < QuicktimeVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_AppleQuicktime.ForeColor = Color.Red
+                        Chk_AppleQuicktime.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AppleQuicktime.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= QuicktimeVer And OutPut = "Updated" Then
-                        Chk_AppleQuicktime.ForeColor = Color.DarkGreen
+                        Chk_AppleQuicktime.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(RealPlayerName) Then
                     If installedVersion < RealPlayerVer Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_RealPlayer.ForeColor = Color.Red
+                        Chk_RealPlayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_RealPlayer.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= RealPlayerVer And OutPut = "Updated" Then
-                        Chk_RealPlayer.ForeColor = Color.DarkGreen
+                        Chk_RealPlayer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(RevoName) Then
                     If installedVersion < RevoVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Revo.ForeColor = Color.Red
+                        Chk_Revo.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Revo.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= RevoVer And OutPut = "Updated" Then
-                        Chk_Revo.ForeColor = Color.DarkGreen
+                        Chk_Revo.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SafariName) Then
                     If installedVersion < SafariVer Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Safari.ForeColor = Color.Red
+                        Chk_Safari.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Safari.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= SafariVer And OutPut = "Updated" Then
-                        Chk_Safari.ForeColor = Color.DarkGreen
+                        Chk_Safari.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SamsungKies3Name) Then
                     If installedVersion < SamsungKies3Ver And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_SamsungKies.ForeColor = Color.Red
+                        Chk_SamsungKies.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SamsungKies.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= SamsungKies3Ver And OutPut = "Updated" Then
-                        Chk_SamsungKies.ForeColor = Color.DarkGreen
+                        Chk_SamsungKies.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SandboxieName) Then
                     If installedVersion < SandboxieVer Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        CHk_SanBoxie.ForeColor = Color.Red
+                        CHk_SanBoxie.ForeColor = OutdatedColor
                         If ReScan = False Then CHk_SanBoxie.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= SandboxieVer And OutPut = "Updated" Then
-                        CHk_SanBoxie.ForeColor = Color.DarkGreen
+                        CHk_SanBoxie.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -1137,105 +1137,105 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(SkypeName) Then
                     If Not convertTeminVer >= SkypeVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_MSSkype.ForeColor = Color.Red
+                        Chk_MSSkype.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MSSkype.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= SkypeVerConverted And OutPut = "Updated" Then
-                        Chk_MSSkype.ForeColor = Color.DarkGreen
+                        Chk_MSSkype.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SMPlayerName) Then
                     If installedVersion < SMPlayerVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_SMPlayer.ForeColor = Color.Red
+                        Chk_SMPlayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SMPlayer.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= SMPlayerVer And OutPut = "Updated" Then
-                        Chk_SMPlayer.ForeColor = Color.DarkGreen
+                        Chk_SMPlayer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SonyPCName) Then
                     If installedVersion < SonyPCVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_SonyPC.ForeColor = Color.Red
+                        Chk_SonyPC.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SonyPC.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= SonyPCVer And OutPut = "Updated" Then
-                        Chk_SonyPC.ForeColor = Color.DarkGreen
+                        Chk_SonyPC.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SpybotName) Then
                     If installedVersion < SpybotVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Spybot.ForeColor = Color.Red
+                        Chk_Spybot.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Spybot.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= SpybotVer And OutPut = "Updated" Then
-                        Chk_Spybot.ForeColor = Color.DarkGreen
+                        Chk_Spybot.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(StartupDelayerName) Then
                     If installedVersion < StartupDelayerVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_StartupDelayer.ForeColor = Color.Red
+                        Chk_StartupDelayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_StartupDelayer.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= StartupDelayerVer And OutPut = "Updated" Then
-                        Chk_StartupDelayer.ForeColor = Color.DarkGreen
+                        Chk_StartupDelayer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 ' Steam has no version test. It is painted dark green in either pass and listed
                 ' with its DisplayVersion only in the "Updated" pass.
                 If subkey.ToString.Contains(SteamName) Then
-                    Chk_Steam.ForeColor = Color.DarkGreen
+                    Chk_Steam.ForeColor = UpdatedColor
                     If ReScan = False And OutPut = "Updated" Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                 End If
                 If subkey.ToString.Contains(SumatraPDFName) Then
                     If installedVersion < SumatraPDFVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_SumatraPDF.ForeColor = Color.Red
+                        Chk_SumatraPDF.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SumatraPDF.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= SumatraPDFVer And OutPut = "Updated" Then
-                        Chk_SumatraPDF.ForeColor = Color.DarkGreen
+                        Chk_SumatraPDF.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SuperAntiSpywareName) Then
                     If installedVersion < SuperAntiSpywareVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_SUPERAntiSpyware.ForeColor = Color.Red
+                        Chk_SUPERAntiSpyware.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SUPERAntiSpyware.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= SuperAntiSpywareVer And OutPut = "Updated" Then
-                        Chk_SUPERAntiSpyware.ForeColor = Color.DarkGreen
+                        Chk_SUPERAntiSpyware.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(TeamSpeakName) Then
                     If installedVersion < TeamSpeakVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_TeamSpeak.ForeColor = Color.Red
+                        Chk_TeamSpeak.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_TeamSpeak.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= TeamSpeakVer And OutPut = "Updated" Then
-                        Chk_TeamSpeak.ForeColor = Color.DarkGreen
+                        Chk_TeamSpeak.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(TeamVeiwerName) Then
                     If Not convertTeminVer >= TeamVeiwerVerConverted Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_TeamViewer.ForeColor = Color.Red
+                        Chk_TeamViewer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_TeamViewer.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= TeamVeiwerVerConverted And OutPut = "Updated" Then
-                        Chk_TeamViewer.ForeColor = Color.DarkGreen
+                        Chk_TeamViewer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -1243,88 +1243,88 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(TeraCopyName) Then
                     If extV < TeraCopyVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
-                        Chk_TeraCopy.ForeColor = Color.Red
+                        Chk_TeraCopy.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_TeraCopy.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= TeraCopyVer And OutPut = "Updated" Then
-                        Chk_TeraCopy.ForeColor = Color.DarkGreen
+                        Chk_TeraCopy.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(TortoiseSVNName) Then
                     If installedVersion < TortoiseSVNVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_TortoiseSVN.ForeColor = Color.Red
+                        Chk_TortoiseSVN.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_TortoiseSVN.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= TortoiseSVNVer And OutPut = "Updated" Then
-                        Chk_TortoiseSVN.ForeColor = Color.DarkGreen
+                        Chk_TortoiseSVN.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SimpleSystemTweakerName) Then
                     If installedVersion < SimpleSystemTweakerVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_SimpleSystemTweaker.ForeColor = Color.Red
+                        Chk_SimpleSystemTweaker.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SimpleSystemTweaker.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= SimpleSystemTweakerVer And OutPut = "Updated" Then
-                        Chk_SimpleSystemTweaker.ForeColor = Color.DarkGreen
+                        Chk_SimpleSystemTweaker.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(WindowsRepairName) Then
                     If installedVersion < WindowsRepairVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_WindowsRepair.ForeColor = Color.Red
+                        Chk_WindowsRepair.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WindowsRepair.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= WindowsRepairVer And OutPut = "Updated" Then
-                        Chk_WindowsRepair.ForeColor = Color.DarkGreen
+                        Chk_WindowsRepair.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(UPlayName) Then
                     If installedVersion < UPlayVer Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Uplay.ForeColor = Color.Red
+                        Chk_Uplay.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Uplay.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= UPlayVer And OutPut = "Updated" Then
-                        Chk_Uplay.ForeColor = Color.DarkGreen
+                        Chk_Uplay.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(UncheckyName) Then
                     If installedVersion < UncheckyVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Unchecky.ForeColor = Color.Red
+                        Chk_Unchecky.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Unchecky.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= UncheckyVer And OutPut = "Updated" Then
-                        Chk_Unchecky.ForeColor = Color.DarkGreen
+                        Chk_Unchecky.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(VLCName) Then
                     If installedVersion < VLCVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_VLCPlayer.ForeColor = Color.Red
+                        Chk_VLCPlayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_VLCPlayer.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= VLCVer And OutPut = "Updated" Then
-                        Chk_VLCPlayer.ForeColor = Color.DarkGreen
+                        Chk_VLCPlayer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(VuzeName) Then
                     If installedVersion < VuzeVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Vuze.ForeColor = Color.Red
+                        Chk_Vuze.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Vuze.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= VuzeVer And OutPut = "Updated" Then
-                        Chk_Vuze.ForeColor = Color.DarkGreen
+                        Chk_Vuze.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -1332,22 +1332,22 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(WhoCrashedName) Then
                     If extV < WhoCrashedVer Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
-                        Chk_WhoCrashed.ForeColor = Color.Red
+                        Chk_WhoCrashed.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WhoCrashed.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= WhoCrashedVer And OutPut = "Updated" Then
-                        Chk_WhoCrashed.ForeColor = Color.DarkGreen
+                        Chk_WhoCrashed.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(WinampName) Then
                     If installedVersion < WinampVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_WinAMP.ForeColor = Color.Red
+                        Chk_WinAMP.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WinAMP.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= WinampVer And OutPut = "Updated" Then
-                        Chk_WinAMP.ForeColor = Color.DarkGreen
+                        Chk_WinAMP.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -1355,11 +1355,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(WinDirStatName) Then
                     If extV < WinDirStatVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
-                        chk_WinDirStat.ForeColor = Color.Red
+                        chk_WinDirStat.ForeColor = OutdatedColor
                         If ReScan = False Then chk_WinDirStat.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= WinDirStatVer And OutPut = "Updated" Then
-                        chk_WinDirStat.ForeColor = Color.DarkGreen
+                        chk_WinDirStat.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
@@ -1369,11 +1369,11 @@ Partial Public Class VELVEREN
                     If subkey.ToString.Contains(WinRARName) Then
                         If installedVersion < WinRARVer And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                            Chk_Winrar.ForeColor = Color.Red
+                            Chk_Winrar.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_Winrar.Checked = True
                             AppsHKLM = AppsHKLM + 1
                         ElseIf installedVersion >= WinRARVer And OutPut = "Updated" Then
-                            Chk_Winrar.ForeColor = Color.DarkGreen
+                            Chk_Winrar.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
@@ -1381,33 +1381,33 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(WinSCPName) Then
                     If installedVersion < WinSCPVer Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_WinSCP.ForeColor = Color.Red
+                        Chk_WinSCP.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WinSCP.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= WinSCPVer And OutPut = "Updated" Then
-                        Chk_WinSCP.ForeColor = Color.DarkGreen
+                        Chk_WinSCP.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(WinUAEName) Then
                     If installedVersion < WinUAEVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_WinUAE.ForeColor = Color.Red
+                        Chk_WinUAE.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WinUAE.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= WinUAEVer And OutPut = "Updated" Then
-                        Chk_WinUAE.ForeColor = Color.DarkGreen
+                        Chk_WinUAE.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(WireSharkName) Then
                     If installedVersion < WireSharkVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Wireshark.ForeColor = Color.Red
+                        Chk_Wireshark.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Wireshark.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= WireSharkVer And OutPut = "Updated" Then
-                        Chk_Wireshark.ForeColor = Color.DarkGreen
+                        Chk_Wireshark.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -1416,11 +1416,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(WiseRegistryCleanerName) Then
                     If extV < WiseRegistryCleanerVer Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_WiseRegistryCleaner.ForeColor = Color.Red
+                        Chk_WiseRegistryCleaner.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WiseRegistryCleaner.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf extV >= WiseRegistryCleanerVer And OutPut = "Updated" Then
-                        Chk_WiseRegistryCleaner.ForeColor = Color.DarkGreen
+                        Chk_WiseRegistryCleaner.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -1428,17 +1428,17 @@ Partial Public Class VELVEREN
                 ' It is painted dark green in either pass and listed by name only in the "Updated"
                 ' pass.
                 If subkey.ToString.Contains("Yahoo! Messenger") Then
-                    Chk_YahooMessenger.ForeColor = Color.DarkGreen
+                    Chk_YahooMessenger.ForeColor = UpdatedColor
                     If ReScan = False And OutPut = "Updated" Then RTB.AppendText(subkey & Environment.NewLine)
                 End If
                 If subkey.ToString.Contains(ZonerPhotoName) Then
                     If installedVersion < ZonerPhotoVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Zoner.ForeColor = Color.Red
+                        Chk_Zoner.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Zoner.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= ZonerPhotoVer And OutPut = "Updated" Then
-                        Chk_Zoner.ForeColor = Color.DarkGreen
+                        Chk_Zoner.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If

@@ -24,9 +24,9 @@ Public Class ScanTests
     <Fact>
     Public Sub StartShowsOutdatedUpToDateAndMissingApps()
         Using form As VELVEREN = OpenMainForm()
-            Assert.Equal(Drawing.Color.Red, form.Chk_GoogleChrome.ForeColor)
+            Assert.Equal(Variables.OutdatedColor, form.Chk_GoogleChrome.ForeColor)
             Assert.True(form.Chk_GoogleChrome.Checked)
-            Assert.Equal(Drawing.Color.DarkGreen, form.Chk_VLCPlayer.ForeColor)
+            Assert.Equal(Variables.UpdatedColor, form.Chk_VLCPlayer.ForeColor)
             Assert.False(form.Chk_VLCPlayer.Checked)
             Assert.Equal(Variables.OutdatedColor, form.Chk_Atom.ForeColor)
             Assert.True(form.Chk_Atom.Checked)
