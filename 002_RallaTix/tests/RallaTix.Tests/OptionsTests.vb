@@ -37,6 +37,8 @@ Public Class OptionsTests
         Try
             Using form As RallaTix.VELVEREN = OpenMainForm()
                 form.Chk_Options_DontDeleteAppInstallers.Checked = True
+                ' The Options view is hidden until opened; a hidden button does not click.
+                form.Panel_Main_Options.Visible = True
                 Dim answer As New Timer With {.Interval = 300}
                 AddHandler answer.Tick, Sub() AnswerDialogs(folder)
                 answer.Start()
