@@ -11,12 +11,14 @@ Public Class UninstallerTests
     Private Const Wow As String = "SOFTWARE\Wow6432Node\Microsoft\Windows\CurrentVersion\Uninstall\"
     Private ReadOnly made As New List(Of Tuple(Of RegistryKey, String))
     Private ReadOnly form As RallaTix.VELVEREN
+    ' The registry is shared with other runs of these tests: names of this run only.
+    Private Shared ReadOnly Run As String = Process.GetCurrentProcess.Id.ToString
 
     Public Sub New()
         Environment.SetEnvironmentVariable("SystemRoot", AppDomain.CurrentDomain.BaseDirectory)
-        Write(Registry.LocalMachine, Uninstall, "{RTX-ALPHA}", "Rallatest Alpha Editor", "1.2.3", "Alpha Soft", "MsiExec.exe /I{RTX-ALPHA}")
-        Write(Registry.LocalMachine, Wow, "RtxGamma", "Rallatest Gamma Tool", "7.0", "Gamma Inc", "")
-        Write(Registry.CurrentUser, Uninstall, "RtxBeta", "Rallatest Beta Player", "4.5", "Beta Ltd", "")
+        Write(Registry.LocalMachine, Uninstall, "{RTX-ALPHA" & Run & "}", "Rallatest Alpha Editor", "1.2.3", "Alpha Soft", "MsiExec.exe /I{RTX-ALPHA" & Run & "}")
+        Write(Registry.LocalMachine, Wow, "RtxGamma" & Run, "Rallatest Gamma Tool", "7.0", "Gamma Inc", "")
+        Write(Registry.CurrentUser, Uninstall, "RtxBeta" & Run, "Rallatest Beta Player", "4.5", "Beta Ltd", "")
         form = OpenMainForm()
         Click(form.Label_Uninstaller)
     End Sub
@@ -100,7 +102,7 @@ Public Class UninstallerTests
             Click(form.Button_Uninstaller_Delete)
             Assert.Single(dialogs.Shown)
         End Using
-        Assert.Null(Registry.CurrentUser.OpenSubKey(Uninstall & "RtxBeta"))
+        Assert.Null(Registry.CurrentUser.OpenSubKey(Uninstall & "RtxBeta" & Run))
         Assert.Null(Row("Rallatest Beta Player"))
         Assert.NotNull(Row("Rallatest Alpha Editor"))
     End Sub
@@ -115,7 +117,7 @@ Public Class UninstallerTests
         Dim lines As String() = IO.File.ReadAllLines(file)
         IO.File.Delete(file)
         Assert.Equal(String.Join(sep, "Display Name", "Version", "Publisher", "Uninstall String", "Install Date"), lines(0))
-        Assert.Contains(String.Join(sep, "Rallatest Alpha Editor", "1.2.3", "Alpha Soft", "MsiExec.exe /I{RTX-ALPHA}", ""), lines)
+        Assert.Contains(String.Join(sep, "Rallatest Alpha Editor", "1.2.3", "Alpha Soft", "MsiExec.exe /I{RTX-ALPHA" & Run & "}", ""), lines)
         Assert.Equal(form.ListView_Uninstall.Items.Count + 1, lines.Length)
     End Sub
 
@@ -123,14 +125,14 @@ Public Class UninstallerTests
     Public Sub QuietUninstallRunsMsiexecWithProductCode()
         ' An entry of its own: msiexec removes it in another process, which this process's
         ' registry cache does not see, so no other test may write it again.
-        Write(Registry.LocalMachine, Uninstall, "{RTX-DELTA}", "Rallatest Delta Suite", "2.0", "Delta", "MsiExec.exe /I{RTX-DELTA}")
+        Write(Registry.LocalMachine, Uninstall, "{RTX-DELTA" & Run & "}", "Rallatest Delta Suite " & Run, "2.0", "Delta", "MsiExec.exe /I{RTX-DELTA" & Run & "}")
         Click(form.LblRefresh)
-        Row("Rallatest Delta Suite").Selected = True
+        Row("Rallatest Delta Suite " & Run).Selected = True
         form.AutoUninstall.PerformClick()
         Dim log As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "system32", "msiexec.log")
-        Assert.EndsWith("/X{RTX-DELTA} /qb /norestart", IO.File.ReadAllLines(log).Last)
+        Assert.EndsWith("/X{RTX-DELTA" & Run & "} /qb /norestart", IO.File.ReadAllLines(log).Last)
         Click(form.Button_Uninstaller_Refresh)
-        Assert.Null(Row("Rallatest Delta Suite"))
+        Assert.Null(Row("Rallatest Delta Suite " & Run))
     End Sub
 
     ''' <summary>
