@@ -104,7 +104,8 @@ Partial Public Class VELVEREN
         If ListView_Uninstall.Items.Count = 0 Then MsgBox(String.Format("{0} {1}", Translate("Msg_NoAppContains"), SearchText), MsgBoxStyle.Information)
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+    ' PictureBox1 opens the website view of this version (PictureBox1_Click_1 in VELVEREN.11.vb).
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         System.Diagnostics.Process.Start("https://social.example/softwareupdater")
     End Sub
 

@@ -214,7 +214,7 @@ Partial Public Class VELVEREN
         End If
     End Sub
 
-    Private Sub PictureBox_Youtube_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox_Youtube_Click(sender As Object, e As EventArgs) Handles PictureBox_Youtube.Click
         Process.Start("https://www.youtube.com/channel/UC0000000000000000000000")
     End Sub
 

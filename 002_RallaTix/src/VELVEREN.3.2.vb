@@ -46,6 +46,10 @@ Partial Public Class VELVEREN
         End If
         ' The options are read before the cache is cleared, so that KeepContent is already known.
         StartupOptions()
+        ' The window opens with the size and place that closing saved; FormClosing empties TempFolder.
+        Me.Size = My.Settings.CustomClientSize
+        Me.Location = My.Settings.Location
+        TempFolder = FileSystemUtil.GetWorkingFolder
         Try
             ' Failing to delete the cache only shows a message, and loading continues.
             If Directory.Exists(path) And KeepContent = False Then My.Computer.FileSystem.DeleteDirectory(path, FileIO.DeleteDirectoryOption.DeleteAllContents)
