@@ -70,7 +70,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1024, 600")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1216, 739")>  _
         Public Property CustomClientSize() As Global.System.Drawing.Size
             Get
                 Return CType(Me("CustomClientSize"),Global.System.Drawing.Size)
