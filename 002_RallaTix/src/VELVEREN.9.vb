@@ -248,6 +248,11 @@ Partial Public Class VELVEREN
             My.Settings.CustomClientSize = Me.RestoreBounds.Size
             My.Settings.Location = Me.RestoreBounds.Location
         End If
+        ' Mono saves a setting that was not assigned in this run as an empty value, so the colours
+        ' are assigned their own values before the save.
+        My.Settings.CustomUpdatedAppColor = My.Settings.CustomUpdatedAppColor
+        My.Settings.CustomOutdatedAppColor = My.Settings.CustomOutdatedAppColor
+        My.Settings.AppPanelBackcolor = My.Settings.AppPanelBackcolor
         ' Settings are saved before any cancel below, so they are kept even when the window only
         ' goes to the tray.
         My.Settings.Save()
