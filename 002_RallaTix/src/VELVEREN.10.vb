@@ -236,7 +236,7 @@ Partial Public Class VELVEREN
         Dim linestwo = AppsToInstall
         MsgBox(linestwo).ToString()
     End Sub
-    Private Sub toolstrip_disableupdates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub toolstrip_disableupdates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStrip_DisableScanningPerApp.Click
 
         Dim regKey As Microsoft.Win32.RegistryKey
         ' OpenSubKey returns Nothing when SOFTWARE\RallaTix\Options is absent. This handler relies
@@ -308,7 +308,7 @@ Partial Public Class VELVEREN
         End If
         regKey.SetValue(ValueName, ValueData)
     End Sub
-    Private Sub toolstrip_enableupdates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub toolstrip_enableupdates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStrip_DisableSilentInstallPerApp.Click
         Dim regKey As Microsoft.Win32.RegistryKey
         regKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\RallaTix\Options", True)
         ' Stored as "Manual_Install_" plus the checkbox name. "1" means install manually, and a
@@ -330,7 +330,7 @@ Partial Public Class VELVEREN
     ''' Before the per-app menu shows, its items are fitted to the checkbox that was right-clicked,
     ''' using the name prefix, the fore color and the three registry flags.
     ''' </summary>
-    Private Sub AppMenuStip_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub AppMenuStip_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles AppMenuStip.Opening
 
         ' Portable apps are recognised only by the "Chk_Portable" name prefix. They get a reset
         ' item instead of the silent-install option.
@@ -452,5 +452,162 @@ Partial Public Class VELVEREN
         End If
     End Sub
 
+    ''' <summary>
+    ''' Uninstalls the app under the menu. One context menu serves every app checkbox; the clicked
+    ''' control is identified by its Name and paired with the feed Name the scan matches its
+    ''' Uninstall entry by. The item shows only for checkboxes the scan coloured.
+    ''' </summary>
+    Private Sub ToolStrip_UninstallApp_Click(sender As Object, e As EventArgs) Handles ToolStrip_UninstallApp.Click
+        If AppMenuStip.SourceControl.Name = Chk_7Zip.Name Then UninstallApp(SevenZipName)
+        If AppMenuStip.SourceControl.Name = Chk_AdobeAir.Name Then UninstallApp(AirName)
+        If AppMenuStip.SourceControl.Name = Chk_AdobeReader.Name Then UninstallApp("Adobe Reader ")
+        If AppMenuStip.SourceControl.Name = Chk_Audacity.Name Then UninstallApp(AudacityName)
+        If AppMenuStip.SourceControl.Name = Chk_autohotkey.Name Then UninstallApp(AutoHotkeyName)
+        If AppMenuStip.SourceControl.Name = Chk_AVG.Name Then UninstallApp(AVGName)
+        If AppMenuStip.SourceControl.Name = Chk_CDBurnerXP.Name Then UninstallApp(CDBurnerXPName)
+        If AppMenuStip.SourceControl.Name = Chk_CoreFTP.Name Then UninstallApp(CoreFTPName)
+        If AppMenuStip.SourceControl.Name = Chk_CPUZ.Name Then UninstallApp(CPUZName)
+        If AppMenuStip.SourceControl.Name = Chk_DavMail.Name Then UninstallApp(DavMailName)
+        If AppMenuStip.SourceControl.Name = Chk_DriverBooster.Name Then UninstallApp(DriverBootserName)
+        If AppMenuStip.SourceControl.Name = Chk_EditPadLite.Name Then UninstallApp(EditPadLiteName)
+        If AppMenuStip.SourceControl.Name = Chk_eMule.Name Then UninstallApp(eMuleName)
+        If AppMenuStip.SourceControl.Name = Chk_Evernote.Name Then UninstallApp(EvernoteName)
+        If AppMenuStip.SourceControl.Name = Chk_FileZilla.Name Then UninstallApp(FileZillaName)
+        If AppMenuStip.SourceControl.Name = Chk_Foobar2000.Name Then UninstallApp(Foobar2000Name)
+        If AppMenuStip.SourceControl.Name = Chk_FoxitReader.Name Then UninstallApp(FoxitReaderName)
+        If AppMenuStip.SourceControl.Name = Chk_Gimp.Name Then UninstallApp(GimpName)
+        If AppMenuStip.SourceControl.Name = Chk_GlaryUtilities.Name Then UninstallApp(GlaryUtilitiesName)
+        If AppMenuStip.SourceControl.Name = Chk_GOMPlayer.Name Then UninstallApp(GOMPlayerName)
+        If AppMenuStip.SourceControl.Name = Chk_GoogleChrome.Name Then UninstallApp(ChromeName)
+        If AppMenuStip.SourceControl.Name = Chk_GoogleEarth.Name Then UninstallApp(GoogleEarthName)
+        If AppMenuStip.SourceControl.Name = Chk_HotspotShield.Name Then UninstallApp(HotspotName)
+        If AppMenuStip.SourceControl.Name = Chk_Icloud.Name Then UninstallApp(IcloudName)
+        If AppMenuStip.SourceControl.Name = Chk_Imgburn.Name Then UninstallApp(ImgBurnName)
+        If AppMenuStip.SourceControl.Name = Chk_IrFanView.Name Then UninstallApp(IrfanViewName)
+        If AppMenuStip.SourceControl.Name = Chk_iTunes.Name Then UninstallApp(iTunesName)
+        If AppMenuStip.SourceControl.Name = Chk_Java8x86.Name Then UninstallApp(Java8Name)
+        If AppMenuStip.SourceControl.Name = Chk_Java8x64.Name Then UninstallApp(Java8Name)
+        If AppMenuStip.SourceControl.Name = Chk_jetAudioBasic.Name Then UninstallApp(JetAudioName)
+        If AppMenuStip.SourceControl.Name = Chk_KeePass.Name Then UninstallApp(KeePassName)
+        If AppMenuStip.SourceControl.Name = Chk_Klite.Name Then UninstallApp(KliteName)
+        If AppMenuStip.SourceControl.Name = Chk_LibreOffice.Name Then UninstallApp(LibreOfficeName)
+        If AppMenuStip.SourceControl.Name = Chk_Malwarebytes.Name Then UninstallApp(MalwarebytesName)
+        If AppMenuStip.SourceControl.Name = Chk_MediaInfo.Name Then UninstallApp(MediaInfoName)
+        If AppMenuStip.SourceControl.Name = Chk_WorldWideTelescope.Name Then UninstallApp(WorldWideTelescopeName)
+        If AppMenuStip.SourceControl.Name = Chk_MozillaFirefox.Name Then UninstallApp(FirefoxName)
+        If AppMenuStip.SourceControl.Name = Chk_Thunderbird.Name Then UninstallApp(ThunderbirdName)
+        If AppMenuStip.SourceControl.Name = Chk_MP3Tag.Name Then UninstallApp(Mp3tagName)
+        If AppMenuStip.SourceControl.Name = Chk_MPC.Name Then UninstallApp(MPC)
+        If AppMenuStip.SourceControl.Name = Chk_NotePad.Name Then UninstallApp(NotepadPlusName)
+        If AppMenuStip.SourceControl.Name = chk_NoteTabLight.Name Then UninstallApp(NoteTabLightName)
+        If AppMenuStip.SourceControl.Name = Chk_OpenOffice.Name Then UninstallApp(OpenOfficeName)
+        If AppMenuStip.SourceControl.Name = Chk_Opera.Name Then UninstallApp(OperaName)
+        If AppMenuStip.SourceControl.Name = Chk_VirtualBox.Name Then UninstallApp(VirtualBoxName)
+        If AppMenuStip.SourceControl.Name = Chk_OwnCloud.Name Then UninstallApp(owncloudName)
+        If AppMenuStip.SourceControl.Name = Chk_Paint.Name Then UninstallApp(PaintName)
+        If AppMenuStip.SourceControl.Name = Chk_PDFedit.Name Then UninstallApp(PdfeditName)
+        If AppMenuStip.SourceControl.Name = Chk_PeaZip.Name Then UninstallApp(PeaZipName)
+        If AppMenuStip.SourceControl.Name = Chk_Pidgin.Name Then UninstallApp(PidginName)
+        If AppMenuStip.SourceControl.Name = Chk_PNotes.Name Then UninstallApp(PNotesName)
+        If AppMenuStip.SourceControl.Name = Chk_PotPlayer.Name Then UninstallApp(PotPlayerName)
+        If AppMenuStip.SourceControl.Name = Chk_ProcessHacker.Name Then UninstallApp(ProcessHackerName)
+        If AppMenuStip.SourceControl.Name = Chk_PureSync.Name Then UninstallApp(PureSyncName)
+        If AppMenuStip.SourceControl.Name = Chk_Putty.Name Then UninstallApp(PuTTYName)
+        If AppMenuStip.SourceControl.Name = Chk_QBTorrent.Name Then UninstallApp(qBittorrentName)
+        If AppMenuStip.SourceControl.Name = Chk_Revo.Name Then UninstallApp(RevoName)
+        If AppMenuStip.SourceControl.Name = Chk_SamsungKies.Name Then UninstallApp(SamsungKies3Name)
+        If AppMenuStip.SourceControl.Name = Chk_MSSkype.Name Then UninstallApp(SkypeName)
+        If AppMenuStip.SourceControl.Name = Chk_SMPlayer.Name Then UninstallApp(SMPlayerName)
+        If AppMenuStip.SourceControl.Name = Chk_SonyPC.Name Then UninstallApp(SonyPCName)
+        If AppMenuStip.SourceControl.Name = Chk_Spybot.Name Then UninstallApp(SpybotName)
+        If AppMenuStip.SourceControl.Name = Chk_Steam.Name Then UninstallApp(SteamName)
+        If AppMenuStip.SourceControl.Name = Chk_SumatraPDF.Name Then UninstallApp(SumatraPDFName)
+        If AppMenuStip.SourceControl.Name = Chk_SUPERAntiSpyware.Name Then UninstallApp(SuperAntiSpywareName)
+        If AppMenuStip.SourceControl.Name = Chk_TeamSpeak.Name Then UninstallApp(TeamSpeakName)
+        If AppMenuStip.SourceControl.Name = Chk_TeamViewer.Name Then UninstallApp(TeamVeiwerName)
+        If AppMenuStip.SourceControl.Name = Chk_TeraCopy.Name Then UninstallApp(TeraCopyName)
+        If AppMenuStip.SourceControl.Name = Chk_TortoiseSVN.Name Then UninstallApp(TortoiseSVNName)
+        If AppMenuStip.SourceControl.Name = Chk_SimpleSystemTweaker.Name Then UninstallApp(SimpleSystemTweakerName)
+        If AppMenuStip.SourceControl.Name = Chk_WindowsRepair.Name Then UninstallApp(WindowsRepairName)
+        If AppMenuStip.SourceControl.Name = Chk_Uplay.Name Then UninstallApp(UPlayName)
+        If AppMenuStip.SourceControl.Name = Chk_Unchecky.Name Then UninstallApp(UncheckyName)
+        If AppMenuStip.SourceControl.Name = Chk_VLCPlayer.Name Then UninstallApp(VLCName)
+        If AppMenuStip.SourceControl.Name = Chk_WhoCrashed.Name Then UninstallApp(WhoCrashedName)
+        If AppMenuStip.SourceControl.Name = Chk_WinAMP.Name Then UninstallApp(WinampName)
+        If AppMenuStip.SourceControl.Name = Chk_Winrar.Name Then UninstallApp(WinRARName)
+        If AppMenuStip.SourceControl.Name = Chk_WinSCP.Name Then UninstallApp(WinSCPName)
+        If AppMenuStip.SourceControl.Name = Chk_WinUAE.Name Then UninstallApp(WinUAEName)
+        If AppMenuStip.SourceControl.Name = Chk_Wireshark.Name Then UninstallApp(WireSharkName)
+        If AppMenuStip.SourceControl.Name = Chk_WiseRegistryCleaner.Name Then UninstallApp(WiseRegistryCleanerName)
+        If AppMenuStip.SourceControl.Name = Chk_Zoner.Name Then UninstallApp(ZonerPhotoName)
+        If AppMenuStip.SourceControl.Name = Chk_Atom.Name Then UninstallApp(AtomName)
+        If AppMenuStip.SourceControl.Name = Chk_AmazonMusic.Name Then UninstallApp(AmazonMusicName)
+        If AppMenuStip.SourceControl.Name = Chk_Brave.Name Then UninstallApp(BraveName)
+        If AppMenuStip.SourceControl.Name = Chk_Codeblocks.Name Then UninstallApp(CodeblocksName)
+        If AppMenuStip.SourceControl.Name = Chk_Discord.Name Then UninstallApp(DiscordName)
+        If AppMenuStip.SourceControl.Name = Chk_Etcher.Name Then UninstallApp(EtcherName)
+        If AppMenuStip.SourceControl.Name = Chk_Fiddler.Name Then UninstallApp(FiddlerName)
+        If AppMenuStip.SourceControl.Name = Chk_GitHubDesktop.Name Then UninstallApp(GitHubDesktopName)
+        If AppMenuStip.SourceControl.Name = Chk_Maxthon.Name Then UninstallApp(MaxthonName)
+        If AppMenuStip.SourceControl.Name = Chk_ResilioSync.Name Then UninstallApp(ResilioSyncName)
+        If AppMenuStip.SourceControl.Name = Chk_Telegram.Name Then UninstallApp(TelegramName)
+        If AppMenuStip.SourceControl.Name = Chk_Viber.Name Then UninstallApp(ViberName)
+        If AppMenuStip.SourceControl.Name = Chk_Vivaldi.Name Then UninstallApp(VivaldiName)
+        If AppMenuStip.SourceControl.Name = Chk_WhatsApp.Name Then UninstallApp(WhatsAppName)
+        If AppMenuStip.SourceControl.Name = Chk_WinDirStat.Name Then UninstallApp(WinDirStatName)
+        If AppMenuStip.SourceControl.Name = Chk_WPSOffice.Name Then UninstallApp(WPSOfficeName)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the uninstall command of the first entry under the Uninstall keys (HKLM, its 32-bit
+    ''' view, then HKCU) whose DisplayName contains AppName, as the uninstaller tab runs a selected
+    ''' entry: an MsiExec command through msiexec.exe with /X, quietly, waiting for it; any other
+    ''' command through Shell.
+    ''' </summary>
+    Sub UninstallApp(ByVal AppName As String)
+        Dim UninstallKey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall"
+        For Each Key As RegistryKey In {Registry.LocalMachine.OpenSubKey(UninstallKey), Registry.LocalMachine.OpenSubKey("SOFTWARE\Wow6432Node\Microsoft\Windows\CurrentVersion\Uninstall"), Registry.CurrentUser.OpenSubKey(UninstallKey)}
+            If Key Is Nothing Then Continue For
+            For Each SubKey As String In Key.GetSubKeyNames()
+                Dim Entry As RegistryKey = Key.OpenSubKey(SubKey)
+                If Entry.GetValue("DisplayName", "").ToString.Contains(AppName) AndAlso Entry.GetValue("UninstallString") IsNot Nothing Then
+                    Try
+                        Dim Uninstall As String = Entry.GetValue("UninstallString").ToString().Replace("/I", "/X")
+                        If Uninstall.Contains("Msi") = True Or Uninstall.Contains("msi") = True Then
+                            Uninstall = Uninstall.Replace("msiexec.exe", "").Replace("Msiexec.exe", "").Replace("MsiExec.exe", "")
+                            Dim AppUninstall As Process = Process.Start(winRoot + "msiexec.exe", Uninstall + " /qb /norestart")
+                            While Not AppUninstall.HasExited()
+                                Application.DoEvents()
+                                System.Threading.Thread.Sleep(250)
+                            End While
+                        Else
+                            Shell(Uninstall, AppWinStyle.MinimizedFocus)
+                        End If
+                    Catch ex As Exception
+                        MsgBox(String.Format("{0} {1}", Translate("Msg_ErrorExecutingUninstall"), ex.Message), MsgBoxStyle.Exclamation, Translate("Msg_Error"))
+                    End Try
+                    Exit Sub
+                End If
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Adds the app's checkbox name to RallaTix.ini next to the executable, or removes the lines
+    ''' that list it when the caption (set by AppMenuStip_Opening) offers removal. AutoCheckApps
+    ''' ticks the listed apps that are outdated at the next start.
+    ''' </summary>
+    Private Sub ToolStripmenu_AddToAutoCheckBase_Click(sender As Object, e As EventArgs) Handles ToolStripmenu_AddToAutoCheckBase.Click
+        Dim appListPath As String = My.Application.Info.DirectoryPath & "\RallaTix.ini"
+        Dim appName As String = AppMenuStip.SourceControl.Name.ToString
+        Dim lines As New List(Of String)
+        If File.Exists(appListPath) Then lines.AddRange(IO.File.ReadAllLines(appListPath))
+        If ToolStripmenu_AddToAutoCheckBase.Text = Translate("ToolStrip_RemoveFromAutoInstall") Then
+            lines.RemoveAll(Function(line) line.ToUpper().Contains(appName.ToUpper) And Not line.Contains(";"))
+        Else
+            lines.Add(appName)
+        End If
+        IO.File.WriteAllLines(appListPath, lines)
+    End Sub
 
 End Class

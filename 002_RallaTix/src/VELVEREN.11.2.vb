@@ -73,7 +73,14 @@ Partial Public Class VELVEREN
                 If updater.CancellationPending = False Then
                     Try
                         ' Report Progress 16 = Program Installing
-                        If Me.Chk_Options_DisableSilentInstallOfApps.Checked = True Then
+                        ' The app's own menu can disable its silent install: Manual_Install_<check box name> "1".
+                        Dim ManualInstall As Boolean = False
+                        For Each GroupBox As Control In FlowLayoutPanel_AppsMain.Controls
+                            For Each App As Control In GroupBox.Controls
+                                If TypeOf App Is CheckBox AndAlso App.Text = AppName AndAlso Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\RallaTix\Options")?.GetValue("Manual_Install_" & App.Name) = "1" Then ManualInstall = True
+                            Next
+                        Next
+                        If Me.Chk_Options_DisableSilentInstallOfApps.Checked = True Or ManualInstall = True Then
                             updater.ReportProgress(CInt("16"), "Installing " & AppName & " Manually")
                             ProcessSwitch = ""
                         Else

@@ -258,7 +258,7 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("Skip_Chk_GOMPlayer") = "1" Then
                     Chk_GOMPlayer.Tag = "DisableAppScan"
                 End If
-                If RegistryOptionsPath.GetValue("Skip_Chk_AppleiTunes") = "1" Then
+                If RegistryOptionsPath.GetValue("Skip_Chk_iTunes") = "1" Then
                     Chk_iTunes.Tag = "DisableAppScan"
                 End If
                 If RegistryOptionsPath.GetValue("Skip_Chk_jetAudioBasic") = "1" Then
@@ -336,7 +336,7 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("Skip_Chk_CCleaner") = "1" Then
                     Chk_CCleaner.Tag = "DisableAppScan"
                 End If
-                If RegistryOptionsPath.GetValue("Skip_Chk_ClassicShell") = "1" Then
+                If RegistryOptionsPath.GetValue("Skip_Chk_OpenShell") = "1" Then
                     Chk_OpenShell.Tag = "DisableAppScan"
                 End If
                 If RegistryOptionsPath.GetValue("Skip_Chk_CopyHandler") = "1" Then
@@ -609,7 +609,7 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("Skip_Chk_Pidgin") = "1" Then
                     Chk_Pidgin.Tag = "DisableAppScan"
                 End If
-                If RegistryOptionsPath.GetValue("Skip_Chk_Skype") = "1" Then
+                If RegistryOptionsPath.GetValue("Skip_Chk_MSSkype") = "1" Then
                     Chk_MSSkype.Tag = "DisableAppScan"
                 End If
                 If RegistryOptionsPath.GetValue("Skip_Chk_TeamSpeak") = "1" Then
@@ -672,7 +672,7 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("Skip_Chk_VisualStudioCode") = "1" Then
                     Chk_VisualStudioCode.Tag = "DisableAppScan"
                 End If
-                If RegistryOptionsPath.GetValue("Skip_chk_WinDirStat") = "1" Then
+                If RegistryOptionsPath.GetValue("Skip_Chk_WinDirStat") = "1" Then
                     Chk_WinDirStat.Tag = "DisableAppScan"
                 End If
                 If RegistryOptionsPath.GetValue("Skip_Chk_WinSCP") = "1" Then
@@ -681,10 +681,10 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("Skip_Chk_Wireshark") = "1" Then
                     Chk_Wireshark.Tag = "DisableAppScan"
                 End If
-                If RegistryOptionsPath.GetValue("Skip_Chk_Redist2017x86") = "1" Then
+                If RegistryOptionsPath.GetValue("Skip_Chk_Redist2022x86") = "1" Then
                     Chk_Redist2022x86.Tag = "DisableAppScan"
                 End If
-                If RegistryOptionsPath.GetValue("Skip_Chk_Redist2017x64") = "1" Then
+                If RegistryOptionsPath.GetValue("Skip_Chk_Redist2022x64") = "1" Then
                     Chk_Redist2022x64.Tag = "DisableAppScan"
                 End If
                 If RegistryOptionsPath.GetValue("Skip_Chk_GoogleDrive") = "1" Then
@@ -798,7 +798,7 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("Skip_Chk_NvidiaPhysX") = "1" Then
                     Chk_NvidiaPhysX.Tag = "DisableAppScan"
                 End If
-                If RegistryOptionsPath.GetValue("Skip_Chk_Orgin") = "1" Then
+                If RegistryOptionsPath.GetValue("Skip_Chk_EAApp") = "1" Then
                     Chk_EAApp.Tag = "DisableAppScan"
                 End If
                 If RegistryOptionsPath.GetValue("Skip_Chk_Steam") = "1" Then
@@ -918,7 +918,7 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_GOMPlayer") = "1" Then
                     Chk_GOMPlayer.Tag = "DisableAutoAppCheck"
                 End If
-                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_AppleiTunes") = "1" Then
+                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_iTunes") = "1" Then
                     Chk_iTunes.Tag = "DisableAutoAppCheck"
                 End If
                 If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_jetAudioBasic") = "1" Then
@@ -996,7 +996,7 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_CCleaner") = "1" Then
                     Chk_CCleaner.Tag = "DisableAutoAppCheck"
                 End If
-                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_ClassicShell") = "1" Then
+                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_OpenShell") = "1" Then
                     Chk_OpenShell.Tag = "DisableAutoAppCheck"
                 End If
                 If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_CopyHandler") = "1" Then
@@ -1269,7 +1269,7 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_Pidgin") = "1" Then
                     Chk_Pidgin.Tag = "DisableAutoAppCheck"
                 End If
-                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_Skype") = "1" Then
+                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_MSSkype") = "1" Then
                     Chk_MSSkype.Tag = "DisableAutoAppCheck"
                 End If
                 If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_TeamSpeak") = "1" Then
@@ -1332,7 +1332,7 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_VisualStudioCode") = "1" Then
                     Chk_VisualStudioCode.Tag = "DisableAutoAppCheck"
                 End If
-                If RegistryOptionsPath.GetValue("DisableAutoCheck_chk_WinDirStat") = "1" Then
+                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_WinDirStat") = "1" Then
                     Chk_WinDirStat.Tag = "DisableAutoAppCheck"
                 End If
                 If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_WinSCP") = "1" Then
@@ -1341,10 +1341,10 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_Wireshark") = "1" Then
                     Chk_Wireshark.Tag = "DisableAutoAppCheck"
                 End If
-                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_Redist2017x86") = "1" Then
+                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_Redist2022x86") = "1" Then
                     Chk_Redist2022x86.Tag = "DisableAutoAppCheck"
                 End If
-                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_Redist2017x64") = "1" Then
+                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_Redist2022x64") = "1" Then
                     Chk_Redist2022x64.Tag = "DisableAutoAppCheck"
                 End If
                 If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_GoogleDrive") = "1" Then
@@ -1458,7 +1458,7 @@ Partial Public Class VELVEREN
                 If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_NvidiaPhysX") = "1" Then
                     Chk_NvidiaPhysX.Tag = "DisableAutoAppCheck"
                 End If
-                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_Orgin") = "1" Then
+                If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_EAApp") = "1" Then
                     Chk_EAApp.Tag = "DisableAutoAppCheck"
                 End If
                 If RegistryOptionsPath.GetValue("DisableAutoCheck_Chk_Steam") = "1" Then

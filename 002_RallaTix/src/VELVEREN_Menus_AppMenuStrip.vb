@@ -2,11 +2,9 @@ Partial Public Class VELVEREN
     Inherits Form
 
     ''' <summary>
-    ''' Opens the website of the program whose check box the context menu was opened over. The
-    ''' Sub has no Handles clause, so it runs only where it is attached to the menu entry with
-    ''' AddHandler.
+    ''' Opens the website of the program whose check box the context menu was opened over.
     ''' </summary>
-    Private Sub toolstrip_openappwebsite_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub toolstrip_openappwebsite_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStrip_OpenAppWebsite.Click
         ' SourceControl is the control the menu was opened on. DirectCast throws
         ' InvalidCastException if that control is not a CheckBox. If SourceControl is Nothing,
         ' app is Nothing and the first Name read below throws NullReferenceException.
