@@ -707,11 +707,10 @@ Partial Public Class VELVEREN
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHKBTN.Click
-        TabControl1.SelectedIndex = 0
         AppsHKCU = 0
         AppsHKLM = 0
         ChromeOutput = False
-        If updater.IsBusy = True Or Winupdate.IsBusy = True Then
+        If updater.IsBusy = True Then
             MsgBox("Please wait until updates are complete to Re-Check", MsgBoxStyle.Information, "Please Wait")
         Else
             For Each P As Control In FlowLayoutPanel_AppsMain.Controls
