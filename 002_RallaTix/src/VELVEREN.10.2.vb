@@ -714,7 +714,7 @@ Partial Public Class VELVEREN
         If updater.IsBusy = True Then
             MsgBox("Please wait until updates are complete to Re-Check", MsgBoxStyle.Information, "Please Wait")
         Else
-            For Each P As Control In FlowLayoutPanel_AppsMain.Controls
+            For Each P As Control In Panel_MainApps.Controls
                 If TypeOf P Is CheckBox Then
                     ' Every box is reset to Black before check(False) recolors it. The Black
                     ' filter in the Check All handlers and the DarkGreen filter in select-all
