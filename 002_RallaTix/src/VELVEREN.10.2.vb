@@ -399,20 +399,20 @@ Partial Public Class VELVEREN
     End Sub
 
     'Starts the download/install class
-    Public Sub Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BTN.Click
+    Public Sub Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnPerformUpdates.Click
 
         ' This is left False so appended log text keeps scrolling into view while the box does not
         ' have focus. The re-check sets it back to True.
         RTB.HideSelection = False
 
-        TabControl1.SelectedIndex = 0
+        PictureBox17_MouseEnter(Label_Apps, EventArgs.Empty)
 
         ' This runs before the worker starts, so with the tray option on, the form stays hidden
         ' for the whole update.
         SysTraySubUpdate()
-        ' Hiding BTN keeps a second run from being started while updater is busy. The navigation
+        ' Hiding the button keeps a second run from being started while updater is busy. The navigation
         ' handlers show it again only when both workers are idle.
-        BTN.Hide()
+        BtnPerformUpdates.Hide()
         CHKBTN.Hide()
         CLOSEBTN.Show()
 
@@ -422,8 +422,6 @@ Partial Public Class VELVEREN
         progressbartimer.Interval = 500
 
         updateprogressbar.Show()
-
-        Loading.Visible = True
 
         updater.RunWorkerAsync()
 

@@ -59,7 +59,7 @@ Partial Public Class VELVEREN
                     Dim Psize As String
                     Psize = " (" & Math.Round(filesize / 1048576, 2) & " MB)"
                     updater.ReportProgress(CInt("30"), "Downloading " & AppName & Psize)
-                    My.Computer.Network.DownloadFile(Download, path & "\" & LocalFile, "", "", False, 5000, True)
+                    My.Computer.Network.DownloadFile(Download, DownloadPath & "\" & LocalFile, "", "", False, 5000, True)
                     ' Report Progress 16 = Program Downloaded
                     updater.ReportProgress(CInt("16"), "" & AppName & " Downloaded Successfully")
 
@@ -81,9 +81,9 @@ Partial Public Class VELVEREN
                         End If
 
                         If MSI = True Then
-                            ProcessSwitch = " /i """ & path & "\" & LocalFile & """ " & ProcessSwitch
+                            ProcessSwitch = " /i """ & DownloadPath & "\" & LocalFile & """ " & ProcessSwitch
                         Else
-                            ProcessPath = path & "\" & LocalFile
+                            ProcessPath = DownloadPath & "\" & LocalFile
                         End If
 
                         Dim proc As New ProcessStartInfo
@@ -119,7 +119,7 @@ Partial Public Class VELVEREN
 
                     Catch installfailed As Exception
                         ' Report Progress 16 = Failed To Install
-                        updater.ReportProgress(CInt("16"), "" & AppName & " Failed to start installation of " & path & "\" & LocalFile)
+                        updater.ReportProgress(CInt("16"), "" & AppName & " Failed to start installation of " & DownloadPath & "\" & LocalFile)
                         Variables.DidUpdateFail = 1
                         Variables.ExitCode = "Failed To Start Install"
                         Exit Sub
@@ -155,6 +155,52 @@ Partial Public Class VELVEREN
 
         End If
         check(True)
+    End Sub
+
+    ''' <summary>
+    ''' Adds a ticked app to the apps of this update run; the seven strings are those of
+    ''' InstallationInfo.
+    ''' </summary>
+    Public Sub EnrollAppForInstallation(ByVal AppCheckBoxName As String, ByVal ProcessSwitch As String, ByVal AppName As String, ByVal Download As String, ByVal LocalFile As String, ByVal Shortcut As String, ByVal Process As String)
+        _installationInfoCollection.Add(New InstallationInfo(AppCheckBoxName, ProcessSwitch, AppName, Download, LocalFile, Shortcut, Process))
+    End Sub
+
+    ''' <summary>
+    ''' Runs each enrolled app through InstallSub in the list's order; an .msi goes through
+    ''' msiexec. An app set to install manually (Manual_Install_ plus its check box name, set from
+    ''' the app menu) gets no silent switch.
+    ''' </summary>
+    Friend Sub PerformInstallations(ByVal Installations As List(Of InstallationInfo))
+        Dim RegistryOptionsPath As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\RallaTix\Options", False)
+        For Each Installation As InstallationInfo In Installations
+            Dim ProcessSwitch As String = Installation.ProcessSwitch
+            If RegistryOptionsPath IsNot Nothing AndAlso RegistryOptionsPath.GetValue("Manual_Install_" & Installation.AppCheckBoxName) = "1" Then ProcessSwitch = ""
+            InstallSub(winRoot & "msiexec.exe", ProcessSwitch, Installation.AppName, Installation.Download, Installation.LocalFile.ToUpper.EndsWith(".MSI"), Installation.LocalFile, False, Installation.Shortcut, Installation.Process)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Downloads a portable app into the portable-app folder and records its version under
+    ''' RallaTixPortableApps\AppName (the key DeletePortableAppKey deletes).
+    ''' </summary>
+    Public Sub PortableAppSub(ByVal AppName As String, ByVal Version As String, ByVal Download As String, ByVal LocalFile As String, ByVal PortablePath As String)
+        If updater.CancellationPending = True Then
+            updater.ReportProgress(CInt("16"), "Skipping " & AppName & " since update process is cancelling")
+            Exit Sub
+        End If
+        Try
+            updater.ReportProgress(CInt("30"), "Downloading " & AppName & " " & Version)
+            If Variables.DebugMode Then updater.ReportProgress(CInt("30"), "DEBUG: URL " & Download)
+            My.Computer.Network.DownloadFile(Download, PortablePath & "\" & LocalFile, "", "", False, 5000, True)
+            Using PortableAppKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\RallaTixPortableApps\" & AppName)
+                PortableAppKey.SetValue("Version", Version)
+            End Using
+            updater.ReportProgress(CInt("16"), Translate("PortableDownloadSuccessfully") & ": " & AppName & " " & Version)
+        Catch failed As Exception
+            updater.ReportProgress(CInt("16"), AppName & " Download Failed")
+            Variables.DidUpdateFail = 1
+            Variables.ExitCode = "Download Failed"
+        End Try
     End Sub
 
     Public Sub check(ByVal NoTextOutput As Boolean)

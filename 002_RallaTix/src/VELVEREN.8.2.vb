@@ -6,7 +6,7 @@ Partial Public Class VELVEREN
     Inherits System.Windows.Forms.Form
 
     Private Sub updater_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles updater.RunWorkerCompleted
-        BTN.Show()
+        BtnPerformUpdates.Show()
         CHKBTN.Show()
         updateprogressbar.Hide()
         progressbartimer.Stop()
@@ -23,7 +23,7 @@ Partial Public Class VELVEREN
             End If
         End If
 
-        If Command().ToString.Contains("/update") Or (AutoRunWindowsUpdates.Checked = True) Then
+        If Command().ToString.Contains("/update") Then
             CLOSEBTN.Show()
             RTB.ResetText()
             progressbartimer.Start()
@@ -31,20 +31,11 @@ Partial Public Class VELVEREN
             updateprogressbar.Show()
             Winupdate.RunWorkerAsync()
         Else
-            If CHK_Shutdown.Checked = True Then
-                startprocess(winRoot & "\shutdown.exe", "-s -t 30", False, True)
-                End
-            End If
-            If CHK_Restart.Checked = True Then
-                startprocess(winRoot & "\shutdown.exe", "-r -t 30", False, True)
-                End
-            End If
             If runsilently = 1 Then
                 Thread.Sleep(60000)
                 End
             End If
         End If
-        Loading.Visible = False
         UpdateBtnImage.Show()
         CLOSEBTN.Text = "Cancel Updater..."
     End Sub

@@ -26,10 +26,10 @@ Partial Public Class VELVEREN
     ''' </summary>
     Private TempFolder As String
     ''' <summary>
-    ''' Nothing until a List is created and assigned. Calling Add or Count, or running For Each over
-    ''' it, before then throws NullReferenceException.
+    ''' The apps enrolled for one update run (EnrollAppForInstallation); updater_DoWork clears it
+    ''' before each run.
     ''' </summary>
-    Private _installationInfoCollection As List(Of InstallationInfo)
+    Private _installationInfoCollection As New List(Of InstallationInfo)
     Private _LocalMachineInfo As CurrentMachineInfo
 
     'Required by the Windows Form Designer
