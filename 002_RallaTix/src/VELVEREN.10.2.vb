@@ -705,7 +705,7 @@ Partial Public Class VELVEREN
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHKBTN.Click
-        PictureBox17_MouseEnter(Label_Apps, EventArgs.Empty)
+        TabControl1.SelectedIndex = 0
         AppsHKCU = 0
         AppsHKLM = 0
         ChromeOutput = False
