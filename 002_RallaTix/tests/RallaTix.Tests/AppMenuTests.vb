@@ -55,7 +55,7 @@ Public Class AppMenuTests
     <Fact>
     Public Sub DisabledScanningLeavesAppUnjudgedAfterRescanAndNextStart()
         Using form As VELVEREN = OpenMainForm()
-            Assert.Equal(Drawing.Color.Red, form.Chk_WinSCP.ForeColor)
+            Assert.Equal(RallaTix.Variables.OutdatedColor, form.Chk_WinSCP.ForeColor)
             UseItem(form, form.Chk_WinSCP, form.ToolStrip_DisableScanningPerApp)
             Assert.Equal("1", Registry.LocalMachine.OpenSubKey(Options).GetValue("Skip_Chk_WinSCP"))
             Click(form.CHKBTN)
@@ -70,7 +70,7 @@ Public Class AppMenuTests
             Assert.Equal("0", Registry.LocalMachine.OpenSubKey(Options).GetValue("Skip_Chk_WinSCP"))
         End Using
         Using form As VELVEREN = OpenMainForm()
-            Assert.Equal(Drawing.Color.Red, form.Chk_WinSCP.ForeColor)
+            Assert.Equal(RallaTix.Variables.OutdatedColor, form.Chk_WinSCP.ForeColor)
         End Using
     End Sub
 

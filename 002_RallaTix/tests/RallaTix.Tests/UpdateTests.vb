@@ -72,8 +72,8 @@ Public Class UpdateTests
             Assert.Contains(form.Chk_VLCPlayer.Text & ".exe /S", log)
             Assert.Contains("Failed to verify file Size from URL", form.RTB.Text)
             Assert.Contains("Install Complete Exit Code 0", form.RTB.Text)
-            Assert.Equal(Drawing.Color.DarkGreen, form.Chk_GoogleChrome.ForeColor)
-            Assert.Equal(Drawing.Color.DarkGreen, form.Chk_VLCPlayer.ForeColor)
+            Assert.Equal(RallaTix.Variables.UpdatedColor, form.Chk_GoogleChrome.ForeColor)
+            Assert.Equal(RallaTix.Variables.UpdatedColor, form.Chk_VLCPlayer.ForeColor)
             Assert.True(form.BtnPerformUpdates.Visible)
         End Using
     End Sub
