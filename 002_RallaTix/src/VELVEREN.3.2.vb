@@ -85,6 +85,7 @@ Partial Public Class VELVEREN
         check(False)
         FirstCheck = False
         AutoCheckApps()
+        ComplianceIcon()
         updater.ReportProgress(12, Environment.NewLine & Environment.NewLine & "Green = Updated Application Installed")
         updater.ReportProgress(12, "Red = Outdated Application Installed")
         updater.ReportProgress(12, "Black = Application Not Installed")
@@ -97,19 +98,18 @@ Partial Public Class VELVEREN
             Dim PrimaryScreenHeight As Integer = Screen.PrimaryScreen.WorkingArea.Height - 515
             With Me
                 .Location = New Point(PrimaryScreenWidth, PrimaryScreenHeight)
-                BtnPerformUpdates.PerformClick()
+                Button_Click(BtnPerformUpdates, EventArgs.Empty)
             End With
         End If
         ' This matches any argument text containing "/S", in any case.
         If Command().ToUpper.ToString.Contains("/S") Then
             WindowState = FormWindowState.Minimized
-            ShowInTaskbar = False
             autoupdateswitch = 1
             runsilently = 1
-            BtnPerformUpdates.PerformClick()
+            Button_Click(BtnPerformUpdates, EventArgs.Empty)
         End If
-        ' /UPDATE is honoured only when neither /AUTO nor /S is given. In that case it starts the
-        ' Windows update worker with the progress timer.
+        ' /UPDATE is honoured only when neither /AUTO nor /S is given. In that case it shows the
+        ' progress; the Windows update worker it started belongs to the other version.
         If Command().ToUpper.ToString.Contains("/AUTO") Or Command().ToUpper.ToString.Contains("/S") Then
             runsilently = 1
         ElseIf Command().ToUpper.ToUpper.Contains("/UPDATE") Then
@@ -118,7 +118,6 @@ Partial Public Class VELVEREN
             progressbartimer.Interval = 500
             RTB.ResetText()
             updateprogressbar.Show()
-            Winupdate.RunWorkerAsync()
         End If
 
     End Sub

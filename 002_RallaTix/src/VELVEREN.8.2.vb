@@ -29,7 +29,6 @@ Partial Public Class VELVEREN
             progressbartimer.Start()
             progressbartimer.Interval = 500
             updateprogressbar.Show()
-            Winupdate.RunWorkerAsync()
         Else
             If runsilently = 1 Then
                 Thread.Sleep(60000)
