@@ -12,11 +12,11 @@ Partial Public Class VELVEREN
         progressbartimer.Stop()
         CLOSEBTN.Hide()
         If DisableLogs = False Then
-            If String.IsNullOrEmpty(LogSavePath) = False Then
+            If String.IsNullOrEmpty(RallaTixLogFolder) = False Then
                 Dim dirExists As Boolean
-                dirExists = My.Computer.FileSystem.DirectoryExists(LogSavePath)
+                dirExists = My.Computer.FileSystem.DirectoryExists(RallaTixLogFolder)
                 If dirExists = True Then
-                    My.Computer.FileSystem.WriteAllText(LogSavePath & "\" & My.Computer.Name & ".rtf", RTB.Text, True)
+                    My.Computer.FileSystem.WriteAllText(RallaTixLogFolder & "\" & My.Computer.Name & ".rtf", RTB.Text, True)
                 End If
             Else
                 My.Computer.FileSystem.WriteAllText("C:\" & My.Computer.Name & ".rtf", RTB.Text, True)
