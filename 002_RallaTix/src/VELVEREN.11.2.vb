@@ -161,7 +161,8 @@ Partial Public Class VELVEREN
             updater.ReportProgress(CInt("16"), "Skipping " & AppName & " since update process is cancelling")
 
         End If
-        check(True)
+        ' The rescan paints the boxes and writes the log box, which belong to the window's thread.
+        Invoke(Sub() check(True))
     End Sub
 
     ''' <summary>

@@ -24,7 +24,7 @@ Module Installer
         Dim bytes As Byte() = IO.File.ReadAllBytes(self)
         Dim tailLength As Integer = Math.Min(4096, bytes.Length)
         Dim tail As String = Text.Encoding.UTF8.GetString(bytes, bytes.Length - tailLength, tailLength)
-        Dim start As Integer = tail.LastIndexOf(Marker)
+        Dim start As Integer = tail.LastIndexOf(Marker, StringComparison.Ordinal)
         If start < 0 Then Return 1
         Dim package As String() = tail.Substring(start + Marker.Length).Trim().Split(vbTab(0))
         Dim name As String = package(0)

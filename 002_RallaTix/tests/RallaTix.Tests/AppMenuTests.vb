@@ -32,6 +32,7 @@ Public Class AppMenuTests
             Next
         End Using
         If iniBefore Is Nothing Then IO.File.Delete(ini) Else IO.File.WriteAllLines(ini, iniBefore)
+        IO.File.Delete(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "system32", "msiexec.log"))
     End Sub
 
     ''' <summary>Right-clicks the box: it gets WM_CONTEXTMENU and opens its menu over itself.</summary>

@@ -42,6 +42,7 @@ Public Class UninstallerTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         form.Dispose()
+        IO.File.Delete(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "system32", "msiexec.log"))
         For i As Integer = made.Count - 1 To 0 Step -1
             Try
                 made(i).Item1.DeleteSubKey(made(i).Item2, False)

@@ -10,6 +10,7 @@ Public Class WindowTests
 
     Private Shared Function SettingsFiles() As String()
         Dim root As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        If Not IO.Directory.Exists(root) Then Return New String() {}
         Return IO.Directory.GetFiles(root, "user.config", IO.SearchOption.AllDirectories).Where(Function(f) f.Contains("RallaTix.Tests")).ToArray
     End Function
 
