@@ -29,10 +29,8 @@ Partial Public Class VELVEREN
         If app.Name = "Chk_Maxthon" Then Process.Start("http://www.maxthon.com/")
         If app.Name = "Chk_PaleMoon" Then Process.Start("http://www.palemoon.org/")
         If app.Name = "Chk_Opera" Then Process.Start("http://www.opera.com/computer")
-        If app.Name = "Chk_MozillaFirefox_x86" Then Process.Start("https://www.mozilla.org/en-US/firefox/new/")
-        If app.Name = "Chk_MozillaFirefox_x64" Then Process.Start("https://www.mozilla.org/en-US/firefox/new/")
-        If app.Name = "Chk_MozillaFirefoxESR_x86" Then Process.Start("https://www.mozilla.org/en-US/firefox/organizations/")
-        If app.Name = "Chk_MozillaFirefoxESR_x64" Then Process.Start("https://www.mozilla.org/en-US/firefox/organizations/")
+        If app.Name = "Chk_MozillaFirefox" Then Process.Start("https://www.mozilla.org/en-US/firefox/new/")
+        If app.Name = "Chk_MozillaFirefoxESR" Then Process.Start("https://www.mozilla.org/en-US/firefox/organizations/")
         If app.Name = "Chk_SMPlayer" Then Process.Start("http://www.smplayer.info/en/info")
         If app.Name = "Chk_AIMP" Then Process.Start("http://www.aimp.ru/")
         If app.Name = "Chk_StereoscopicPlayer" Then Process.Start("http://3dtv.at/Products/Player/Index_en.aspx")
@@ -106,14 +104,13 @@ Partial Public Class VELVEREN
         If app.Name = "Chk_CopyHandler" Then Process.Start("https://www.copyhandler.com/")
         If app.Name = "Chk_BOINC" Then Process.Start("http://boinc.berkeley.edu/index.php")
         If app.Name = "Chk_MultiCommander" Then Process.Start("http://multicommander.com/")
-        If app.Name = "Chk_ClassicShell" Then Process.Start("http://www.classicshell.net/")
+        If app.Name = "Chk_OpenShell" Then Process.Start("http://www.classicshell.net/")
         If app.Name = "Chk_CamStudio" Then Process.Start("https://sourceforge.net/projects/camstudio/")
         If app.Name = "Chk_NVDAScreenReader" Then Process.Start("https://www.nvaccess.org/")
         If app.Name = "Chk_OpenVPN" Then Process.Start("https://openvpn.net/")
         ' Names are compared with =, which under the default Option Compare Binary is
-        ' case-sensitive. The "CHk_" prefix here must match the control's Name exactly, so
-        ' renaming it on only one side breaks the link.
-        If app.Name = "CHk_CCleaner" Then Process.Start("https://www.ccleaner.com/ccleaner")
+        ' case-sensitive, so renaming a control on only one side breaks the link.
+        If app.Name = "Chk_CCleaner" Then Process.Start("https://www.ccleaner.com/ccleaner")
         If app.Name = "Chk_Everything" Then Process.Start("https://www.voidtools.com/")
         If app.Name = "Chk_DriverEasy" Then Process.Start("https://www.drivereasy.com/")
         If app.Name = "Chk_DriverBooster" Then Process.Start("https://www.iobit.com/en/driver-booster.php#none")
@@ -173,15 +170,11 @@ Partial Public Class VELVEREN
         If app.Name = "Chk_CMake" Then Process.Start("https://cmake.org/")
         If app.Name = "Chk_WinSCP" Then Process.Start("https://winscp.net/eng/index.php")
         If app.Name = "Chk_Codeblocks" Then Process.Start("http://www.codeblocks.org/")
-        ' Lower-case "chk_" prefix. The case-sensitive comparison needs it to match the
-        ' control's Name exactly.
-        If app.Name = "chk_WinDirStat" Then Process.Start("https://windirstat.net/index.html")
+        If app.Name = "Chk_WinDirStat" Then Process.Start("https://windirstat.net/index.html")
         If app.Name = "Chk_CoreFTP" Then Process.Start("http://www.coreftp.com/")
         If app.Name = "Chk_TortoiseSVN" Then Process.Start("https://tortoisesvn.net/")
         If app.Name = "Chk_EditPadLite" Then Process.Start("http://www.editpadlite.com/index.html")
-        ' The "CHk_" prefix and the spelling must match the control's Name exactly, or this
-        ' entry never fires.
-        If app.Name = "CHk_SanBoxie" Then Process.Start("https://www.sandboxie.com/")
+        If app.Name = "Chk_SanBoxie" Then Process.Start("https://www.sandboxie.com/")
         If app.Name = "Chk_FileZilla" Then Process.Start("https://filezilla-project.org/")
         If app.Name = "Chk_RStudio" Then Process.Start("https://www.rstudio.com/")
         If app.Name = "Chk_Frhed" Then Process.Start("http://frhed.sourceforge.net")
@@ -191,8 +184,8 @@ Partial Public Class VELVEREN
         If app.Name = "chk_NoteTabLight" Then Process.Start("https://www.notetab.com/notetab-light")
         If app.Name = "Chk_NotePad" Then Process.Start("https://notepad-plus-plus.org/")
         If app.Name = "Chk_VisualStudioCode" Then Process.Start("https://code.visualstudio.com/")
-        If app.Name = "Chk_Redist2017x86" Then Process.Start("https://docs.microsoft.com/en-us/cpp/")
-        If app.Name = "Chk_Redist2017x64" Then Process.Start("https://docs.microsoft.com/en-us/cpp/")
+        If app.Name = "Chk_Redist2022x86" Then Process.Start("https://docs.microsoft.com/en-us/cpp/")
+        If app.Name = "Chk_Redist2022x64" Then Process.Start("https://docs.microsoft.com/en-us/cpp/")
         If app.Name = "Chk_GoogleDrive" Then Process.Start("https://www.google.com/drive/download/backup-and-sync/")
         If app.Name = "Chk_Dropbox" Then Process.Start("https://www.dropbox.com/")
         ' The query is already percent-encoded and goes to the shell as written. Decoding it
@@ -234,7 +227,7 @@ Partial Public Class VELVEREN
         If app.Name = "Chk_Uplay" Then Process.Start("https://uplay.ubi.com/")
         If app.Name = "Chk_NvidiaPhysX" Then Process.Start("https://www.geforce.com/hardware/technology/physx")
         If app.Name = "Chk_Steam" Then Process.Start("http://store.steampowered.com/")
-        If app.Name = "Chk_Orgin" Then Process.Start("https://www.origin.com/usa/en-us/")
+        If app.Name = "Chk_EAApp" Then Process.Start("https://www.origin.com/usa/en-us/")
         If app.Name = "Chk_AdvancedUninstallerPRO" Then Process.Start("http://www.advanceduninstaller.com/")
         If app.Name = "Chk_AnyDesk" Then Process.Start("https://anydesk.com/remote-desktop")
         If app.Name = "Chk_AuslogicsDiskDefrag" Then Process.Start("https://www.auslogics.com/en/software/disk-defrag/")
@@ -262,8 +255,8 @@ Partial Public Class VELVEREN
         ' same page. Each name needs its own line.
         If app.Name = "Chk_PortableRogueKillerx86" Then Process.Start("https://www.adlice.com/download/roguekiller/")
         If app.Name = "Chk_PortableRogueKillerx64" Then Process.Start("https://www.adlice.com/download/roguekiller/")
-        If app.Name = "Chk_PortableTDSSKiller" Then Process.Start("https://support.kaspersky.com/viruses/disinfection/5350")
-        ' A separate control from CHk_CCleaner that opens the same page. Both lines are
+        If app.Name = "Chk_PortableKasperskyTDSSKiller" Then Process.Start("https://support.kaspersky.com/viruses/disinfection/5350")
+        ' A separate control from Chk_CCleaner that opens the same page. Both lines are
         ' needed, and an address change has to be made in both.
         If app.Name = "Chk_PortableCCleaner" Then Process.Start("https://www.ccleaner.com/ccleaner")
         If app.Name = "Chk_PortableRufus" Then Process.Start("https://rufus.akeo.ie/")
@@ -288,7 +281,7 @@ Partial Public Class VELVEREN
         If app.Name = "Chk_PortableDShutdown" Then Process.Start("http://dimio.altervista.org/eng/#DSHUTDOWN")
         If app.Name = "Chk_PortableDDU" Then Process.Start("https://www.wagnardsoft.com/")
         If app.Name = "Chk_PortableDOSBox" Then Process.Start("https://www.dosbox.com/")
-        If app.Name = "Chk_PortableAnyDesk" Then Process.Start("https://anydesk.com/remote-desktop/")
+        If app.Name = "Chk_PortableAnyDeskPortable" Then Process.Start("https://anydesk.com/remote-desktop/")
         If app.Name = "Chk_PortableAeroAdmin" Then Process.Start("http://www.aeroadmin.com/en/index.html")
         If app.Name = "Chk_PortableBitdefenderUSB" Then Process.Start("https://labs.bitdefender.com/2011/03/bitdefender-usb-immunizer/")
     End Sub
