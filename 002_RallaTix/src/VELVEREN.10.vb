@@ -435,9 +435,9 @@ Partial Public Class VELVEREN
         If File.Exists(appListPath) Then
             Dim lines As String() = IO.File.ReadAllLines(appListPath)
             For y As Integer = 0 To lines.Length - 1
-                ' The match is a case-insensitive substring test on the control name. Any line
-                ' containing ";" anywhere is ignored.
-                If lines(y).ToUpper().Contains(appNameToCheck.ToUpper) And Not lines(y).Contains(";") Then
+                ' A line matches when it is the control name as a whole (trimmed, in any case), as
+                ' AutoCheckApps reads it. Any line containing ";" anywhere is ignored.
+                If lines(y).Trim.ToUpper() = appNameToCheck.ToUpper And Not lines(y).Contains(";") Then
                     found = True
                 End If
             Next
@@ -464,9 +464,11 @@ Partial Public Class VELVEREN
         If AppMenuStip.SourceControl.Name = Chk_Audacity.Name Then UninstallApp(AudacityName)
         If AppMenuStip.SourceControl.Name = Chk_autohotkey.Name Then UninstallApp(AutoHotkeyName)
         If AppMenuStip.SourceControl.Name = Chk_AVG.Name Then UninstallApp(AVGName)
+        If AppMenuStip.SourceControl.Name = Chk_CCleaner.Name Then UninstallApp(CCleanerName)
         If AppMenuStip.SourceControl.Name = Chk_CDBurnerXP.Name Then UninstallApp(CDBurnerXPName)
         If AppMenuStip.SourceControl.Name = Chk_CoreFTP.Name Then UninstallApp(CoreFTPName)
         If AppMenuStip.SourceControl.Name = Chk_CPUZ.Name Then UninstallApp(CPUZName)
+        If AppMenuStip.SourceControl.Name = Chk_CPUIDHWMonitor.Name Then UninstallApp(HWMonitorName)
         If AppMenuStip.SourceControl.Name = Chk_DavMail.Name Then UninstallApp(DavMailName)
         If AppMenuStip.SourceControl.Name = Chk_DriverBooster.Name Then UninstallApp(DriverBootserName)
         If AppMenuStip.SourceControl.Name = Chk_EditPadLite.Name Then UninstallApp(EditPadLiteName)
@@ -516,6 +518,7 @@ Partial Public Class VELVEREN
         If AppMenuStip.SourceControl.Name = Chk_QBTorrent.Name Then UninstallApp(qBittorrentName)
         If AppMenuStip.SourceControl.Name = Chk_Revo.Name Then UninstallApp(RevoName)
         If AppMenuStip.SourceControl.Name = Chk_SamsungKies.Name Then UninstallApp(SamsungKies3Name)
+        If AppMenuStip.SourceControl.Name = Chk_SanBoxie.Name Then UninstallApp(SandboxieName)
         If AppMenuStip.SourceControl.Name = Chk_MSSkype.Name Then UninstallApp(SkypeName)
         If AppMenuStip.SourceControl.Name = Chk_SMPlayer.Name Then UninstallApp(SMPlayerName)
         If AppMenuStip.SourceControl.Name = Chk_SonyPC.Name Then UninstallApp(SonyPCName)
@@ -603,7 +606,7 @@ Partial Public Class VELVEREN
         Dim lines As New List(Of String)
         If File.Exists(appListPath) Then lines.AddRange(IO.File.ReadAllLines(appListPath))
         If ToolStripmenu_AddToAutoCheckBase.Text = Translate("ToolStrip_RemoveFromAutoInstall") Then
-            lines.RemoveAll(Function(line) line.ToUpper().Contains(appName.ToUpper) And Not line.Contains(";"))
+            lines.RemoveAll(Function(line) line.Trim.ToUpper() = appName.ToUpper And Not line.Contains(";"))
         Else
             lines.Add(appName)
         End If

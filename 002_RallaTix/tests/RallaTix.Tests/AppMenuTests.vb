@@ -115,16 +115,27 @@ Public Class AppMenuTests
     End Sub
 
     <Fact>
+    Public Sub AutoInstallOfFirefoxLeavesFirefoxESRLineAlone()
+        IO.File.WriteAllLines(ini, {"Chk_MozillaFirefoxESR"})
+        Using form As VELVEREN = OpenMainForm()
+            UseItem(form, form.Chk_MozillaFirefox, form.ToolStripmenu_AddToAutoCheckBase)
+            Assert.Equal({"Chk_MozillaFirefoxESR", "Chk_MozillaFirefox"}, IO.File.ReadAllLines(ini))
+            UseItem(form, form.Chk_MozillaFirefox, form.ToolStripmenu_AddToAutoCheckBase)
+        End Using
+        Assert.Equal({"Chk_MozillaFirefoxESR"}, IO.File.ReadAllLines(ini))
+    End Sub
+
+    <Fact>
     Public Sub UninstallRunsTheCommandOfTheAppsUninstallEntry()
         ' An entry of its own: msiexec removes it in another process.
         Using entry = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\{RTX-MENU-SCP}")
-            entry.SetValue("DisplayName", "Win SCP Menu Test")
+            entry.SetValue("DisplayName", "C Cleaner Menu Test")
             entry.SetValue("DisplayVersion", "1.0.0.0")
             entry.SetValue("UninstallString", "MsiExec.exe /I{RTX-MENU-SCP}")
         End Using
         Try
             Using form As VELVEREN = OpenMainForm()
-                RightClick(form.Chk_WinSCP)
+                RightClick(form.Chk_CCleaner)
                 Assert.True(form.ToolStrip_UninstallApp.Visible)
                 form.ToolStrip_UninstallApp.PerformClick()
             End Using
