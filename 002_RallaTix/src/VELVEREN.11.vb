@@ -218,7 +218,7 @@ Partial Public Class VELVEREN
         Process.Start("https://www.youtube.com/channel/UC0000000000000000000000")
     End Sub
 
-    Private Sub PictureBox1_Click_1(sender As Object, e As EventArgs) Handles PictureBox1.Click
+    Private Sub PictureBox1_Click_1(sender As Object, e As EventArgs) Handles PictureBox1.Click, Label_TechSupport.Click, PictureBox_TechSupport.Click
         'Shows updater website
         WebBrowser_RallaTix.AllowNavigation = True
         WebBrowser_RallaTix.Navigate("https://updater.example/forum/index.php")
