@@ -389,6 +389,7 @@ Partial Class VELVEREN
         Me.Chk_Unlocker_ICO.Name = "Chk_Unlocker_ICO"
         Me.Chk_Unlocker_ICO.TabStop = False
         resources.ApplyResources(Me.Chk_CPUIDHWMonitor, "Chk_CPUIDHWMonitor")
+        Me.Chk_CPUIDHWMonitor.ContextMenuStrip = Me.AppMenuStip
         Me.Chk_CPUIDHWMonitor.FlatAppearance.BorderSize = 0
         Me.Chk_CPUIDHWMonitor.ForeColor = System.Drawing.Color.Black
         Me.Chk_CPUIDHWMonitor.Name = "Chk_CPUIDHWMonitor"
