@@ -70,7 +70,9 @@ Partial Public Class VELVEREN
                     Exit Sub
 
                 End Try
-                If updater.CancellationPending = False Then
+                If Me.Chk_Options_DownloadOnlyMode.Checked = True Then
+                    updater.ReportProgress(CInt("16"), Translate("DownloadOnlyModeEnabledSkippingInstall"))
+                ElseIf updater.CancellationPending = False Then
                     Try
                         ' Report Progress 16 = Program Installing
                         ' The app's own menu can disable its silent install: Manual_Install_<check box name> "1".
