@@ -119,6 +119,8 @@ Partial Public Class VELVEREN
             RTB.ResetText()
             updateprogressbar.Show()
         End If
+        ' With no switch given, the option starts the run as /AUTO does.
+        If Chk_Options_AutoStartUpdateOnOpen.Checked = True And Command() = "" Then Button_Click(BtnPerformUpdates, EventArgs.Empty)
 
     End Sub
 End Class
