@@ -227,7 +227,7 @@ Partial Public Class VELVEREN
     ''' <summary>
     ''' Ticks each outdated app that RallaTix.ini lists for automatic install (a line holds the
     ''' check box's name; lines with ";" are comments) and unticks each app whose auto-update is
-    ''' disabled (Tag "DisableAutoAppCheck").
+    ''' disabled (Tag "DisableAutoAppCheck"), or every app when the option disables them all.
     ''' </summary>
     Sub AutoCheckApps()
         Dim appListPath As String = My.Application.Info.DirectoryPath & "\RallaTix.ini"
@@ -241,7 +241,7 @@ Partial Public Class VELVEREN
             For Each App As Control In GroupBox.Controls
                 If TypeOf App Is CheckBox Then
                     If App.ForeColor = OutdatedColor AndAlso lines.Contains(App.Name.ToUpper) Then DirectCast(App, CheckBox).Checked = True
-                    If App.Tag = "DisableAutoAppCheck" Then DirectCast(App, CheckBox).Checked = False
+                    If App.Tag = "DisableAutoAppCheck" Or Chk_Options_DisableAutoUpdatingAllApps.Checked Then DirectCast(App, CheckBox).Checked = False
                 End If
             Next
         Next
