@@ -182,6 +182,7 @@ Partial Public Class VELVEREN
                     RegKey.SetValue("DownloadPath", DownloadPath)
                     MsgBox(String.Format("{0} {1} {2}: {3}", Translate("Msg_DownloadPathSetTo"), DownloadPath, Translate("from"), PreviousDownloadPath), MsgBoxStyle.Information)
                     Chk_Options_DownloadPathChange.Text = String.Format("{0}: {1}", Translate("Cache"), DownloadPath)
+                    SetToolTips()
                 End If
             Else
                 ' A selection that does not exist leaves DownloadPath as it was and refreshes the
