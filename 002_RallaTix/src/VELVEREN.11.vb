@@ -65,6 +65,8 @@ Partial Public Class VELVEREN
                     End If
                     RallaTixLogFolder = FolderBrowser.SelectedPath
                     RegistrySubKey.SetValue("LogPath", RallaTixLogFolder)
+                    ' Ticked, the box keeps LogPath when the options are saved.
+                    Chk_Options_LogSaveFolder.Checked = True
                     MsgBox(String.Format("{0}: {1} {2}: {3}", Translate("Msg_LogPathSetTo"), RallaTixLogFolder, Translate("from"), OldLogPath), MsgBoxStyle.Information)
                     Chk_Options_LogSaveFolder.Text = "Path: " & RallaTixLogFolder
                     ' Only later log writes use the new file. An existing log is not moved, and
