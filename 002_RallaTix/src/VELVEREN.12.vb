@@ -94,13 +94,15 @@ Partial Public Class VELVEREN
             End If
             If Chk_Options_LogSaveFolder.Checked = False Then
                 Chk_Options_LogSaveFolder.Text = ".\RallaTix.log"
+                If Chk_Options_AppendComputerNameToLog.Checked = True Then Chk_Options_LogSaveFolder.Text = ".\RallaTix-" & My.Computer.Name.ToString & ".log"
             End If
             ' With the box cleared, the log goes back to the program's folder, as at a start
-            ' with no LogPath stored.
+            ' with no LogPath stored; its name carries the computer name when that option is ticked.
             If Chk_Options_LogSaveFolder.Checked = False Then
                 RallaTixLogFolder = My.Application.Info.DirectoryPath
-                RallaTixLogFile = RallaTixLogFolder & "\RallaTix.log"
             End If
+            RallaTixLogFile = RallaTixLogFolder & "\RallaTix.log"
+            If Chk_Options_AppendComputerNameToLog.Checked = True Then RallaTixLogFile = RallaTixLogFolder & "\RallaTix-" & My.Computer.Name.ToString & ".log"
             ' Close releases the handle and writes out the changes made above. It is reached only
             ' when the key was opened.
             myKey.Close()
@@ -129,6 +131,9 @@ Partial Public Class VELVEREN
             Registry.LocalMachine.CreateSubKey("SOFTWARE\RallaTix\Options").DeleteValue("DownloadPath", False)
             DownloadPath = Mid(System.Environment.GetFolderPath(Environment.SpecialFolder.System), 1, 3) + "RallaTixUpdates"
             Chk_Options_DownloadPathChange.Text = String.Format("{0}: {1}", Translate("Cache"), DownloadPath)
+        Else
+            ' The cache mode stays while its folder exists, and with it the installers it keeps.
+            Chk_Options_DontDeleteAppInstallers.Checked = True
         End If
         FirstOptionsCheck = False
         CombinedOptions(sender, e)
