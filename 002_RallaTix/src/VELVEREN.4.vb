@@ -70,6 +70,14 @@ Partial Public Class VELVEREN
                     End If
 
                 Next
+                'the values the program reads, for the boxes the ini ticked (the registry read below only adds to them)
+                If Chk_Options_DisableLogFile.Checked = True Then DisableLogs = True
+                If Chk_Options_DontDeleteAppInstallers.Checked = True Then KeepContent = True
+                If Chk_Options_AutoCloseAppsBeforeUpdate.Checked = True Then KillPrograms = True
+                If Chk_Options_MinimizeToTrayWhenMinimized.Checked = True Then MinimizeToTray = True
+                If Chk_Options_MinimizeWhenPerformingUpdates.Checked = True Then MinimizeToTrayUpdates = True
+                If Chk_Options_CreateRestorePoint.Checked = True Then RestorePointCreate = True
+                If Chk_Options_DisableRallaTixSelfUpdater.Checked = True Then PMPCAUTOUPDATE = False
             End If
         Catch ex As Exception
         End Try
