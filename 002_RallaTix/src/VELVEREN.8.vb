@@ -18,6 +18,8 @@ Partial Public Class VELVEREN
             Try
                 If Not Task Is Nothing Then
                     LblNextRun.Text = [String].Format("{0} {1}", Translate("Msg_NextRun"), Task.NextRunTime)
+                    ' A disabled task has no next run.
+                    If Task.NextRunTime = Nothing Then LblNextRun.Text = [String].Format("{0} N/A", Translate("Msg_NextRun"))
                     ' Comparing a DateTime with Nothing tests for DateTime.MinValue.
                     If Task.LastRunTime = Nothing Then
                         LblLastRun.Text = Translate("Msg_LastRunNever")
@@ -77,36 +79,37 @@ Partial Public Class VELVEREN
                     If Task.Definition.Principal.UserId = "SYSTEM" Then RB_SYSTEM.Checked = True Else RB_USER.Checked = True
 
 
-                    ' The hour of the next run overrides the AM/PM choice taken from the trigger
-                    ' text above. It converts to a 12-hour clock: 0 shows as 12 AM, 12 as 12 PM,
+                    ' The hour saved as the trigger's start overrides the AM/PM choice taken from the
+                    ' trigger text above. It converts to a 12-hour clock: 0 shows as 12 AM, 12 as 12 PM,
                     ' 13 as 1 PM.
-                    If Task.NextRunTime.Hour <= 11 Then RB_AM.Checked = True
-                    If Task.NextRunTime.Hour = 0 Then ComboBox1.Text = 12
-                    If Task.NextRunTime.Hour = 1 Then ComboBox1.Text = 1
-                    If Task.NextRunTime.Hour = 2 Then ComboBox1.Text = 2
-                    If Task.NextRunTime.Hour = 3 Then ComboBox1.Text = 3
-                    If Task.NextRunTime.Hour = 4 Then ComboBox1.Text = 4
-                    If Task.NextRunTime.Hour = 5 Then ComboBox1.Text = 5
-                    If Task.NextRunTime.Hour = 6 Then ComboBox1.Text = 6
-                    If Task.NextRunTime.Hour = 7 Then ComboBox1.Text = 7
-                    If Task.NextRunTime.Hour = 8 Then ComboBox1.Text = 8
-                    If Task.NextRunTime.Hour = 9 Then ComboBox1.Text = 9
-                    If Task.NextRunTime.Hour = 10 Then ComboBox1.Text = 10
-                    If Task.NextRunTime.Hour = 11 Then ComboBox1.Text = 11
+                    Dim StartHour As Integer = Task.Definition.Triggers(0).StartBoundary.Hour
+                    If StartHour <= 11 Then RB_AM.Checked = True
+                    If StartHour = 0 Then ComboBox1.Text = 12
+                    If StartHour = 1 Then ComboBox1.Text = 1
+                    If StartHour = 2 Then ComboBox1.Text = 2
+                    If StartHour = 3 Then ComboBox1.Text = 3
+                    If StartHour = 4 Then ComboBox1.Text = 4
+                    If StartHour = 5 Then ComboBox1.Text = 5
+                    If StartHour = 6 Then ComboBox1.Text = 6
+                    If StartHour = 7 Then ComboBox1.Text = 7
+                    If StartHour = 8 Then ComboBox1.Text = 8
+                    If StartHour = 9 Then ComboBox1.Text = 9
+                    If StartHour = 10 Then ComboBox1.Text = 10
+                    If StartHour = 11 Then ComboBox1.Text = 11
 
-                    If Task.NextRunTime.Hour >= 12 Then RB_PM.Checked = True
-                    If Task.NextRunTime.Hour = 12 Then ComboBox1.Text = 12
-                    If Task.NextRunTime.Hour = 13 Then ComboBox1.Text = 1
-                    If Task.NextRunTime.Hour = 14 Then ComboBox1.Text = 2
-                    If Task.NextRunTime.Hour = 15 Then ComboBox1.Text = 3
-                    If Task.NextRunTime.Hour = 16 Then ComboBox1.Text = 4
-                    If Task.NextRunTime.Hour = 17 Then ComboBox1.Text = 5
-                    If Task.NextRunTime.Hour = 18 Then ComboBox1.Text = 6
-                    If Task.NextRunTime.Hour = 19 Then ComboBox1.Text = 7
-                    If Task.NextRunTime.Hour = 20 Then ComboBox1.Text = 8
-                    If Task.NextRunTime.Hour = 21 Then ComboBox1.Text = 9
-                    If Task.NextRunTime.Hour = 22 Then ComboBox1.Text = 10
-                    If Task.NextRunTime.Hour = 23 Then ComboBox1.Text = 11
+                    If StartHour >= 12 Then RB_PM.Checked = True
+                    If StartHour = 12 Then ComboBox1.Text = 12
+                    If StartHour = 13 Then ComboBox1.Text = 1
+                    If StartHour = 14 Then ComboBox1.Text = 2
+                    If StartHour = 15 Then ComboBox1.Text = 3
+                    If StartHour = 16 Then ComboBox1.Text = 4
+                    If StartHour = 17 Then ComboBox1.Text = 5
+                    If StartHour = 18 Then ComboBox1.Text = 6
+                    If StartHour = 19 Then ComboBox1.Text = 7
+                    If StartHour = 20 Then ComboBox1.Text = 8
+                    If StartHour = 21 Then ComboBox1.Text = 9
+                    If StartHour = 22 Then ComboBox1.Text = 10
+                    If StartHour = 23 Then ComboBox1.Text = 11
 
 
                 Else
