@@ -57,6 +57,45 @@ Public Class OptionsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub DownloadOnlyModeLeavesTheInstallerUnrun()
+        Dim saved = SaveKeys()
+        Dim savedPath As String = RallaTix.Variables.DownloadPath
+        RallaTix.Variables.DownloadPath = IO.Path.Combine(IO.Path.GetTempPath(), "RallaTixDownloadOnly")
+        IO.Directory.CreateDirectory(RallaTix.Variables.DownloadPath)
+        Try
+            Using form As RallaTix.VELVEREN = OpenMainForm()
+                form.Chk_Options_DownloadOnlyMode.Checked = True
+                form.InstallSub("", "/S", "Tool", New Uri(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "installer", "installer.exe")).AbsoluteUri, False, "Tool.exe", False, "NoShortcut", "blankprocessdontcheck")
+                Assert.Contains("Download only mode is enabled, skipping install.", form.RTB.Text)
+                Assert.True(IO.File.Exists(IO.Path.Combine(RallaTix.Variables.DownloadPath, "Tool.exe")))
+                Assert.False(IO.File.Exists(IO.Path.Combine(RallaTix.Variables.DownloadPath, "installer.log")))
+            End Using
+        Finally
+            IO.Directory.Delete(RallaTix.Variables.DownloadPath, True)
+            RallaTix.Variables.DownloadPath = savedPath
+            RestoreKeys(saved)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DisabledAutoUpdatingLeavesOutdatedAppsUnticked()
+        Dim saved = SaveKeys()
+        RegisterApp(Registry.LocalMachine, "OptionsTestChrome", "Chrome", "1.0.0.0")
+        Try
+            Using form As RallaTix.VELVEREN = OpenMainForm()
+                form.Chk_Options_DisableAutoUpdatingAllApps.Checked = True
+            End Using
+            Using form As RallaTix.VELVEREN = OpenNextStart()
+                Assert.Equal(RallaTix.Variables.OutdatedColor, form.Chk_GoogleChrome.ForeColor)
+                Assert.False(form.Chk_GoogleChrome.Checked)
+            End Using
+        Finally
+            UnregisterApp(Registry.LocalMachine, "OptionsTestChrome")
+            RestoreKeys(saved)
+        End Try
+    End Sub
+
     ''' <summary>A new start of the program: the options are not yet read (as in a new process).</summary>
     Private Function OpenNextStart() As RallaTix.VELVEREN
         RallaTix.Variables.FirstOptionsCheck = True

@@ -88,6 +88,18 @@ Public Class SchedulerTests
     End Sub
 
     <Fact>
+    Public Sub DisabledTaskReadsBackItsOwnHour()
+        ChooseTwoDaysAt3PMSilentSystem()
+        _form.RB_TaskFalse.Checked = True
+        ClickAndAnswer(_form.Button_Scheduler_SaveCustom)
+        _form.Button_Scheduler_Clear.PerformClick()
+        _form.GetScheduleTask()
+        Assert.True(_form.RB_PM.Checked AndAlso _form.RB_TaskFalse.Checked)
+        Assert.Equal("3", _form.ComboBox1.Text)
+        Assert.EndsWith("N/A", _form.LblNextRun.Text)
+    End Sub
+
+    <Fact>
     Public Sub SaveWithAGroupUnchosenIsRefused()
         ChooseTwoDaysAt3PMSilentSystem()
         _form.RB_SilentMode.Checked = False
