@@ -239,8 +239,7 @@ Partial Public Class VELVEREN
     Private Sub toolstrip_disableupdates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStrip_DisableScanningPerApp.Click
 
         Dim regKey As Microsoft.Win32.RegistryKey
-        ' OpenSubKey returns Nothing when SOFTWARE\RallaTix\Options is absent. This handler relies
-        ' on the key already existing, and SetOptionsRegistry is what creates it.
+        ' StartupOptions creates SOFTWARE\RallaTix\Options, so the key is there to open.
         regKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\RallaTix\Options", True)
         ' The direction of the toggle comes from the caption AppMenuStip_Opening set. Neither
         ' branch changes that caption, so only one of the two blocks runs per click.
@@ -363,8 +362,7 @@ Partial Public Class VELVEREN
             ToolStripSeparator__UnderUninstallApp.Visible = False
         End If
 
-        ' The key is opened only to be read here. If it is missing this returns Nothing, and the
-        ' GetValue calls below then fail.
+        ' The key is opened only to be read here. StartupOptions creates it at start.
         Dim regKeyOptions As Microsoft.Win32.RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\RallaTix\Options", True)
         ' A missing value and "0" both mean scanning is on, so the menu offers to disable it. Only
         ' "1" offers to enable.

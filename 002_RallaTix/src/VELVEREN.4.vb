@@ -85,7 +85,7 @@ Partial Public Class VELVEREN
             RegistryOptionsPath = Registry.LocalMachine.OpenSubKey("SOFTWARE\RallaTix", True)
             RegistryOptionsPath.SetValue("PATH", Application.ExecutablePath)
 
-            RegistryOptionsPath = Registry.LocalMachine.OpenSubKey("SOFTWARE\RallaTix\Options", True)
+            RegistryOptionsPath = Registry.LocalMachine.CreateSubKey("SOFTWARE\RallaTix\Options")
 
             If RegistryOptionsPath IsNot Nothing Then
                 If RegistryOptionsPath.GetValue("RemoveIcons") = "1" Then

@@ -75,6 +75,32 @@ Public Class AppMenuTests
     End Sub
 
     <Fact>
+    Public Sub FirstStartWithNoOptionsSavedOpensTheMenuAndKeepsThePortableDefault()
+        Dim saved As New Dictionary(Of String, Object)
+        Using key = Registry.LocalMachine.OpenSubKey(Options)
+            For Each name In key.GetValueNames
+                saved(name) = key.GetValue(name)
+            Next
+        End Using
+        Registry.LocalMachine.DeleteSubKeyTree(Options)
+        Variables.PortableAppPath = Nothing
+        Try
+            Using form As VELVEREN = OpenMainForm()
+                RightClick(form.Chk_WinSCP)
+                Assert.True(form.AppMenuStip.Visible)
+                form.AppMenuStip.Close()
+                Assert.Equal(My.Computer.FileSystem.SpecialDirectories.Desktop, Variables.PortableAppPath)
+            End Using
+        Finally
+            Using key = Registry.LocalMachine.CreateSubKey(Options)
+                For Each value In saved
+                    key.SetValue(value.Key, value.Value)
+                Next
+            End Using
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DisabledSilentInstallRunsInstallerWithoutItsSwitch()
         Dim package As String = IO.Path.GetTempFileName()
         Dim log As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "system32", "msiexec.log")
