@@ -7,9 +7,15 @@ Friend Module TestStart
     Friend Function OpenMainForm() As RallaTix.VELVEREN
         AppDomain.CurrentDomain.SetPrincipalPolicy(Security.Principal.PrincipalPolicy.WindowsPrincipal)
         Threading.Thread.CurrentPrincipal = New Security.Principal.WindowsPrincipal(Security.Principal.WindowsIdentity.GetCurrent())
-        ' Each form stands for a new start of the program: its first scan, its first options check.
+        ' Each form stands for a new start of the program: its first scan, its first options check,
+        ' its counts of outdated and ticked apps from zero.
         RallaTix.Variables.FirstCheck = True
         RallaTix.Variables.FirstOptionsCheck = True
+        RallaTix.Variables.AppsHKLM = 0
+        RallaTix.Variables.AppsToInstall = 0
+        ' Every Windows has HKLM's Uninstall key and, on 64-bit, its 32-bit view; the scan reads both.
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey(UninstallKey).Close()
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Wow6432Node\Microsoft\Windows\CurrentVersion\Uninstall").Close()
         Dim answer As New Timer With {.Interval = 200}
         AddHandler answer.Tick, Sub() AnswerPrompt("DEBUG")
         answer.Start()
@@ -40,8 +46,6 @@ Friend Module TestStart
     ''' Registers an installed program as an installer would (its Uninstall entry).
     ''' </summary>
     Friend Sub RegisterApp(hive As Microsoft.Win32.RegistryKey, key As String, displayName As String, version As String)
-        ' A 64-bit Windows always has the 32-bit view's Uninstall key, which the scan reads too.
-        Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Wow6432Node\Microsoft\Windows\CurrentVersion\Uninstall").Close()
         Using entry = hive.CreateSubKey(UninstallKey & key)
             entry.SetValue("DisplayName", displayName)
             entry.SetValue("DisplayVersion", version)
