@@ -368,7 +368,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(DriverBootserName) Then
-                    If installedVersion < DriverBootserVer Then
+                    If installedVersion < DriverBootserVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_DriverBooster.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_DriverBooster.Checked = True
@@ -419,7 +419,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(FileZillaName) Then
-                    If Not convertTeminVer >= FileZilaVerConvered Then
+                    If Not convertTeminVer >= FileZilaVerConvered And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_FileZilla.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_FileZilla.Checked = True
@@ -535,7 +535,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(HotspotName) Then
-                    If installedVersion < HotspotVer Then
+                    If installedVersion < HotspotVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_HotspotShield.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_HotspotShield.Checked = True
@@ -557,7 +557,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(ImgBurnName) Then
-                    If installedVersion < ImgBurnVer Then
+                    If installedVersion < ImgBurnVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Imgburn.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Imgburn.Checked = True
@@ -797,7 +797,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(FirefoxName) Then
-                    If Not convertTeminVer >= FirefoxVerConverted Then
+                    If Not convertTeminVer >= FirefoxVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_MozillaFirefox.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MozillaFirefox.Checked = True
@@ -1035,7 +1035,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(PureSyncName) Then
-                    If Not convertTeminVer >= PureSyncVerConverted Then
+                    If Not convertTeminVer >= PureSyncVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_PureSync.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_PureSync.Checked = True
@@ -1079,7 +1079,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(RealPlayerName) Then
-                    If installedVersion < RealPlayerVer Then
+                    If installedVersion < RealPlayerVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_RealPlayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_RealPlayer.Checked = True
@@ -1101,7 +1101,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(SafariName) Then
-                    If installedVersion < SafariVer Then
+                    If installedVersion < SafariVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Safari.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Safari.Checked = True
@@ -1123,7 +1123,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(SandboxieName) Then
-                    If installedVersion < SandboxieVer Then
+                    If installedVersion < SandboxieVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         CHk_SanBoxie.ForeColor = OutdatedColor
                         If ReScan = False Then CHk_SanBoxie.Checked = True
@@ -1229,7 +1229,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(TeamVeiwerName) Then
-                    If Not convertTeminVer >= TeamVeiwerVerConverted Then
+                    If Not convertTeminVer >= TeamVeiwerVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_TeamViewer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_TeamViewer.Checked = True
@@ -1285,7 +1285,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(UPlayName) Then
-                    If installedVersion < UPlayVer Then
+                    If installedVersion < UPlayVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Uplay.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Uplay.Checked = True
@@ -1330,7 +1330,7 @@ Partial Public Class VELVEREN
                 End If
                 ' WhoCrashed is judged by the number in its display name and listed by name only.
                 If subkey.ToString.Contains(WhoCrashedName) Then
-                    If extV < WhoCrashedVer Then
+                    If extV < WhoCrashedVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                         Chk_WhoCrashed.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WhoCrashed.Checked = True
@@ -1379,7 +1379,7 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(WinSCPName) Then
-                    If installedVersion < WinSCPVer Then
+                    If installedVersion < WinSCPVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_WinSCP.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WinSCP.Checked = True
@@ -1414,7 +1414,7 @@ Partial Public Class VELVEREN
                 ' Wise Registry Cleaner is judged by the number in its display name, but the
                 ' listed text shows the DisplayVersion.
                 If subkey.ToString.Contains(WiseRegistryCleanerName) Then
-                    If extV < WiseRegistryCleanerVer Then
+                    If extV < WiseRegistryCleanerVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_WiseRegistryCleaner.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WiseRegistryCleaner.Checked = True

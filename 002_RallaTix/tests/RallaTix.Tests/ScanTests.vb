@@ -57,6 +57,20 @@ Public Class ScanTests
     End Sub
 
     <Fact>
+    Public Sub OutdatedAppIsListedOnceWithoutTheDuplicateWarning()
+        RegisterApp(Registry.LocalMachine, "ScanTestFirefox", "Firefox", "1.0.0.0")
+        Try
+            Using form As VELVEREN = OpenMainForm()
+                Assert.Equal(Variables.OutdatedColor, form.Chk_MozillaFirefox.ForeColor)
+                Assert.Single(Text.RegularExpressions.Regex.Matches(form.RTB.Text, "Firefox  -  1\.0\.0\.0"))
+                Assert.DoesNotContain("more than one version", form.RTB.Text)
+            End Using
+        Finally
+            UnregisterApp(Registry.LocalMachine, "ScanTestFirefox")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FeedReaderFillsTheFieldsTheFeedNames()
         Dim feed As String = IO.Path.GetTempFileName()
         IO.File.WriteAllText(feed, "<definitions><AtomName>Atom&#160;Editor</AtomName><AtomIsx86>1</AtomIsx86><NoSuchField>x</NoSuchField></definitions>")
