@@ -4,8 +4,8 @@ for every download the feed offers on this machine (http://localhost:8000/instal
 stubs/feed/installers/ (git ignores it), so that `python3 -m http.server 8000` in stubs/feed serves
 them. Each is a copy of the stand-in installer (stubs/installer, built first if needed) with the
 app's package appended: RALLATIX-PACKAGE<tab><DisplayName><tab><DisplayVersion>. The app is the
-element's prefix (before "Download"): its <prefix>Name and <prefix>Ver, or for a portable download
-<prefix>NamePortable and <prefix>VerPortable."""
+element's prefix (before "Download", less an x64/64bit mark that has no Name of its own): its <prefix>Name
+and <prefix>Ver, or for a portable download <prefix>NamePortable and <prefix>VerPortable."""
 import os
 import re
 import shutil
@@ -29,6 +29,8 @@ for tag, url in values.items():
         continue
     match = re.match(r"(.*?)Download(Portable)?", tag)
     prefix, portable = (match.group(1), match.group(2) or "") if match else (tag, "")
+    if prefix + "Name" + portable not in values:
+        prefix = re.sub(r"(x64|64[bB]it)$", "", prefix)
     name = values.get(prefix + "Name" + portable) or tag
     version = values.get(prefix + "Ver" + portable) or "2.0.0.0"
     target = os.path.join(out, url[len(PREFIX):])

@@ -10,6 +10,15 @@ Partial Public Class VELVEREN
     ''' must already hold their final values.
     ''' </summary>
     Sub GetDefinitions()
+        ' The current definitions, read first: each field of Variables that the feed names. The reader
+        ' below then has the last word, so its x64 downloads stand on 64-bit. In debug mode the
+        ' file is the one beside the program; otherwise it is downloaded to the working folder.
+        Dim definitionFile As String = My.Application.Info.DirectoryPath & "\definitions.xml"
+        If DebugMode = False Then
+            definitionFile = System.IO.Path.Combine(FileSystemUtil.GetWorkingFolder, "definitions.xml")
+            DefinitionReader.DownloadDefinitionFile(definitionFile)
+        End If
+        DefinitionReader.ReadDefinitionFile(definitionFile)
       ' The online feed is the default source; debug mode replaces it below.
       Dim reader As XmlTextReader = New XmlTextReader("https://definitions.example/freeupdater/definitions/definitions.xml")
     ' In debug mode the source becomes definitions.xml in the application's folder, and the online
@@ -1617,14 +1626,6 @@ Partial Public Class VELVEREN
 
             End Select
         End While
-        ' The current definitions: each field of Variables that the feed names. In debug mode the
-        ' file is the one beside the program; otherwise it is downloaded to the working folder.
-        Dim definitionFile As String = My.Application.Info.DirectoryPath & "\definitions.xml"
-        If DebugMode = False Then
-            definitionFile = System.IO.Path.Combine(FileSystemUtil.GetWorkingFolder, "definitions.xml")
-            DefinitionReader.DownloadDefinitionFile(definitionFile)
-        End If
-        DefinitionReader.ReadDefinitionFile(definitionFile)
     End Sub
 
 End Class

@@ -71,6 +71,13 @@ Public Class ScanTests
     End Sub
 
     <Fact>
+    Public Sub SixtyFourBitMachineGetsTheX64Download()
+        Using form As VELVEREN = OpenMainForm()
+            Assert.EndsWith("/VLCx64Download.exe", Variables.VLCDownload)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FeedReaderFillsTheFieldsTheFeedNames()
         Dim feed As String = IO.Path.GetTempFileName()
         IO.File.WriteAllText(feed, "<definitions><AtomName>Atom&#160;Editor</AtomName><AtomIsx86>1</AtomIsx86><NoSuchField>x</NoSuchField></definitions>")
