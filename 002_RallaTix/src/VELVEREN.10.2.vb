@@ -727,6 +727,8 @@ Partial Public Class VELVEREN
             RTB.HideSelection = True
 
             check(False)
+            SetAppGroupForeColor()
+            If Not Chk_Options_DisableAutoCollapsingOfGroups.Checked Then AutoCollapseGroups()
 
             ' A VB string compares equal to Nothing when it is empty, so this fires when
             ' check(False) wrote no output.

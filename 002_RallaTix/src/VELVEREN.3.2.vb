@@ -64,6 +64,7 @@ Partial Public Class VELVEREN
         GetDefinitions()
         ConvertDefVersions()
         RenameOther()
+        RenameOtherx86andx64Apps()
         ' The app names are final now: each app panel is laid out in name order, icon beside box.
         ControlSorter.Sort(Panel_MainApps)
         ControlSorter.Sort(Panel_PortableApps)
@@ -83,6 +84,8 @@ Partial Public Class VELVEREN
         End If
         LblHostname.Text = LblHostname.Text & My.Computer.Name
         check(False)
+        SetAppGroupForeColor()
+        If Not Chk_Options_DisableAutoCollapsingOfGroups.Checked Then AutoCollapseGroups()
         FirstCheck = False
         AutoCheckApps()
         ComplianceIcon()

@@ -84,8 +84,8 @@ Partial Public Class VELVEREN
         If WinRarIsx86 = 0 Then Chk_Winrar.Text = WinRARName & " " & WinRARVer & " (x64)"
 
         ' Pass two: value 0 is relabelled x86 when the 32-bit option is checked or when Is64bit is
-        ' False. Otherwise the x64 label from pass one stays.
-        If (Chk_Options_Install32BitWhenAvailable.Checked) Or Not (Is64bit) Then
+        ' 0. Otherwise the x64 label from pass one stays.
+        If (Chk_Options_Install32BitWhenAvailable.Checked) Or Is64bit = 0 Then
             If AVGIsx86 = 0 Then Chk_AVG.Text = AVGName & " " & AVGVer & " (x86)"
             If BOINCIsx86 = 0 Then Chk_BOINC.Text = BOINCName & " " & BOINCVer & " (x86)"
             ' Brave, Opera and Vivaldi need both a black fore color and a value of 0 to switch to

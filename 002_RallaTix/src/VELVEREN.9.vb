@@ -283,14 +283,14 @@ Partial Public Class VELVEREN
             MsgBox(ColorDialogUpdatedApps.Color.ToArgb())
         End If
     End Sub
-    Private Sub HeaderMainSoftware_Click(sender As Object, e As EventArgs) Handles Lbl_MainAppsHeader.Click, Panel_MainSoftwareHeader.Click, PctBxExpandMainApps.Click
+    Private Sub HeaderMainSoftware_Click(sender As Object, e As EventArgs) Handles Lbl_MainAppsHeader.Click, Panel_MainSoftwareHeader.Click, PctBxExpandMainApps.Click, ChkBxCollapseMainSoftware.Click
         If Panel_MainApps.Visible = True Then
             Panel_MainApps.Visible = False
         Else
             Panel_MainApps.Visible = True
         End If
     End Sub
-    Private Sub HeaderPortableSoftware_Click(sender As Object, e As EventArgs) Handles Lbl_PortableSoftwareHeader.Click, Panel_PortableSoftwareHeader.Click, PctBxExpandPortableApps.Click
+    Private Sub HeaderPortableSoftware_Click(sender As Object, e As EventArgs) Handles Lbl_PortableSoftwareHeader.Click, Panel_PortableSoftwareHeader.Click, PctBxExpandPortableApps.Click, ChkBxCollapsePortableSoftware.Click
         If Panel_PortableApps.Visible = True Then
             Panel_PortableApps.Visible = False
         Else

@@ -8,6 +8,7 @@ Public Class LayoutTests
     Public Sub AppPanelsAreSortedWithEachBoxBesideItsIcon()
         Using form As RallaTix.VELVEREN = OpenMainForm()
             For Each panel As Panel In {form.Panel_MainApps, form.Panel_PortableApps}
+                panel.Visible = True ' unfolded, if the scan folded it (none of its apps installed)
                 Dim boxes = panel.Controls.OfType(Of CheckBox).OrderBy(Function(b) b.Top).ToList
                 Assert.NotEmpty(boxes)
                 For i As Integer = 0 To boxes.Count - 1

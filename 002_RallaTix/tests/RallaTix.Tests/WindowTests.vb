@@ -59,10 +59,12 @@ Public Class WindowTests
     <Fact>
     Public Sub GroupHeaderFoldsAndUnfoldsItsGroup()
         Using form As RallaTix.VELVEREN = OpenMainForm()
+            ' The scan folds a group none of whose apps is installed; each click turns it over.
+            Dim shown As Boolean = form.Panel_MainApps.Visible
             Click(form.Lbl_MainAppsHeader)
-            Assert.False(form.Panel_MainApps.Visible)
-            Click(form.Lbl_MainAppsHeader)
-            Assert.True(form.Panel_MainApps.Visible)
+            Assert.NotEqual(shown, form.Panel_MainApps.Visible)
+            Click(form.ChkBxCollapseMainSoftware)
+            Assert.Equal(shown, form.Panel_MainApps.Visible)
         End Using
     End Sub
 
