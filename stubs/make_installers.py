@@ -5,7 +5,8 @@ stubs/feed/installers/ (git ignores it), so that `python3 -m http.server 8000` i
 them. Each is a copy of the stand-in installer (stubs/installer, built first if needed) with the
 app's package appended: RALLATIX-PACKAGE<tab><DisplayName><tab><DisplayVersion>. The app is the
 element's prefix (before "Download"): its <prefix>Name and <prefix>Ver, or for a portable download
-<prefix>NamePortable and <prefix>VerPortable, found as below."""
+<prefix>NamePortable and <prefix>VerPortable (<prefix>Version where the program reads that, as for
+Audacity), found as below."""
 import os
 import re
 import shutil
@@ -36,7 +37,7 @@ for tag, url in values.items():
     keys = [k for k in (prefix.lower(), base) if k + "name" + portable.lower() in lower]
     keys = keys or [k[:-len("name")] for k in lower if k.endswith("name") and k.startswith(base)][:1]
     name = lower.get(keys[0] + "name" + portable.lower()) if keys else tag
-    version = lower.get(keys[0] + "ver" + portable.lower()) if keys else "2.0.0.0"
+    version = (lower.get(keys[0] + "ver" + portable.lower()) or lower.get(keys[0] + "version" + portable.lower())) if keys else "2.0.0.0"
     target = os.path.join(out, url[len(PREFIX):])
     shutil.copyfile(INSTALLER, target)
     with open(target, "ab") as f:

@@ -91,6 +91,8 @@ Partial Public Class VELVEREN
             MsgBox(Translate("Msg_PleaseTypeAtLeast3Char"), MsgBoxStyle.Exclamation)
             Exit Sub
         End If
+        ' From another view, the uninstaller view is shown first, so the result is seen there.
+        If Not Panel_Main_Uninstaller.Visible Then PictureBox18_MouseEnter(sender, e)
         ' The list is cleared once so that entries from all the listings below accumulate
         ' together.
         ListView_Uninstall.Items.Clear()

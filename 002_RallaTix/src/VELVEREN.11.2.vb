@@ -163,8 +163,12 @@ Partial Public Class VELVEREN
             updater.ReportProgress(CInt("16"), "Skipping " & AppName & " since update process is cancelling")
 
         End If
-        ' The rescan paints the boxes and writes the log box, which belong to the window's thread.
-        Invoke(Sub() check(True))
+        ' The rescan paints the boxes, their group headers and the log box, which belong to the
+        ' window's thread.
+        Invoke(Sub()
+                   check(True)
+                   SetAppGroupForeColor()
+               End Sub)
     End Sub
 
     ''' <summary>

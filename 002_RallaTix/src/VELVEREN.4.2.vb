@@ -11,8 +11,9 @@ Partial Public Class VELVEREN
     ''' </summary>
     Sub GetDefinitions()
         ' The current definitions, read first: each field of Variables that the feed names. The reader
-        ' below then has the last word, so its x64 downloads stand on 64-bit. In debug mode the
-        ' file is the one beside the program; otherwise it is downloaded to the working folder.
+        ' below then has the last word, so its x64 downloads stand on 64-bit unless "Install 32-bit
+        ' apps when available" is ticked. In debug mode the file is the one beside the program;
+        ' otherwise it is downloaded to the working folder.
         Dim definitionFile As String = My.Application.Info.DirectoryPath & "\definitions.xml"
         If DebugMode = False Then
             definitionFile = System.IO.Path.Combine(FileSystemUtil.GetWorkingFolder, "definitions.xml")
@@ -1084,7 +1085,7 @@ Partial Public Class VELVEREN
                     If is64bit = 0 AndAlso reader.Name = "SilverLightDownload" Then
                         SilverLightDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If is64bit = 1 AndAlso reader.Name = "SilverLight64BitDownload" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "SilverLight64BitDownload" Then
                         SilverLightDownload = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "SkypeDownload" Then
@@ -1098,7 +1099,7 @@ Partial Public Class VELVEREN
                     ' feed, not the order of these checks, so the last one in the feed wins. The
                     ' 64-bit link survives only if its element comes after the plain one. When
                     ' is64bit is not 1 the 64-bit element is ignored.
-                    If is64bit = 1 AndAlso reader.Name = "Chrome64bitDownload" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "Chrome64bitDownload" Then
                         ChromeDownload = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "CCleanerDownload" Then
@@ -1124,7 +1125,7 @@ Partial Public Class VELVEREN
                     End If
                     ' Same rule as Chrome: on 64-bit the later of the two CDBurnerXP elements in
                     ' the feed decides CDBurnerXPDownload.
-                    If is64bit = 1 AndAlso reader.Name = "CDBurnerXPx64Download" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "CDBurnerXPx64Download" Then
                         CDBurnerXPDownload = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "DefragglerDownload" Then
@@ -1144,7 +1145,7 @@ Partial Public Class VELVEREN
                     End If
                     ' On 64-bit, FileZillaDownload ends up holding whichever FileZilla element
                     ' appears last in the feed.
-                    If is64bit = 1 AndAlso reader.Name = "FileZillax64Download" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "FileZillax64Download" Then
                         FileZillaDownload = reader.ReadInnerXml.ToString()
                     End If
 
@@ -1196,13 +1197,13 @@ Partial Public Class VELVEREN
                     End If
                     ' On 64-bit, MediaInfoDownload ends up holding whichever MediaInfo element
                     ' appears last in the feed.
-                    If is64bit = 1 AndAlso reader.Name = "MediaInfoDownloadx64" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "MediaInfoDownloadx64" Then
                         MediaInfoDownload = reader.ReadInnerXml.ToString()
                     End If
 
                     ' The two MLC checks exclude each other. Any is64bit value other than 0 or 1
                     ' leaves MLCDownload unchanged.
-                    If is64bit = 1 AndAlso reader.Name = "MLCx64Download" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "MLCx64Download" Then
                         MLCDownload = reader.ReadInnerXml.ToString()
                     End If
                     If is64bit = 0 AndAlso reader.Name = "MLCDownload" Then
@@ -1347,7 +1348,7 @@ Partial Public Class VELVEREN
                     End If
                     ' On 64-bit, VLCDownload ends up holding whichever VLC element appears last in
                     ' the feed.
-                    If is64bit = 1 AndAlso reader.Name = "VLCx64Download" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "VLCx64Download" Then
                         VLCDownload = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "WinRARDownload" Then
@@ -1371,7 +1372,7 @@ Partial Public Class VELVEREN
                     End If
                     ' On 64-bit, WireSharkDownload ends up holding whichever WireShark element
                     ' appears last in the feed.
-                    If is64bit = 1 AndAlso reader.Name = "WireSharkx64Download" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "WireSharkx64Download" Then
                         WireSharkDownload = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "WindowsRepairDownload" Then
@@ -1382,7 +1383,7 @@ Partial Public Class VELVEREN
                     End If
                     ' On 64-bit, SevenZipDownload ends up holding whichever 7-Zip element appears
                     ' last in the feed.
-                    If is64bit = 1 AndAlso reader.Name = "SevenZipx64Download" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "SevenZipx64Download" Then
                         SevenZipDownload = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "UTorrentDownload" Then
@@ -1421,7 +1422,7 @@ Partial Public Class VELVEREN
                     End If
                     ' On 64-bit, PeaZipDownload ends up holding whichever PeaZip element appears
                     ' last in the feed.
-                    If is64bit = 1 AndAlso reader.Name = "PeaZipx64Download" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "PeaZipx64Download" Then
                         PeaZipDownload = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "FreeDownloadManagerDownload" Then
@@ -1435,7 +1436,7 @@ Partial Public Class VELVEREN
                     End If
                     ' On 64-bit, SMPlayerDownload ends up holding whichever SMPlayer element
                     ' appears last in the feed.
-                    If is64bit = 1 AndAlso reader.Name = "SMPlayerx64Download" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "SMPlayerx64Download" Then
                         SMPlayerDownload = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "MacriumReflectFreeDownload" Then
@@ -1476,7 +1477,7 @@ Partial Public Class VELVEREN
                     End If
                     ' On 64-bit, TortoiseSVNDownload ends up holding whichever TortoiseSVN element
                     ' appears last in the feed.
-                    If is64bit = 1 AndAlso reader.Name = "TortoiseSVNDownloadx64" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "TortoiseSVNDownloadx64" Then
                         TortoiseSVNDownload = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "UncheckyDownload" Then
@@ -1498,7 +1499,7 @@ Partial Public Class VELVEREN
                     End If
                     ' On 64-bit, CDisplayExDownload ends up holding whichever CDisplayEx element
                     ' appears last in the feed.
-                    If is64bit = 1 AndAlso reader.Name = "CDisplayEx64Download" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "CDisplayEx64Download" Then
                         CDisplayExDownload = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "irfanViewDownload" Then
@@ -1530,7 +1531,7 @@ Partial Public Class VELVEREN
                     End If
                     ' On 64-bit, PotPlayerDownload ends up holding whichever PotPlayer element
                     ' appears last in the feed.
-                    If is64bit = 1 AndAlso reader.Name = "PotPlayerx64Download" Then
+                    If is64bit = 1 AndAlso Not Chk_Options_Install32BitWhenAvailable.Checked AndAlso reader.Name = "PotPlayerx64Download" Then
                         PotPlayerDownload = reader.ReadInnerXml.ToString()
                     End If
                     If reader.Name = "qBittorrentDownload" Then

@@ -290,11 +290,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(ClassicShellName) Then
                     If installedVersion < ClassicShellVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_ClassicShell.ForeColor = OutdatedColor
-                        If ReScan = False Then Chk_ClassicShell.Checked = True
+                        Chk_OpenShell.ForeColor = OutdatedColor
+                        If ReScan = False Then Chk_OpenShell.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= ClassicShellVer And OutPut = "Updated" Then
-                        Chk_ClassicShell.ForeColor = UpdatedColor
+                        Chk_OpenShell.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
@@ -929,11 +929,11 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(OriginName) Then
                     If installedVersion < OriginVer And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
-                        Chk_Orgin.ForeColor = OutdatedColor
-                        If ReScan = False Then Chk_Orgin.Checked = True
+                        Chk_EAApp.ForeColor = OutdatedColor
+                        If ReScan = False Then Chk_EAApp.Checked = True
                         AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= OriginVer And OutPut = "Updated" Then
-                        Chk_Orgin.ForeColor = UpdatedColor
+                        Chk_EAApp.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If

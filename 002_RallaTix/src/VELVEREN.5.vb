@@ -75,11 +75,7 @@ Partial Public Class VELVEREN
         If WireSharkIsx86 = 0 Then Chk_Wireshark.Text = WireSharkName & " " & WireSharkVer & " (x64)"
         If XnViewMPIsx86 = 0 Then Chk_XnViewMP.Text = XnViewMPName & " " & XnViewMPVer & " (x64)"
         If EverythingIsx86 = 0 Then Chk_Everything.Text = EverythingName & " " & EverythingVer & " (x64)"
-        ' Unlike the others, this appends to the checkbox's current text instead of rebuilding it
-        ' from a name. The result therefore depends on what the checkbox shows when the method is
-        ' entered, and each matching pass adds another version and edition.
-        If VisualStudioCodeIsx86 = 0 Then Chk_VisualStudioCode.Text = Chk_VisualStudioCode.Text &
-            " " & VisualStudioCodeVer & " (x64)"
+        If VisualStudioCodeIsx86 = 0 Then Chk_VisualStudioCode.Text = VisualStudioCodeName & " " & VisualStudioCodeVer & " (x64)"
         If AtomIsx86 = 0 Then Chk_Atom.Text = AtomName & " " & AtomVer & " (x64)"
         If WinRarIsx86 = 0 Then Chk_Winrar.Text = WinRARName & " " & WinRARVer & " (x64)"
 
@@ -139,8 +135,7 @@ Partial Public Class VELVEREN
             If XnViewMPIsx86 = 0 Then Chk_XnViewMP.Text = XnViewMPName & " " & XnViewMPVer & " (x86)"
             If EverythingIsx86 = 0 Then Chk_Everything.Text = EverythingName & " " & EverythingVer & " (x86)"
             If Chk_Vivaldi.ForeColor = Color.Black Then Chk_Vivaldi.Text = VivaldiName & " " & VivaldiVer & " (x86)"
-            If VisualStudioCodeIsx86 = 0 Then Chk_VisualStudioCode.Text = Chk_VisualStudioCode.Text &
-                " " & VisualStudioCodeVer & " (x86)"
+            If VisualStudioCodeIsx86 = 0 Then Chk_VisualStudioCode.Text = VisualStudioCodeName & " " & VisualStudioCodeVer & " (x86)"
             If AtomIsx86 = 0 Then Chk_Atom.Text = AtomName & " " & AtomVer & " (x86)"
             If WinRarIsx86 = 0 Then Chk_Winrar.Text = WinRARName & " " & WinRARVer & " (x86)"
         End If
@@ -192,8 +187,7 @@ Partial Public Class VELVEREN
         If WireSharkIsx86 = 2 Then Chk_Wireshark.Text = WireSharkName & " " & WireSharkVer & " (x64)"
         If XnViewMPIsx86 = 2 Then Chk_XnViewMP.Text = XnViewMPName & " " & XnViewMPVer & " (x64)"
         If EverythingIsx86 = 2 Then Chk_Everything.Text = EverythingName & " " & EverythingVer & " (x64)"
-        If VisualStudioCodeIsx86 = 2 Then Chk_VisualStudioCode.Text = Chk_VisualStudioCode.Text &
-            " " & VisualStudioCodeVer & " (x64)"
+        If VisualStudioCodeIsx86 = 2 Then Chk_VisualStudioCode.Text = VisualStudioCodeName & " " & VisualStudioCodeVer & " (x64)"
         If AtomIsx86 = 2 Then Chk_Atom.Text = AtomName & " " & AtomVer & " (x64)"
         If WinRarIsx86 = 2 Then Chk_Winrar.Text = WinRARName & " " & WinRARVer & " (x64)"
         ' Pass four: a value of 1 always gives x86. Because it runs after the other edition
@@ -245,8 +239,7 @@ Partial Public Class VELVEREN
         If WireSharkIsx86 = 1 Then Chk_Wireshark.Text = WireSharkName & " " & WireSharkVer & " (x86)"
         If XnViewMPIsx86 = 1 Then Chk_XnViewMP.Text = XnViewMPName & " " & XnViewMPVer & " (x86)"
         If EverythingIsx86 = 1 Then Chk_Everything.Text = EverythingName & " " & EverythingVer & " (x86)"
-        If VisualStudioCodeIsx86 = 1 Then Chk_VisualStudioCode.Text = Chk_VisualStudioCode.Text &
-            " " & VisualStudioCodeVer & " (x86)"
+        If VisualStudioCodeIsx86 = 1 Then Chk_VisualStudioCode.Text = VisualStudioCodeName & " " & VisualStudioCodeVer & " (x86)"
         If AtomIsx86 = 1 Then Chk_Atom.Text = AtomName & " " & AtomVer & " (x86)"
         If WinRarIsx86 = 1 Then Chk_Winrar.Text = WinRARName & " " & WinRARVer & " (x86)"
 

@@ -5,7 +5,8 @@
 '     <newline>RALLATIX-PACKAGE<tab><DisplayName><tab><DisplayVersion><newline>
 ' (stubs/make_installers.py makes one copy per download of stubs/feed/definitions.xml). As an
 ' update does, it removes the entries that already carry the DisplayName (HKLM, its Wow6432Node
-' view, HKCU) and writes the new version's entry, HKLM ...\Uninstall\<DisplayName> <DisplayVersion>.
+' view, HKCU) and writes the new version's entry, ...\Uninstall\<DisplayName> <DisplayVersion>, in
+' HKLM, or in HKCU when the removed entry was there (as a per-user installer does).
 ' (A new key, not new values in the old one: Mono keeps a key that a running program has open in
 ' that program's memory, so only a new key is seen by its rescan.)
 ' Exit code 0 on success, 1 when the file has no package trailer.
@@ -30,6 +31,7 @@ Module Installer
         Dim name As String = package(0)
         Dim version As String = package(1)
 
+        Dim target As RegistryKey = Registry.LocalMachine
         For Each hive As RegistryKey In {Registry.LocalMachine, Registry.CurrentUser}
             For Each path As String In {UninstallPath, UninstallPath.Replace("SOFTWARE\", "SOFTWARE\Wow6432Node\")}
                 Using uninstall As RegistryKey = hive.OpenSubKey(path, True)
@@ -39,12 +41,14 @@ Module Installer
                         Using entry As RegistryKey = uninstall.OpenSubKey(keyName, False)
                             displayName = entry.GetValue("DisplayName")
                         End Using
-                        If name.Equals(displayName) Then uninstall.DeleteSubKeyTree(keyName)
+                        If Not name.Equals(displayName) Then Continue For
+                        uninstall.DeleteSubKeyTree(keyName)
+                        If hive Is Registry.CurrentUser Then target = hive
                     Next
                 End Using
             Next
         Next
-        Using entry As RegistryKey = Registry.LocalMachine.CreateSubKey(UninstallPath & "\" & name & " " & version)
+        Using entry As RegistryKey = target.CreateSubKey(UninstallPath & "\" & name & " " & version)
             entry.SetValue("DisplayName", name)
             entry.SetValue("DisplayVersion", version)
         End Using

@@ -78,6 +78,40 @@ Public Class ScanTests
     End Sub
 
     <Fact>
+    Public Sub OutdatedOpenShellAndEAAppAreTickedInRed()
+        RegisterApp(Registry.LocalMachine, "ScanTestOpenShell", "Classic Shell", "1.0.0.0")
+        RegisterApp(Registry.LocalMachine, "ScanTestEAApp", "Origin", "1.0.0.0")
+        Try
+            Using form As VELVEREN = OpenMainForm()
+                Assert.Equal(Variables.OutdatedColor, form.Chk_OpenShell.ForeColor)
+                Assert.True(form.Chk_OpenShell.Checked)
+                Assert.Equal(Variables.OutdatedColor, form.Chk_EAApp.ForeColor)
+                Assert.True(form.Chk_EAApp.Checked)
+            End Using
+        Finally
+            UnregisterApp(Registry.LocalMachine, "ScanTestOpenShell")
+            UnregisterApp(Registry.LocalMachine, "ScanTestEAApp")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ThirtyTwoBitOptionGetsThePlainDownloadAndTheX86Label()
+        Using options = Registry.LocalMachine.CreateSubKey("SOFTWARE\RallaTix\Options")
+            options.SetValue("Install32BitAppsWhenAvailable", "1")
+        End Using
+        Try
+            Using form As VELVEREN = OpenMainForm()
+                Assert.EndsWith("/VLCDownload.exe", Variables.VLCDownload)
+                Assert.Equal("Visual Studio Code 2.0.0.0 (x86)", form.Chk_VisualStudioCode.Text)
+            End Using
+        Finally
+            Using options = Registry.LocalMachine.CreateSubKey("SOFTWARE\RallaTix\Options")
+                options.DeleteValue("Install32BitAppsWhenAvailable", False)
+            End Using
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FeedReaderFillsTheFieldsTheFeedNames()
         Dim feed As String = IO.Path.GetTempFileName()
         IO.File.WriteAllText(feed, "<definitions><AtomName>Atom&#160;Editor</AtomName><AtomIsx86>1</AtomIsx86><NoSuchField>x</NoSuchField></definitions>")
