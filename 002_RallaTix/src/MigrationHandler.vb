@@ -57,11 +57,14 @@ Public Class MigrationHandler
         ' Define the arguments
         Dim arguments = $"/i {QuotePathIfRequired(installerPath)} {If(interactionLevel = InteractionLevel.Silent, "/qn", "/qb")} /L*v {QuotePathIfRequired(logFilePath)}"
         ' Start the process
-        Dim installProcess As Process = Process.Start(New ProcessStartInfo(command, arguments))
-        ' Wait for the process to exit with a timeout of 10 minutes
-        installProcess.WaitForExit(CInt(TimeSpan.FromMinutes(10).TotalMilliseconds)) ' Timeout of 10 minutes
-        ' Return the exit code
-        Return installProcess.ExitCode
+        Using installProcess As Process = Process.Start(New ProcessStartInfo(command, arguments))
+            ' Wait for the process to exit with a timeout of 10 minutes
+            If Not installProcess.WaitForExit(CInt(TimeSpan.FromMinutes(10).TotalMilliseconds)) Then ' Timeout of 10 minutes
+                Throw New TimeoutException("The installer did not finish within 10 minutes.")
+            End If
+            ' Return the exit code
+            Return installProcess.ExitCode
+        End Using
     End Function
 
     Public Shared Function QuotePathIfRequired(ByVal path As String) As String
@@ -73,7 +76,8 @@ Public Class MigrationHandler
     End Function
 
     Public Shared Sub RemoveLegacyHomeUpdater(installationPath As String)
-        Dim tempFolder As String = GetTempFolderPath()
+        Dim tempFolder As String = Path.Combine(GetTempFolderPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(tempFolder)
 
         Dim filePath As String = Path.Combine(tempFolder, REMOVER_FILENAME)
 
