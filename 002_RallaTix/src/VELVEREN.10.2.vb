@@ -488,7 +488,7 @@ Partial Public Class VELVEREN
 
     'Checks windows updates
     Private Sub WinUpdateButton_Click(ByVal sender As Object, ByVal e As EventArgs)
-        If updater.IsBusy = True Then
+        If updater.IsBusy = True Or Winupdate.IsBusy = True Then
             MessageBox.Show("Please wait until update is complete to run windows updater")
         Else
             CLOSEBTN.Show()
