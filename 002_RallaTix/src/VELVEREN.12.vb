@@ -22,10 +22,10 @@ Partial Public Class VELVEREN
     ''' </summary>
     Sub Options()
         Dim myKey As RegistryKey
-        ' With writable True, OpenSubKey returns Nothing when the key does not exist and throws
-        ' SecurityException when write access is denied. The SetValue calls below run before the
-        ' Nothing check further down, so they need the key to be present already.
-        myKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\RallaTix\Options", True)
+        ' CreateSubKey opens the key for writing and creates it first when it does not exist. It
+        ' throws when write access is denied. The SetValue calls below run before the Nothing
+        ' check further down.
+        myKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\RallaTix\Options")
         myKey.SetValue("RemoveIcons", If(Chk_Options_DeleteDesktopShortcuts.Checked, "1", "0"))
         myKey.SetValue("ManualInstallSoftware", If(Chk_Options_DisableSilentInstallOfApps.Checked, "1", "0"))
         myKey.SetValue("KillPrograms", If(Chk_Options_AutoCloseAppsBeforeUpdate.Checked, "1", "0"))
