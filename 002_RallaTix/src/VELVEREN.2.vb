@@ -19,8 +19,8 @@ Partial Public Class VELVEREN
     Public Sub CheckHKCUApps(OutPut As String)
 
         ' Any failing statement is skipped and the next one runs. A missing DisplayVersion or an
-        ' unparsable version therefore never stops the scan, but the comparisons for that entry
-        ' can then use whatever v1 already holds.
+        ' unparsable version therefore never stops the scan, and such an entry is left out of the
+        ' DisplayVersion comparisons.
         On Error Resume Next
 
         Dim uninstallkey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\"
@@ -69,9 +69,17 @@ Partial Public Class VELVEREN
                 ' becomes "1.1.2". Only the WhoCrashed and WinDirStat checks use it.
                 WinDirStatForeach = Regex.Replace(Value.ToString, "[^0-9.]", "")
             End If
+            Subkey.Close()
 
-                ' Version needs two to four numeric parts. "5" or an empty string throws here.
-                Dim v1 As New Version(DisplayNameForeach)
+                ' Version needs two to four numeric parts. "5" or an empty string fails here, and
+                ' such an entry only reaches the display-name checks below.
+                Dim v1 As Version = Nothing
+                If Not Version.TryParse(DisplayNameForeach, v1) Then
+                    v1 = Nothing
+                    If Not Value.StartsWith(WhoCrashedName) AndAlso Not Value.StartsWith(WinDirStatName) Then
+                        Continue For
+                    End If
+                End If
 
 
             ' A Tag of "DisableAppScan" excludes the application from every pass. StartsWith is
@@ -510,6 +518,8 @@ Partial Public Class VELVEREN
 
 
         Next
+        Keys.Close()
+        UninstallKeyHKCUX86.Close()
     End Sub
 
 End Class
