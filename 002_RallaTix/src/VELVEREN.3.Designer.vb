@@ -1009,7 +1009,7 @@ Partial Class VELVEREN
         Me.Chk_Telegram.FlatAppearance.BorderSize = 0
         Me.Chk_Telegram.ForeColor = System.Drawing.Color.Black
         Me.Chk_Telegram.Name = "Chk_Telegram"
-        Me.Chk_Telegram.Tag = "Utilities"
+        Me.Chk_Telegram.Tag = "Messaging"
         Me.Chk_Telegram.UseVisualStyleBackColor = True
         '
         'Chk_eMClient
