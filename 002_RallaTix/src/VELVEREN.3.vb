@@ -15,16 +15,18 @@ Partial Public Class VELVEREN
     Inherits System.Windows.Forms.Form
 
     Private Sub updater_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles updater.DoWork
-        UpdateBtnImage.Hide()
-        CLOSEBTN.Enabled = True
-        FlowLayoutPanel_AppsMain.Show()
-        CHKBTN.Hide()
+        Invoke(New MethodInvoker(Sub()
+                                     UpdateBtnImage.Hide()
+                                     CLOSEBTN.Enabled = True
+                                     FlowLayoutPanel_AppsMain.Show()
+                                     CHKBTN.Hide()
+                                 End Sub))
 
         If runsilently = 1 AndAlso updatesneeded = 0 Then
             Log("No application updates or installations needed. RallaTix will now close.")
             Sleep(5000)
-            Close()
-            End
+            Invoke(New MethodInvoker(Sub() Close()))
+            Return
         End If
 
         Dim WinDir As String = System.Environment.GetEnvironmentVariable("SystemRoot") & "\system32\"
@@ -130,7 +132,7 @@ Partial Public Class VELVEREN
 
         If (Chk_Maxthon.Checked) Then
             EnrollAppForInstallation(Chk_Maxthon.Name,
-                                     "--slient",
+                                     "--silent",
                                       Chk_Maxthon.Text,
                                       MaxthonDownload,
                                       Chk_Maxthon.Text & ".exe",
@@ -314,7 +316,7 @@ Partial Public Class VELVEREN
                                      MLCDownload,
                                      Chk_MPC.Text & MPCVer & ".exe",
                                      "MPC",
-                                     " mpc-hc")
+                                     "mpc-hc")
         End If
 
         If (Chk_MediaInfo.Checked) Then
@@ -1745,7 +1747,7 @@ Partial Public Class VELVEREN
                                      SandboxiePlusDownload,
                                      Chk_SanBoxie.Text & ".exe",
                                      "Sandboxie-Plus",
-                                     "SandMan.exe")
+                                     "SandMan")
         End If
 
         If (Chk_SpeedCrunch.Checked) Then
@@ -2295,7 +2297,7 @@ Partial Public Class VELVEREN
                                      OriginDownload,
                                      Chk_EAApp.Text & ".exe",
                                      "Origin",
-                                     "orgin")
+                                     "Origin")
         End If
 
         If Chk_Steam.Checked Then
@@ -2585,16 +2587,18 @@ Partial Public Class VELVEREN
         If (runsilently = 1) Then Thread.Sleep(2000)
         updater.ReportProgress(CInt("40"), String.Format("{0}{1} {2}", vbNewLine, Translate("PmpUpdateComplete"), DateTime.Now))
 
-        For Each child As Control In FlowLayoutPanel_AppsMain.Controls
-            If TypeOf child Is Panel AndAlso Not child.Name.Contains("Header") Then
-                For Each grandchild As Control In child.Controls
+        Invoke(New MethodInvoker(Sub()
+                                     For Each child As Control In FlowLayoutPanel_AppsMain.Controls
+                                         If TypeOf child Is Panel AndAlso Not child.Name.Contains("Header") Then
+                                             For Each grandchild As Control In child.Controls
 
-                    If TypeOf grandchild Is CheckBox Then
-                        CType(grandchild, CheckBox).Checked = False
-                    End If
-                Next
-            End If
-        Next
+                                                 If TypeOf grandchild Is CheckBox Then
+                                                     CType(grandchild, CheckBox).Checked = False
+                                                 End If
+                                             Next
+                                         End If
+                                     Next
+                                 End Sub))
 
 
     End Sub
