@@ -57,9 +57,12 @@ Partial Public Class VELVEREN
                 Dim extV = System.Text.RegularExpressions.Regex.Replace(subkey.ToString(), "[^0-9.]", "")
                 ' Version accepts two to four dot-separated numeric parts. Stripped values such as
                 ' "", "7" or "1..2" make this constructor throw, and On Error Resume Next moves
-                ' past the assignment. Checks that use convertTeminVer compare Version objects
-                ' part by part as numbers, so 10.0 ranks above 9.5 and 1.10 above 1.9.
-                Dim convertTeminVer As Version = New Version(installedVersion)
+                ' past the assignment, so convertTeminVer stays 0.0 and such an entry counts as
+                ' outdated, as an empty version does in the string checks. Checks that use
+                ' convertTeminVer compare Version objects part by part as numbers, so 10.0 ranks
+                ' above 9.5 and 1.10 above 1.9.
+                Dim convertTeminVer As New Version()
+                convertTeminVer = New Version(installedVersion)
 
                 ' The tests below are separate Ifs, not ElseIf, so one display name can satisfy
                 ' several of them and every matching block runs. String.Contains is a
@@ -282,6 +285,7 @@ Partial Public Class VELVEREN
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_CDBurnerXP.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_CDBurnerXP.Checked = True
+                        AppsHKLM = AppsHKLM + 1
                     ElseIf installedVersion >= CDBurnerXPVer And OutPut = "Updated" Then
                         Chk_CDBurnerXP.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
@@ -679,6 +683,7 @@ Partial Public Class VELVEREN
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Klite.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Klite.Checked = True
+                        AppsHKLM = AppsHKLM + 1
                     ElseIf convertTeminVer >= KliteVerConverted And OutPut = "Updated" Then
                         Chk_Klite.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
@@ -1444,8 +1449,10 @@ Partial Public Class VELVEREN
                 End If
 
             End If
+            RegKey.Close()
             'Add 1 to counter 'x'
             x = x + 1
         Next
+        Key.Close()
     End Sub
 End Class
