@@ -49,12 +49,13 @@ Partial Public Class VELVEREN
                 ' "1.1.2". WhoCrashed and WinDirStat are compared on this value.
                 AppName = System.Text.RegularExpressions.Regex.Replace(key.ToString(), "[^0-9.]", "")
                 ' This parsed form is used only for the Chrome comparison.
+                Ver = Nothing
                 Ver = New Version(sDisplayVersion)
 
 
                 If key.ToString.Contains(UTorrentName) Then
 
-                    If sDisplayVersion < UTorrentVer And OutPut = "Outdated" Then
+                    If CompareVersions(sDisplayVersion, UTorrentVer) < 0 And OutPut = "Outdated" Then
                         ' On a rescan, colours and the count still change, but no text is added
                         ' and no box is ticked, so the user's ticks stay as they are.
                         If ReScan = False Then RTB.AppendText(key & "  -  " & sDisplayVersion & Environment.NewLine)
@@ -62,16 +63,16 @@ Partial Public Class VELVEREN
                         If ReScan = False Then Chk_Utorrent.Checked = True
                         AppsHKCU = AppsHKCU + 1
 
-                    ElseIf sDisplayVersion >= UTorrentVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(sDisplayVersion, UTorrentVer) >= 0 And OutPut = "Updated" Then
 
-                        If key.ToString.Contains(UTorrentName) And sDisplayVersion >= UTorrentVer Then Chk_Utorrent.ForeColor = Color.DarkGreen
+                        If key.ToString.Contains(UTorrentName) And CompareVersions(sDisplayVersion, UTorrentVer) >= 0 Then Chk_Utorrent.ForeColor = Color.DarkGreen
                         If ReScan = False Then RTB.AppendText(key & "  -  " & sDisplayVersion & Environment.NewLine)
 
                     End If
 
                 End If
 
-                If key.ToString.Contains(ChromeName) And Not key.ToString.Contains("Backup") Then
+                If key.ToString.Contains(ChromeName) And Not key.ToString.Contains("Backup") And Ver IsNot Nothing Then
 
                     If Ver < ChromeVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(key & "  -  " & sDisplayVersion & Environment.NewLine)
@@ -88,14 +89,14 @@ Partial Public Class VELVEREN
 
                 ' These exclusions ignore case, so names containing OPERATIONS or SIBE are skipped
                 ' however they are written.
-                If key.ToString.Contains(OperaName) And Not key.ToString.ToUpper.Contains("OPERATIONS") And Not key.ToString.ToUpper.Contains("SIBE") And Not key.ToString.ToUpper.Contains("Arrowhead") Then
+                If key.ToString.Contains(OperaName) And Not key.ToString.ToUpper.Contains("OPERATIONS") And Not key.ToString.ToUpper.Contains("SIBE") And Not key.ToString.ToUpper.Contains("ARROWHEAD") Then
 
-                    If sDisplayVersion < OperaVer And OutPut = "Outdated" Then
+                    If CompareVersions(sDisplayVersion, OperaVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(key & "  -  " & sDisplayVersion & Environment.NewLine)
                         Chk_Opera.ForeColor = Color.Red
                         If ReScan = False Then Chk_Opera.Checked = True
                         AppsHKCU = AppsHKCU + 1
-                    ElseIf sDisplayVersion >= OperaVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(sDisplayVersion, OperaVer) >= 0 And OutPut = "Updated" Then
                         Chk_Opera.ForeColor = Color.DarkGreen
                         If ReScan = False Then RTB.AppendText(key & "  -  " & sDisplayVersion & Environment.NewLine)
                     End If
@@ -104,12 +105,12 @@ Partial Public Class VELVEREN
 
                 If key.ToString.Contains(WhoCrashedName) Then
 
-                    If AppName < WhoCrashedVer And OutPut = "Outdated" Then
+                    If CompareVersions(AppName, WhoCrashedVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(key & Environment.NewLine)
                         Chk_WhoCrashed.ForeColor = Color.Red
                         If ReScan = False Then Chk_WhoCrashed.Checked = True
                         AppsHKCU = AppsHKCU + 1
-                    ElseIf AppName >= WhoCrashedVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(AppName, WhoCrashedVer) >= 0 And OutPut = "Updated" Then
                         Chk_WhoCrashed.ForeColor = Color.DarkGreen
                         If ReScan = False Then RTB.AppendText(key & Environment.NewLine)
                     End If
@@ -118,12 +119,12 @@ Partial Public Class VELVEREN
 
                 If key.ToString.Contains(WinDirStatName) Then
 
-                    If AppName < WinDirStatVer And OutPut = "Outdated" Then
+                    If CompareVersions(AppName, WinDirStatVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(key & Environment.NewLine)
                         chk_WinDirStat.ForeColor = Color.Red
                         If ReScan = False Then chk_WinDirStat.Checked = True
                         AppsHKCU = AppsHKCU + 1
-                    ElseIf AppName >= WinDirStatVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(AppName, WinDirStatVer) >= 0 And OutPut = "Updated" Then
                         chk_WinDirStat.ForeColor = Color.DarkGreen
                         If ReScan = False Then RTB.AppendText(key & Environment.NewLine)
                     End If
@@ -132,9 +133,21 @@ Partial Public Class VELVEREN
 
             End If
 
+            subKey.Close()
+
         Next
 
+        keyNames.Close()
+        open.Close()
+
     End Sub
+
+    Private Shared Function CompareVersions(ByVal first As String, ByVal second As String) As Integer
+        Dim firstVer As Version = Nothing
+        Dim secondVer As Version = Nothing
+        If Version.TryParse(first, firstVer) AndAlso Version.TryParse(second, secondVer) Then Return firstVer.CompareTo(secondVer)
+        Return String.CompareOrdinal(first, second)
+    End Function
 
 #End Region
 
