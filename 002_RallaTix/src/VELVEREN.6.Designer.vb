@@ -508,7 +508,7 @@ Partial Class VELVEREN
         Me.Chk_BleachBit_ICO.Name = "Chk_BleachBit_ICO"
         Me.Chk_BleachBit_ICO.TabStop = False
         Me.Chk_WiseRegistryCleaner_ICO.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Chk_WiseRegistryCleaner_ICO.Image = My.Resources.wisedisk_png_32x32
+        Me.Chk_WiseRegistryCleaner_ICO.Image = My.Resources.wiseregistry_png_32x32
         resources.ApplyResources(Me.Chk_WiseRegistryCleaner_ICO, "Chk_WiseRegistryCleaner_ICO")
         Me.Chk_WiseRegistryCleaner_ICO.Name = "Chk_WiseRegistryCleaner_ICO"
         Me.Chk_WiseRegistryCleaner_ICO.TabStop = False
@@ -550,7 +550,7 @@ Partial Class VELVEREN
         Me.Chk_Everything.Tag = "Utilities"
         Me.Chk_Everything.UseVisualStyleBackColor = True
         Me.Chk_WiseDiskCleaner_ICO.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Chk_WiseDiskCleaner_ICO.Image = My.Resources.wiseregistry_png_32x32
+        Me.Chk_WiseDiskCleaner_ICO.Image = My.Resources.wisedisk_png_32x32
         resources.ApplyResources(Me.Chk_WiseDiskCleaner_ICO, "Chk_WiseDiskCleaner_ICO")
         Me.Chk_WiseDiskCleaner_ICO.Name = "Chk_WiseDiskCleaner_ICO"
         Me.Chk_WiseDiskCleaner_ICO.TabStop = False
