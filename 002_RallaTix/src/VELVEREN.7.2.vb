@@ -16,10 +16,12 @@ Partial Public Class VELVEREN
 
     Private Sub updater_DoWork(sender As Object, e As DoWorkEventArgs) Handles updater.DoWork
 
-        UpdateBtnImage.Hide()
-        CLOSEBTN.Enabled = True
-        AppPanel.Show()
-        CHKBTN.Hide()
+        Me.Invoke(New MethodInvoker(Sub()
+                                        UpdateBtnImage.Hide()
+                                        CLOSEBTN.Enabled = True
+                                        AppPanel.Show()
+                                        CHKBTN.Hide()
+                                    End Sub))
 
         If runsilently = 1 Then
             Threading.Thread.Sleep(2000)
