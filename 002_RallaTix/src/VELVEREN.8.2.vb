@@ -49,8 +49,9 @@ Partial Public Class VELVEREN
             System.IO.Directory.CreateDirectory(path)
         End If
 
-        BTN.Hide()
-        CHKBTN.Hide()
+        BTN.Invoke(New MethodInvoker(AddressOf BTN.Hide))
+        CHKBTN.Invoke(New MethodInvoker(AddressOf CHKBTN.Hide))
+        Err.Clear()
 
         Winupdate.ReportProgress(1, "Contacting Windows Update Server " & CDate(Date.Now) & " Please Wait..." & Environment.NewLine)
 
@@ -62,6 +63,10 @@ Partial Public Class VELVEREN
 
         ' Create a result Object
         Dim Updates = SearchResult.Updates
+        If Err.Number <> 0 Then
+            Winupdate.ReportProgress(1, Environment.NewLine & "Windows Update search failed: " & Err.Description)
+            Exit Sub
+        End If
 
         ' Check number of updates and display them to user
         Dim i As Integer = 0
@@ -114,6 +119,7 @@ Partial Public Class VELVEREN
                 Winupdate.ReportProgress(1, Environment.NewLine & "Checking to see if updates were successfull")
 
                 'LOOP UPDATE SCAN
+                Err.Clear()
                 Dim updateSession1 = CreateObject("Microsoft.Update.Searcher")
 
                 ' Create a search Object
@@ -121,6 +127,10 @@ Partial Public Class VELVEREN
 
                 ' Create a result Object
                 Dim Updates1 = SearchResult1.Updates
+                If Err.Number <> 0 Then
+                    Winupdate.ReportProgress(1, Environment.NewLine & "Windows Update search failed: " & Err.Description)
+                    Exit Sub
+                End If
 
                 Dim y As Integer = 0
                 Dim b As Integer = 0
@@ -217,6 +227,10 @@ Partial Public Class VELVEREN
         ' Create a result Object
 
         Dim Updates = SearchResult.Updates
+        If Err.Number <> 0 Then
+            updatelbl.Text = "Update Check Failed"
+            Exit Sub
+        End If
 
 
         ' Check number of updates and display them to user
@@ -262,7 +276,7 @@ Partial Public Class VELVEREN
             RTB.SelectionColor = Color.DarkBlue
             RTB.AppendText(text)
         Else
-            If RTB.SelectionColor = Color.Black Then
+            If RTB.SelectionColor <> Color.Black Then
                 RTB.SelectionColor = Color.Black
             End If
             RTB.AppendText(text)
