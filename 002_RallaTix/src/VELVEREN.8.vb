@@ -361,7 +361,9 @@ Partial Public Class VELVEREN
                     End If
 
                 End If
+                UninstallerPath.Close()
             Next Subkey
+            MainRegKey.Close()
         End If
     End Sub
 
@@ -378,7 +380,9 @@ Partial Public Class VELVEREN
             Dim RegUserName As String
             Dim Uninstallstring As String
 
-            For Each SubKey As String In Registry.CurrentUser.OpenSubKey(SubPath, False).GetSubKeyNames
+            Dim UserUninstallKey As RegistryKey = Registry.CurrentUser.OpenSubKey(SubPath, False)
+            If UserUninstallKey Is Nothing Then Continue For
+            For Each SubKey As String In UserUninstallKey.GetSubKeyNames
                 Dim CurrSubKey As RegistryKey = Registry.CurrentUser.OpenSubKey(SubPath & SubKey, False)
                 RegUserName = CurrSubKey.GetValue("DisplayName")
                 Uninstallstring = CurrSubKey.GetValue("UninstallString")
@@ -393,8 +397,12 @@ Partial Public Class VELVEREN
                         If MsgBox(String.Format("{0} {1} {2} {3}", Translate("Msg_DeleteRegistryEntry"), vbCrLf, vbCrLf, CurrSubKey.Name.ToString), MsgBoxStyle.YesNo, Translate("Msg_Verify")) = MsgBoxResult.Yes Then
 
                             ' DeleteSubKey removes only a key without child keys. A key with
-                            ' children raises an exception.
-                            My.Computer.Registry.CurrentUser.DeleteSubKey(fullRegpath)
+                            ' children raises an exception, whose message is shown.
+                            Try
+                                My.Computer.Registry.CurrentUser.DeleteSubKey(fullRegpath)
+                            Catch ex As Exception
+                                MsgBox(ex.Message)
+                            End Try
 
                         End If
                     End If
@@ -403,13 +411,19 @@ Partial Public Class VELVEREN
                         Dim fullRegpath As String = CurrSubKey.Name.ToString.Replace("HKEY_CURRENT_USER\", "")
                         If MsgBox(String.Format("{0} {1} {2} {3}", Translate("Msg_DeleteRegistryEntry"), vbCrLf, vbCrLf, CurrSubKey.Name.ToString), MsgBoxStyle.YesNo, Translate("Msg_Verify")) = MsgBoxResult.Yes Then
 
-                            My.Computer.Registry.CurrentUser.DeleteSubKey(fullRegpath)
+                            Try
+                                My.Computer.Registry.CurrentUser.DeleteSubKey(fullRegpath)
+                            Catch ex As Exception
+                                MsgBox(ex.Message)
+                            End Try
 
                         End If
                     End If
                 End If
 
+                CurrSubKey.Close()
             Next SubKey
+            UserUninstallKey.Close()
 
         Next current
 
@@ -418,7 +432,8 @@ Partial Public Class VELVEREN
             Dim RegLmName As String
             Dim RegLmUninstallstring As String
 
-            For Each SubKey As String In Registry.LocalMachine.OpenSubKey(SubPath1, False).GetSubKeyNames
+            Dim MachineUninstallKey As RegistryKey = Registry.LocalMachine.OpenSubKey(SubPath1, False)
+            For Each SubKey As String In MachineUninstallKey.GetSubKeyNames
                 Dim CurrSubKey As RegistryKey = Registry.LocalMachine.OpenSubKey(SubPath1 & SubKey, False)
                 RegLmName = CurrSubKey.GetValue("DisplayName")
                 RegLmUninstallstring = CurrSubKey.GetValue("UninstallString")
@@ -428,7 +443,11 @@ Partial Public Class VELVEREN
                         Dim fullRegpath As String = CurrSubKey.Name.ToString.Replace("HKEY_LOCAL_MACHINE\", "")
                         If MsgBox(String.Format("{0} {1} {2} {3}", Translate("Msg_DeleteRegistryEntry"), vbCrLf, vbCrLf, CurrSubKey.Name.ToString), MsgBoxStyle.YesNo, Translate("Msg_Verify")) = MsgBoxResult.Yes Then
 
-                            My.Computer.Registry.LocalMachine.DeleteSubKey(fullRegpath)
+                            Try
+                                My.Computer.Registry.LocalMachine.DeleteSubKey(fullRegpath)
+                            Catch ex As Exception
+                                MsgBox(ex.Message)
+                            End Try
 
                         End If
                     End If
@@ -437,14 +456,20 @@ Partial Public Class VELVEREN
                         Dim fullRegpath As String = CurrSubKey.Name.ToString.Replace("HKEY_LOCAL_MACHINE\", "")
                         If MsgBox(String.Format("{0} {1} {2} {3}", Translate("Msg_DeleteRegistryEntry"), vbCrLf, vbCrLf, CurrSubKey.Name.ToString), MsgBoxStyle.YesNo, Translate("Msg_Verify")) = MsgBoxResult.Yes Then
 
-                            My.Computer.Registry.LocalMachine.DeleteSubKey(fullRegpath)
+                            Try
+                                My.Computer.Registry.LocalMachine.DeleteSubKey(fullRegpath)
+                            Catch ex As Exception
+                                MsgBox(ex.Message)
+                            End Try
 
                         End If
                     End If
                 End If
 
 
+                CurrSubKey.Close()
             Next SubKey
+            MachineUninstallKey.Close()
 
         Next current
 
@@ -455,7 +480,8 @@ Partial Public Class VELVEREN
                 Dim RegLm6432Name As String
                 Dim RegLm6432Uninstallstring As String
 
-                For Each SubKey As String In Registry.LocalMachine.OpenSubKey(SubPathWow64, False).GetSubKeyNames
+                Dim WowUninstallKey As RegistryKey = Registry.LocalMachine.OpenSubKey(SubPathWow64, False)
+                For Each SubKey As String In WowUninstallKey.GetSubKeyNames
                     Dim CurrSubKey As RegistryKey = Registry.LocalMachine.OpenSubKey(SubPathWow64 & SubKey, False)
                     RegLm6432Name = CurrSubKey.GetValue("DisplayName")
                     RegLm6432Uninstallstring = CurrSubKey.GetValue("UninstallString")
@@ -465,7 +491,11 @@ Partial Public Class VELVEREN
                             Dim fullRegpath As String = CurrSubKey.Name.ToString.Replace("HKEY_LOCAL_MACHINE\", "")
                             If MsgBox(String.Format("{0} {1} {2} {3}", Translate("Msg_DeleteRegistryEntry"), vbCrLf, vbCrLf, CurrSubKey.Name.ToString), MsgBoxStyle.YesNo, Translate("Msg_Verify")) = MsgBoxResult.Yes Then
 
-                                My.Computer.Registry.LocalMachine.DeleteSubKey(fullRegpath)
+                                Try
+                                    My.Computer.Registry.LocalMachine.DeleteSubKey(fullRegpath)
+                                Catch ex As Exception
+                                    MsgBox(ex.Message)
+                                End Try
 
                             End If
                         End If
@@ -474,14 +504,20 @@ Partial Public Class VELVEREN
                             Dim fullRegpath As String = CurrSubKey.Name.ToString.Replace("HKEY_LOCAL_MACHINE\", "")
                             If MsgBox(String.Format("{0} {1} {2} {3}", Translate("Msg_DeleteRegistryEntry"), vbCrLf, vbCrLf, CurrSubKey.Name.ToString), MsgBoxStyle.YesNo, Translate("Msg_Verify")) = MsgBoxResult.Yes Then
 
-                                My.Computer.Registry.LocalMachine.DeleteSubKey(fullRegpath)
+                                Try
+                                    My.Computer.Registry.LocalMachine.DeleteSubKey(fullRegpath)
+                                Catch ex As Exception
+                                    MsgBox(ex.Message)
+                                End Try
 
                             End If
                         End If
                     End If
 
 
+                    CurrSubKey.Close()
                 Next SubKey
+                WowUninstallKey.Close()
 
             Next current1
 
