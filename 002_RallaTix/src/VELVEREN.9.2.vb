@@ -26,7 +26,7 @@ Partial Public Class VELVEREN
         If Chk_AdobeFlashPlayer.Checked Then
             Dim myVersion As Version = Environment.OSVersion.Version
 
-            If myVersion.Major.ToString >= "6" And myVersion.Minor.ToString > "1" Then
+            If myVersion.Major > 6 OrElse (myVersion.Major = 6 And myVersion.Minor > 1) Then
 
                 Chk_AdobeFlashPlayer.Checked = False
                 Chk_AdobeFlashPlayer.ForeColor = Color.Black
@@ -57,7 +57,7 @@ Partial Public Class VELVEREN
 
     Private Sub BTN_Export_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Export.Click, Btn_Options_Export.Click
         Dim fbd As FolderBrowserDialog = New FolderBrowserDialog()
-        fbd.ShowDialog()
+        If fbd.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         Dim result = fbd.SelectedPath
 
         If My.Computer.FileSystem.DirectoryExists(fbd.SelectedPath) Then
