@@ -88,7 +88,7 @@ Partial Public Class VELVEREN
                             ' Each row has its own Try, so one row that fails is logged and the
                             ' rest are still written.
                             Try
-                                Dim s As String = String.Join(Delimiter, ListView_Uninstall.Items(r).SubItems.ToListOfString)
+                                Dim s As String = String.Join(Delimiter, ListView_Uninstall.Items(r).SubItems.ToListOfString.Select(Function(v) If(v.Contains(Delimiter) OrElse v.Contains(""""), """" & v.Replace("""", """""") & """", v)))
                                 writer.WriteLine(s)
                             Catch ex As Exception
                                 Log(String.Format("Unable to write a line to the CSV file: {0}", ex.Message))
@@ -121,10 +121,8 @@ Partial Public Class VELVEREN
                     FolderBrowser.SelectedPath = PortableAppPath
                 End If
             End If
-            FolderBrowser.ShowDialog()
-            ' On Cancel SelectedPath keeps its old value, which matches PortableAppPath, so
-            ' nothing is saved.
-            If My.Computer.FileSystem.DirectoryExists(FolderBrowser.SelectedPath) Then
+            ' On Cancel nothing is saved.
+            If FolderBrowser.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso My.Computer.FileSystem.DirectoryExists(FolderBrowser.SelectedPath) Then
                 If FolderBrowser.SelectedPath <> PortableAppPath Then
                     Dim PortableRegKey As Microsoft.Win32.RegistryKey
                     ' Writing under HKLM needs an elevated process. The key is opened writable and
@@ -135,6 +133,7 @@ Partial Public Class VELVEREN
                     End If
                     PortableAppPath = FolderBrowser.SelectedPath
                     PortableRegKey.SetValue("PortableAppPath", PortableAppPath)
+                    PortableRegKey.Close()
                     MsgBox(String.Format("{0} {1}", Translate("Msg_PortableAppDownloadPathSetTo"), PortableAppPath), MsgBoxStyle.Information)
                     ' All three tooltips embed the path, so they are rebuilt whenever it changes.
                     ToolTip2.SetToolTip(PctBxPortableApps, String.Format("{0} {1}{2}{3}{4}{5}{6}{7}", Translate("ToolTip_PortableAppDownloadPath"), PortableAppPath, vbNewLine, vbNewLine, Translate("ToolTip_YouCanOpenPortableAppFolder"), vbNewLine, vbNewLine, Translate("ToolTip_YouCanChangePortableAppFolder")))
@@ -143,7 +142,7 @@ Partial Public Class VELVEREN
                 End If
             End If
         End If
-        If e.Button = Windows.Forms.MouseButtons.Right Then
+        If e.Button = Windows.Forms.MouseButtons.Right AndAlso PortableAppPath <> "NotSet" Then
             ' Explorer is given a folder that exists, so it opens that folder.
             If Not My.Computer.FileSystem.DirectoryExists(PortableAppPath) Then
                 My.Computer.FileSystem.CreateDirectory(PortableAppPath)
@@ -157,6 +156,7 @@ Partial Public Class VELVEREN
         ' When the app's key is missing, nothing happens and the checkbox keeps its state.
         PortableAppKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\RallaTixPortableApps\" & AppName, True)
         If PortableAppKey IsNot Nothing Then
+            PortableAppKey.Close()
             ' DeleteSubKey throws when the key still has subkeys.
             Registry.LocalMachine.DeleteSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\RallaTixPortableApps\" & AppName)
             AppCheck.Checked = False
@@ -180,6 +180,7 @@ Partial Public Class VELVEREN
                     End If
                     DownloadPath = FolderBrowser.SelectedPath
                     RegKey.SetValue("DownloadPath", DownloadPath)
+                    RegKey.Close()
                     MsgBox(String.Format("{0} {1} {2}: {3}", Translate("Msg_DownloadPathSetTo"), DownloadPath, Translate("from"), PreviousDownloadPath), MsgBoxStyle.Information)
                     Chk_Options_DownloadPathChange.Text = String.Format("{0}: {1}", Translate("Cache"), DownloadPath)
                     SetToolTips()
@@ -211,6 +212,7 @@ Partial Public Class VELVEREN
                 RegKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\RallaTix\Options")
             End If
             RegKey.SetValue("DownloadPath", DownloadPath)
+            RegKey.Close()
             ' The message is skipped when the flag is 0, which is how the forced re-check further
             ' down avoids showing it twice.
             If ITCacheFirstCheckDone = 1 Then

@@ -112,6 +112,11 @@ Public Class UninstallerTests
     Public Sub ExportWritesColumnsAndRows()
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString & ".csv")
         Dim sep As String = Globalization.CultureInfo.CurrentCulture.TextInfo.ListSeparator
+        ' A value holding the separator is quoted, so its row keeps five columns.
+        Using gamma As RegistryKey = Registry.LocalMachine.OpenSubKey(Wow & "RtxGamma" & Run, True)
+            gamma.SetValue("Publisher", "Gamma" & sep & " Inc")
+        End Using
+        Click(form.Button_Uninstaller_Refresh)
         Using New DialogAnswer(file)
             Click(form.Label_Uninstaller_Export)
         End Using
@@ -119,6 +124,7 @@ Public Class UninstallerTests
         IO.File.Delete(file)
         Assert.Equal(String.Join(sep, "Display Name", "Version", "Publisher", "Uninstall String", "Install Date"), lines(0))
         Assert.Contains(String.Join(sep, "Rallatest Alpha Editor", "1.2.3", "Alpha Soft", "MsiExec.exe /I{RTX-ALPHA" & Run & "}", ""), lines)
+        Assert.Contains(String.Join(sep, "Rallatest Gamma Tool", "7.0", """Gamma" & sep & " Inc""", "", ""), lines)
         Assert.Equal(form.ListView_Uninstall.Items.Count + 1, lines.Length)
     End Sub
 
