@@ -128,7 +128,7 @@ Partial Public Class VELVEREN
         Next
         Dim currVer As String
         currVer = My.Application.Info.Version.ToString
-        If currVer >= RallaTixProVersion Then
+        If CompareVersions(currVer, RallaTixProVersion) >= 0 Then
             Label_VersionInfo.ForeColor = Color.Green
             Label_VersionInfo.Text = String.Format("{0} {1}", Translate("Msg_YouAreRunningTheLatestVersion"), currVer)
         Else

@@ -496,10 +496,10 @@ Partial Public Class VELVEREN
     Sub SelfUpdate()
 
         If Me.Chk_Options_EnableRallaTixBetas.Checked Then
-            If My.Application.Info.Version.ToString() < Variables.RallaTixBetaVersion Then updater.ReportProgress(12, Variables.UpdateNeeded & System.Environment.NewLine)
+            If CompareVersions(My.Application.Info.Version.ToString(), Variables.RallaTixBetaVersion) < 0 Then updater.ReportProgress(12, Variables.UpdateNeeded & System.Environment.NewLine)
             If Command().ToUpper.ToString.Contains("/AUTO") Or Command().ToUpper.ToString.Contains("/S") = True And Me.Chk_Options_DisableRallaTixSelfUpdater.Checked = False Then
                 Variables.runsilently = 1
-                If My.Application.Info.Version.ToString() < Variables.RallaTixBetaVersion And Variables.PMPCAUTOUPDATE = True Then
+                If CompareVersions(My.Application.Info.Version.ToString(), Variables.RallaTixBetaVersion) < 0 And Variables.PMPCAUTOUPDATE = True Then
                     IO.Directory.CreateDirectory(path)
                     My.Computer.Network.DownloadFile(Variables.VELVERENUpdateDownloadBeta, path & "\RallaTixUpdaterBeta.exe")
                     Threading.Thread.Sleep(500)
@@ -507,7 +507,7 @@ Partial Public Class VELVEREN
                     Threading.Thread.Sleep(100)
                     End
                 End If
-            ElseIf My.Application.Info.Version.ToString() < Variables.RallaTixBetaVersion And Me.Chk_Options_DisableRallaTixSelfUpdater.Checked = False Then
+            ElseIf CompareVersions(My.Application.Info.Version.ToString(), Variables.RallaTixBetaVersion) < 0 And Me.Chk_Options_DisableRallaTixSelfUpdater.Checked = False Then
                 If Variables.PMPCAUTOUPDATE = True Then
                     If Not IO.Directory.Exists(path) Then
                         IO.Directory.CreateDirectory(path)
@@ -519,10 +519,10 @@ Partial Public Class VELVEREN
             End If
 
         Else
-            If My.Application.Info.Version.ToString() < Variables.RallaTixProVersion Then updater.ReportProgress(12, Variables.UpdateNeeded & System.Environment.NewLine)
+            If CompareVersions(My.Application.Info.Version.ToString(), Variables.RallaTixProVersion) < 0 Then updater.ReportProgress(12, Variables.UpdateNeeded & System.Environment.NewLine)
             If Command().ToUpper.ToString.Contains("/AUTO") Or Command().ToUpper.ToString.Contains("/S") = True And Me.Chk_Options_DisableRallaTixSelfUpdater.Checked = False Then
                 Variables.runsilently = 1
-                If My.Application.Info.Version.ToString() < Variables.RallaTixProVersion And Variables.PMPCAUTOUPDATE = True Then
+                If CompareVersions(My.Application.Info.Version.ToString(), Variables.RallaTixProVersion) < 0 And Variables.PMPCAUTOUPDATE = True Then
                     IO.Directory.CreateDirectory(path)
                     My.Computer.Network.DownloadFile(Variables.VELVERENUpdateDownload, path & "\RallaTixUpdater.exe")
                     Threading.Thread.Sleep(500)
@@ -530,7 +530,7 @@ Partial Public Class VELVEREN
                     Threading.Thread.Sleep(100)
                     End
                 End If
-            ElseIf My.Application.Info.Version.ToString() < Variables.RallaTixProVersion And Me.Chk_Options_DisableRallaTixSelfUpdater.Checked = False Then
+            ElseIf CompareVersions(My.Application.Info.Version.ToString(), Variables.RallaTixProVersion) < 0 And Me.Chk_Options_DisableRallaTixSelfUpdater.Checked = False Then
                 If Variables.PMPCAUTOUPDATE = True Then
                     If Not IO.Directory.Exists(path) Then
                         IO.Directory.CreateDirectory(path)

@@ -459,9 +459,8 @@ Partial Public Class VELVEREN
 
             If Value.StartsWith(WhoCrashedName) And Not Chk_WhoCrashed.Tag = "DisableAppScan" Then
                 ' The version taken from the display name is compared with WhoCrashedVer, not
-                ' DisplayVersion. When compared as text, the order is character by character, so
-                ' "10.0" sorts before "9.0".
-                If WinDirStatForeach < WhoCrashedVer And OutPut = "Outdated" Then
+                ' DisplayVersion.
+                If CompareVersions(WinDirStatForeach, WhoCrashedVer) < 0 And OutPut = "Outdated" Then
                     If ReScan = False Then
                         RTB.AppendText(Value & vbNewLine)
                     End If
@@ -470,7 +469,7 @@ Partial Public Class VELVEREN
                         Chk_WhoCrashed.Checked = True
                     End If
                     AppsHKCU += 1
-                ElseIf WinDirStatForeach >= WhoCrashedVer And OutPut = "Updated" Then
+                ElseIf CompareVersions(WinDirStatForeach, WhoCrashedVer) >= 0 And OutPut = "Updated" Then
                     Chk_WhoCrashed.ForeColor = UpdatedColor
                     If ReScan = False Then
                         RTB.AppendText(Value & vbNewLine)
@@ -481,7 +480,7 @@ Partial Public Class VELVEREN
             ' The same display-name version comparison used for WhoCrashed applies here against
             ' WinDirStatVer.
             If Value.StartsWith(WinDirStatName) And Not Chk_WinDirStat.Tag = "DisableAppScan" Then
-                If WinDirStatForeach < WinDirStatVer And OutPut = "Outdated" Then
+                If CompareVersions(WinDirStatForeach, WinDirStatVer) < 0 And OutPut = "Outdated" Then
                     If ReScan = False Then
                         RTB.AppendText(Value & vbNewLine)
                     End If
@@ -490,7 +489,7 @@ Partial Public Class VELVEREN
                         Chk_WinDirStat.Checked = True
                     End If
                     AppsHKCU += 1
-                ElseIf WinDirStatForeach >= WinDirStatVer And OutPut = "Updated" Then
+                ElseIf CompareVersions(WinDirStatForeach, WinDirStatVer) >= 0 And OutPut = "Updated" Then
                     Chk_WinDirStat.ForeColor = UpdatedColor
                     If ReScan = False Then
                         RTB.AppendText(Value & vbNewLine)

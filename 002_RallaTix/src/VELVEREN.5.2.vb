@@ -58,9 +58,9 @@ Partial Public Class VELVEREN
                 ' Version accepts two to four dot-separated numeric parts. Stripped values such as
                 ' "", "7" or "1..2" make this constructor throw, and On Error Resume Next moves
                 ' past the assignment, so convertTeminVer stays 0.0 and such an entry counts as
-                ' outdated, as an empty version does in the string checks. Checks that use
-                ' convertTeminVer compare Version objects part by part as numbers, so 10.0 ranks
-                ' above 9.5 and 1.10 above 1.9.
+                ' outdated, as an empty version does in the checks on installedVersion. Both kinds
+                ' of check compare versions part by part as numbers, so 10.0 ranks above 9.5 and
+                ' 1.10 above 1.9.
                 Dim convertTeminVer As New Version()
                 convertTeminVer = New Version(installedVersion)
 
@@ -73,15 +73,15 @@ Partial Public Class VELVEREN
                     ' when ReScan is False. On a rescan the color and the AppsHKLM count still
                     ' change, but the list text and the user's own ticks are left alone. Most
                     ' blocks below follow this same pattern.
-                    If installedVersion < UTorrentVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, UTorrentVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Utorrent.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Utorrent.Checked = True
                         ' AppsHKLM is never reset inside this method, so it accumulates across
                         ' calls. Two calls that each find one outdated program raise it by 2.
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= UTorrentVer And OutPut = "Updated" Then
-                        If subkey.ToString.Contains(UTorrentName) And installedVersion >= UTorrentVer Then
+                    ElseIf CompareVersions(installedVersion, UTorrentVer) >= 0 And OutPut = "Updated" Then
+                        If subkey.ToString.Contains(UTorrentName) And CompareVersions(installedVersion, UTorrentVer) >= 0 Then
                             Chk_Utorrent.ForeColor = UpdatedColor
                         End If
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
@@ -92,7 +92,7 @@ Partial Public Class VELVEREN
                 ' (extV) is compared.
                 If is64bit = 1 Then
                     If subkey.ToString.Contains(SevenZipName) Then
-                        If installedVersion < SevenZipVer And OutPut = "Outdated" Then
+                        If CompareVersions(installedVersion, SevenZipVer) < 0 And OutPut = "Outdated" Then
                             ' The outdated 7-Zip line is passed to updater.ReportProgress with 14
                             ' as the progress value instead of being appended to RTB here. The
                             ' updated line below still goes straight to RTB.
@@ -100,7 +100,7 @@ Partial Public Class VELVEREN
                             Chk_7Zip.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_7Zip.Checked = True
                             AppsHKLM = AppsHKLM + 1
-                        ElseIf installedVersion >= SevenZipVer And OutPut = "Updated" Then
+                        ElseIf CompareVersions(installedVersion, SevenZipVer) >= 0 And OutPut = "Updated" Then
                             Chk_7Zip.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
@@ -109,14 +109,14 @@ Partial Public Class VELVEREN
                     ' On machines where is64bit is not 1, 7-Zip is judged by the version found in
                     ' its display name, while the listed text still shows the DisplayVersion.
                     If subkey.ToString.Contains(SevenZipName) Then
-                        If extV < SevenZipVer And OutPut = "Outdated" Then
+                        If CompareVersions(extV, SevenZipVer) < 0 And OutPut = "Outdated" Then
                             ' As in the other 7-Zip branch, the outdated line goes through
                             ' updater.ReportProgress with 14 rather than RTB.AppendText.
                             If ReScan = False Then updater.ReportProgress(14, subkey & "  -  " & installedVersion)
                             Chk_7Zip.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_7Zip.Checked = True
                             AppsHKLM = AppsHKLM + 1
-                        ElseIf extV >= SevenZipVer And OutPut = "Updated" Then
+                        ElseIf CompareVersions(extV, SevenZipVer) >= 0 And OutPut = "Updated" Then
                             Chk_7Zip.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
@@ -140,12 +140,12 @@ Partial Public Class VELVEREN
                 ' judged against FlashPlayerVer on Chk_AdobeFlashPlayer. The "Plugin" and "NP"
                 ' blocks that follow both feed Chk_AdobeFlashPlugin and use FlashPluginVer.
                 If subkey.ToString.Contains("Adobe Flash Player") And subkey.ToString.Contains("ActiveX") Then
-                    If installedVersion < FlashPlayerVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, FlashPlayerVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_AdobeFlashPlayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AdobeFlashPlayer.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= FlashPlayerVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, FlashPlayerVer) >= 0 And OutPut = "Updated" Then
                         Chk_AdobeFlashPlayer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -153,23 +153,23 @@ Partial Public Class VELVEREN
                 ' This block and the "NP" block below share one checkbox. Each matching entry adds
                 ' to AppsHKLM on its own, so two outdated plugin entries count as two.
                 If subkey.ToString.Contains("Adobe Flash Player") And subkey.ToString.Contains("Plugin") Then
-                    If installedVersion < FlashPluginVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, FlashPluginVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_AdobeFlashPlugin.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AdobeFlashPlugin.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= FlashPluginVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, FlashPluginVer) >= 0 And OutPut = "Updated" Then
                         Chk_AdobeFlashPlugin.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains("Adobe Flash Player") And subkey.ToString.Contains("NP") Then
-                    If installedVersion < FlashPluginVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, FlashPluginVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_AdobeFlashPlugin.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AdobeFlashPlugin.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= FlashPluginVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, FlashPluginVer) >= 0 And OutPut = "Updated" Then
                         Chk_AdobeFlashPlugin.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -191,12 +191,12 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(ShockWaveName) Then
-                    If installedVersion < ShockWaveVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, ShockWaveVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_AdobeShockwave.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AdobeShockwave.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= ShockWaveVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, ShockWaveVer) >= 0 And OutPut = "Updated" Then
                         Chk_AdobeShockwave.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -204,12 +204,12 @@ Partial Public Class VELVEREN
                 ' The version is taken from the display name, and only the name is listed because
                 ' it already carries the number.
                 If subkey.ToString.Contains(AnyVideoName) Then
-                    If extV < AnyVideoVer And OutPut = "Outdated" Then
+                    If CompareVersions(extV, AnyVideoVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                         Chk_AnyVideoConverter.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AnyVideoConverter.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf extV >= AnyVideoVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(extV, AnyVideoVer) >= 0 And OutPut = "Updated" Then
                         Chk_AnyVideoConverter.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
@@ -217,34 +217,34 @@ Partial Public Class VELVEREN
                 ' Entries whose names also contain "FF" or "LAME" are not judged against
                 ' AudacityVer.
                 If subkey.ToString.Contains(AudacityName) And Not subkey.ToString.Contains("FF") And Not subkey.ToString.Contains("LAME") Then
-                    If installedVersion < AudacityVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, AudacityVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Audacity.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Audacity.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= AudacityVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, AudacityVer) >= 0 And OutPut = "Updated" Then
                         Chk_Audacity.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(AutoHotkeyName) Then
-                    If installedVersion < AutoHotkeyVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, AutoHotkeyVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_autohotkey.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_autohotkey.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= AutoHotkeyVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, AutoHotkeyVer) >= 0 And OutPut = "Updated" Then
                         Chk_autohotkey.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(AvantBrowserName) Then
-                    If installedVersion < AvantBrowserVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, AvantBrowserVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Avant.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Avant.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= AvantBrowserVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, AvantBrowserVer) >= 0 And OutPut = "Updated" Then
                         Chk_Avant.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -254,19 +254,19 @@ Partial Public Class VELVEREN
                     ' AVGVer. With AVGVer "15.0", the version "15.0.6030" is checked and "14.0.4"
                     ' is passed over in both passes.
                     If installedVersion.ToString.StartsWith(AVGVer) Then
-                        If installedVersion < AVGVer And OutPut = "Outdated" Then
+                        If CompareVersions(installedVersion, AVGVer) < 0 And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                             Chk_AVG.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_AVG.Checked = True
                             AppsHKLM = AppsHKLM + 1
-                        ElseIf installedVersion >= AVGVer And OutPut = "Updated" Then
+                        ElseIf CompareVersions(installedVersion, AVGVer) >= 0 And OutPut = "Updated" Then
                             Chk_AVG.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
                 End If
                 If subkey.ToString.Contains(CCleanerName) Then
-                    If installedVersion < CCleanerVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, CCleanerVer) < 0 And OutPut = "Outdated" Then
                         ' The outdated CCleaner line goes through updater.ReportProgress with 12
                         ' as the progress value rather than being appended to RTB.
                         If ReScan = False And OutPut = "Outdated" Then updater.ReportProgress(12, subkey & "  -  " & installedVersion)
@@ -275,51 +275,51 @@ Partial Public Class VELVEREN
                         ' rescan made while FirstCheck is still True ticks it again.
                         If FirstCheck = True Then CHk_CCleaner.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= CCleanerVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, CCleanerVer) >= 0 And OutPut = "Updated" Then
                         CHk_CCleaner.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(CDBurnerXPName) Then
-                    If installedVersion < CDBurnerXPVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, CDBurnerXPVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_CDBurnerXP.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_CDBurnerXP.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= CDBurnerXPVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, CDBurnerXPVer) >= 0 And OutPut = "Updated" Then
                         Chk_CDBurnerXP.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(ClassicShellName) Then
-                    If installedVersion < ClassicShellVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, ClassicShellVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_OpenShell.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_OpenShell.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= ClassicShellVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, ClassicShellVer) >= 0 And OutPut = "Updated" Then
                         Chk_OpenShell.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SCCM2007TookitName) Then
-                    If installedVersion < SCCM2007TookitVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, SCCM2007TookitVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_SCCM2007Tookit.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SCCM2007Tookit.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= SCCM2007TookitVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, SCCM2007TookitVer) >= 0 And OutPut = "Updated" Then
                         Chk_SCCM2007Tookit.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(CoreFTPName) Then
-                    If installedVersion < CoreFTPVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, CoreFTPVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_CoreFTP.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_CoreFTP.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= CoreFTPVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, CoreFTPVer) >= 0 And OutPut = "Updated" Then
                         Chk_CoreFTP.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -327,68 +327,68 @@ Partial Public Class VELVEREN
                 ' CPU-Z, like the other extV blocks, is judged by the number in its display name
                 ' and listed by name only.
                 If subkey.ToString.Contains(CPUZName) Then
-                    If extV < CPUZVer And OutPut = "Outdated" Then
+                    If CompareVersions(extV, CPUZVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                         Chk_CPUZ.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_CPUZ.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf extV >= CPUZVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(extV, CPUZVer) >= 0 And OutPut = "Updated" Then
                         Chk_CPUZ.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
                 ' HWMonitor is judged by the number in its display name and listed by name only.
                 If subkey.ToString.Contains(HWMonitorName) Then
-                    If extV < HWMonitorVer And OutPut = "Outdated" Then
+                    If CompareVersions(extV, HWMonitorVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                         Chk_CPUIDHWMonitor.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_CPUIDHWMonitor.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf extV >= HWMonitorVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(extV, HWMonitorVer) >= 0 And OutPut = "Updated" Then
                         Chk_CPUIDHWMonitor.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(DaemonName) Then
-                    If installedVersion < DaemonVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, DaemonVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_DAEMONToolsLite.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_DAEMONToolsLite.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= DaemonVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, DaemonVer) >= 0 And OutPut = "Updated" Then
                         Chk_DAEMONToolsLite.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(DavMailName) Then
-                    If installedVersion < DavMailVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, DavMailVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_DavMail.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_DavMail.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= DavMailVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, DavMailVer) >= 0 And OutPut = "Updated" Then
                         Chk_DavMail.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(DriverBootserName) Then
-                    If installedVersion < DriverBootserVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, DriverBootserVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_DriverBooster.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_DriverBooster.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= DriverBootserVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, DriverBootserVer) >= 0 And OutPut = "Updated" Then
                         Chk_DriverBooster.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(EditPadLiteName) Then
-                    If installedVersion < EditPadLiteVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, EditPadLiteVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_EditPadLite.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_EditPadLite.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= EditPadLiteVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, EditPadLiteVer) >= 0 And OutPut = "Updated" Then
                         Chk_EditPadLite.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -401,23 +401,23 @@ Partial Public Class VELVEREN
                     If ReScan = False And OutPut = "Updated" Then RTB.AppendText(subkey & Environment.NewLine)
                 End If
                 If subkey.ToString.Contains(EvernoteName) Then
-                    If installedVersion < EvernoteVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, EvernoteVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Evernote.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Evernote.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= EvernoteVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, EvernoteVer) >= 0 And OutPut = "Updated" Then
                         Chk_Evernote.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(FeedDemonName) Then
-                    If installedVersion < FeedDemonVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, FeedDemonVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_FeedDemon.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_FeedDemon.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= FeedDemonVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, FeedDemonVer) >= 0 And OutPut = "Updated" Then
                         Chk_FeedDemon.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -434,23 +434,23 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(Foobar2000Name) Then
-                    If installedVersion < Foobar2000Ver And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, Foobar2000Ver) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Foobar2000.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Foobar2000.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= Foobar2000Ver And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, Foobar2000Ver) >= 0 And OutPut = "Updated" Then
                         Chk_Foobar2000.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(FoxitReaderName) Then
-                    If installedVersion < FoxitReaderVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, FoxitReaderVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_FoxitReader.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_FoxitReader.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= FoxitReaderVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, FoxitReaderVer) >= 0 And OutPut = "Updated" Then
                         Chk_FoxitReader.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -458,34 +458,34 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(FreeDownloadManagerName) Then
                     ' Free Download Manager is judged by the number stripped from its display
                     ' name.
-                    If extV < FreeDownloadManagerVer And OutPut = "Outdated" Then
+                    If CompareVersions(extV, FreeDownloadManagerVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                         Chk_FreeDownloadManager.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_FreeDownloadManager.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf extV >= FreeDownloadManagerVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(extV, FreeDownloadManagerVer) >= 0 And OutPut = "Updated" Then
                         Chk_FreeDownloadManager.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(FTPRushName) Then
-                    If installedVersion < FTPRushVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, FTPRushVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_FTPRush.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_FTPRush.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= FTPRushVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, FTPRushVer) >= 0 And OutPut = "Updated" Then
                         Chk_FTPRush.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(GimpName) Then
-                    If installedVersion < GimpVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, GimpVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Gimp.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Gimp.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= GimpVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, GimpVer) >= 0 And OutPut = "Updated" Then
                         Chk_Gimp.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -503,12 +503,12 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(GOMPlayerName) Then
-                    If installedVersion < GOMPlayerVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, GOMPlayerVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_GOMPlayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_GOMPlayer.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= GOMPlayerVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, GOMPlayerVer) >= 0 And OutPut = "Updated" Then
                         Chk_GOMPlayer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -528,67 +528,67 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(GoogleEarthName) Then
-                    If installedVersion < GoogleEarthVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, GoogleEarthVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_GoogleEarth.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_GoogleEarth.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= GoogleEarthVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, GoogleEarthVer) >= 0 And OutPut = "Updated" Then
                         Chk_GoogleEarth.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(HotspotName) Then
-                    If installedVersion < HotspotVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, HotspotVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_HotspotShield.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_HotspotShield.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= HotspotVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, HotspotVer) >= 0 And OutPut = "Updated" Then
                         Chk_HotspotShield.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(IcloudName) Then
-                    If installedVersion < IcloudVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, IcloudVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Icloud.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Icloud.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= IcloudVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, IcloudVer) >= 0 And OutPut = "Updated" Then
                         Chk_Icloud.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(ImgBurnName) Then
-                    If installedVersion < ImgBurnVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, ImgBurnVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Imgburn.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Imgburn.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= ImgBurnVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, ImgBurnVer) >= 0 And OutPut = "Updated" Then
                         Chk_Imgburn.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(IrfanViewName) Then
-                    If installedVersion < IrfanViewVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, IrfanViewVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_IrFanView.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_IrFanView.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= IrfanViewVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, IrfanViewVer) >= 0 And OutPut = "Updated" Then
                         Chk_IrFanView.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(iTunesName) Then
-                    If installedVersion < iTunesVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, iTunesVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_iTunes.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_iTunes.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= iTunesVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, iTunesVer) >= 0 And OutPut = "Updated" Then
                         Chk_iTunes.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -657,23 +657,23 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(JetAudioName) Then
-                    If installedVersion < JetAudioVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, JetAudioVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_jetAudioBasic.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_jetAudioBasic.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= JetAudioVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, JetAudioVer) >= 0 And OutPut = "Updated" Then
                         Chk_jetAudioBasic.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(KeePassName) Then
-                    If installedVersion < KeePassVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, KeePassVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_KeePass.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_KeePass.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= KeePassVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, KeePassVer) >= 0 And OutPut = "Updated" Then
                         Chk_KeePass.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -690,12 +690,12 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(LaunchyName) And OutPut = "Outdated" Then
-                    If extV < LaunchyVer And OutPut = "Outdated" Then
+                    If CompareVersions(extV, LaunchyVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                         Chk_Launchy.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Launchy.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf extV >= LaunchyVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(extV, LaunchyVer) >= 0 And OutPut = "Updated" Then
                         Chk_Launchy.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
@@ -704,35 +704,35 @@ Partial Public Class VELVEREN
                 ' capitalization are skipped. The LibreOfficeName match itself stays
                 ' case-sensitive.
                 If subkey.ToString.Contains(LibreOfficeName) And Not subkey.ToString.ToUpper.Contains("HELP") Then
-                    If installedVersion < LibreOfficeVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, LibreOfficeVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_LibreOffice.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_LibreOffice.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= LibreOfficeVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, LibreOfficeVer) >= 0 And OutPut = "Updated" Then
                         Chk_LibreOffice.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 ' MagicISO is judged by the number in its display name and listed by name only.
                 If subkey.ToString.Contains(MagicISOName) Then
-                    If extV < MagicISOVer And OutPut = "Outdated" Then
+                    If CompareVersions(extV, MagicISOVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                         Chk_MagicISOCHK.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MagicISOCHK.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf extV >= MagicISOVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(extV, MagicISOVer) >= 0 And OutPut = "Updated" Then
                         Chk_MagicISOCHK.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(MalwarebytesAEName) Then
-                    If installedVersion < MalwarebytesAEVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, MalwarebytesAEVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_MalwareBytesAntiExploit.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MalwareBytesAntiExploit.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= MalwarebytesAEVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, MalwarebytesAEVer) >= 0 And OutPut = "Updated" Then
                         Chk_MalwareBytesAntiExploit.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -740,34 +740,34 @@ Partial Public Class VELVEREN
                 ' Display names containing "Exploit" are left to the Anti-Exploit block above, so
                 ' they are not also judged against MalwarebytesVer.
                 If subkey.ToString.Contains(MalwarebytesName) And Not subkey.ToString.Contains("Exploit") Then
-                    If installedVersion < MalwarebytesVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, MalwarebytesVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Malwarebytes.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Malwarebytes.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= MalwarebytesVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, MalwarebytesVer) >= 0 And OutPut = "Updated" Then
                         Chk_Malwarebytes.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(MediaInfoName) Then
-                    If installedVersion < MediaInfoVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, MediaInfoVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_MediaInfo.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MediaInfo.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= MediaInfoVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, MediaInfoVer) >= 0 And OutPut = "Updated" Then
                         Chk_MediaInfo.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(MSEName) Then
-                    If installedVersion < MSEVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, MSEVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_MSEAntivirus.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MSEAntivirus.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= MSEVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, MSEVer) >= 0 And OutPut = "Updated" Then
                         Chk_MSEAntivirus.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -775,7 +775,7 @@ Partial Public Class VELVEREN
                 ' Entries whose uppercase name contains "SDK" are not judged as the Silverlight
                 ' runtime.
                 If subkey.ToString.Contains(SilverlightName) And Not subkey.ToString.ToUpper.Contains("SDK") Then
-                    If installedVersion < SilverlightVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, SilverlightVer) < 0 And OutPut = "Outdated" Then
                         ' As with CCleaner, the outdated line goes through updater.ReportProgress
                         ' with 12 instead of RTB.
                         If ReScan = False And OutPut = "Outdated" Then updater.ReportProgress(12, subkey & "  -  " & installedVersion)
@@ -783,7 +783,7 @@ Partial Public Class VELVEREN
                         ' The checkbox follows FirstCheck here, not ReScan.
                         If FirstCheck = True Then Chk_MSSilverlight.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= SilverlightVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, SilverlightVer) >= 0 And OutPut = "Updated" Then
                         Chk_MSSilverlight.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -791,12 +791,12 @@ Partial Public Class VELVEREN
                 ' Entries whose names contain "EXCEL" in any case are not judged as
                 ' WorldWideTelescope.
                 If subkey.ToString.Contains(WorldWideTelescopeName) And Not subkey.ToString.ToUpper.Contains("EXCEL") Then
-                    If installedVersion < WorldWideTelescopeVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, WorldWideTelescopeVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_WorldWideTelescope.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WorldWideTelescope.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= WorldWideTelescopeVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, WorldWideTelescopeVer) >= 0 And OutPut = "Updated" Then
                         Chk_WorldWideTelescope.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -827,80 +827,80 @@ Partial Public Class VELVEREN
                 ' Mp3tag is judged by the number in its display name, but the listed text shows
                 ' the DisplayVersion.
                 If subkey.ToString.Contains(Mp3tagName) Then
-                    If extV < Mp3tagVer And OutPut = "Outdated" Then
+                    If CompareVersions(extV, Mp3tagVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_MP3Tag.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MP3Tag.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf extV >= Mp3tagVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(extV, Mp3tagVer) >= 0 And OutPut = "Updated" Then
                         Chk_MP3Tag.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 ' MPC holds the text searched for in the display name.
                 If subkey.ToString.Contains(MPC) Then
-                    If installedVersion < MPCVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, MPCVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_MPC.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MPC.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= MPCVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, MPCVer) >= 0 And OutPut = "Updated" Then
                         Chk_MPC.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(NokiaPCName) Then
-                    If installedVersion < NokiaPCVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, NokiaPCVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_NokiaPC.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_NokiaPC.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= NokiaPCVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, NokiaPCVer) >= 0 And OutPut = "Updated" Then
                         Chk_NokiaPC.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(NokiaOVIName) Then
-                    If installedVersion < NokiaOVIVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, NokiaOVIVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_NokiaOVI.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_NokiaOVI.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= NokiaOVIVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, NokiaOVIVer) >= 0 And OutPut = "Updated" Then
                         Chk_NokiaOVI.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(NotepadPlusName) Then
-                    If installedVersion < NotepadPlusVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, NotepadPlusVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_NotePad.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_NotePad.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= NotepadPlusVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, NotepadPlusVer) >= 0 And OutPut = "Updated" Then
                         Chk_NotePad.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(NoteTabLightName) Then
-                    If installedVersion < NotepadPlusVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, NotepadPlusVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         chk_NoteTabLight.ForeColor = OutdatedColor
                         If ReScan = False Then chk_NoteTabLight.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= NotepadPlusVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, NotepadPlusVer) >= 0 And OutPut = "Updated" Then
                         chk_NoteTabLight.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 ' Entries whose uppercase name contains "HELP" are skipped, as with LibreOffice.
                 If subkey.ToString.Contains(OpenOfficeName) And Not subkey.ToString.ToUpper.Contains("HELP") Then
-                    If installedVersion < OpenOfficeVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, OpenOfficeVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_OpenOffice.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_OpenOffice.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= OpenOfficeVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, OpenOfficeVer) >= 0 And OutPut = "Updated" Then
                         Chk_OpenOffice.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -908,12 +908,12 @@ Partial Public Class VELVEREN
                 ' Display names that contain OperaName and also, in any case, "OPERATIONS", "SIBE"
                 ' or "PXE" are not judged as Opera.
                 If subkey.ToString.Contains(OperaName) And Not subkey.ToString.ToUpper.Contains("OPERATIONS") And Not subkey.ToString.ToUpper.Contains("SIBE") And Not subkey.ToString.ToUpper.Contains("PXE") Then
-                    If installedVersion < OperaVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, OperaVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Opera.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Opera.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= OperaVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, OperaVer) >= 0 And OutPut = "Updated" Then
                         Chk_Opera.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -921,80 +921,80 @@ Partial Public Class VELVEREN
                 ' Entries whose names contain "GUEST" in any case are not judged against
                 ' VirtualBoxVer.
                 If subkey.ToString.Contains(VirtualBoxName) And Not subkey.ToString.ToUpper.Contains("GUEST") Then
-                    If installedVersion < VirtualBoxVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, VirtualBoxVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_VirtualBox.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_VirtualBox.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= VirtualBoxVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, VirtualBoxVer) >= 0 And OutPut = "Updated" Then
                         Chk_VirtualBox.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(OriginName) Then
-                    If installedVersion < OriginVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, OriginVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_EAApp.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_EAApp.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= OriginVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, OriginVer) >= 0 And OutPut = "Updated" Then
                         Chk_EAApp.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(owncloudName) Then
-                    If installedVersion < owncloudVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, owncloudVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_OwnCloud.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_OwnCloud.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= owncloudVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, owncloudVer) >= 0 And OutPut = "Updated" Then
                         Chk_OwnCloud.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(PaintName) Then
-                    If installedVersion < PaintVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, PaintVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Paint.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Paint.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= PaintVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, PaintVer) >= 0 And OutPut = "Updated" Then
                         Chk_Paint.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(PdfeditName) Then
-                    If installedVersion < PdfeditVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, PdfeditVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_PDFedit.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_PDFedit.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= PdfeditVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, PdfeditVer) >= 0 And OutPut = "Updated" Then
                         Chk_PDFedit.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(PeaZipName) Then
                     ' PeaZip is judged by the number in its display name and listed by name only.
-                    If extV < PeaZipVer And OutPut = "Outdated" Then
+                    If CompareVersions(extV, PeaZipVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                         Chk_PeaZip.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_PeaZip.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf extV >= PeaZipVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(extV, PeaZipVer) >= 0 And OutPut = "Updated" Then
                         Chk_PeaZip.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
                 ' Entries whose names contain "UPLOAD" in any case are not judged as Picasa.
                 If subkey.ToString.Contains(PicasaName) And Not subkey.ToString.ToUpper.Contains("UPLOAD") Then
-                    If installedVersion < PicasaVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, PicasaVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Picasa.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Picasa.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= PicasaVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, PicasaVer) >= 0 And OutPut = "Updated" Then
                         Chk_Picasa.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1012,12 +1012,12 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(PNotesName) Then
-                    If installedVersion < PNotesVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, PNotesVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_PNotes.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_PNotes.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= PNotesVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, PNotesVer) >= 0 And OutPut = "Updated" Then
                         Chk_PNotes.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1029,12 +1029,12 @@ Partial Public Class VELVEREN
                     If ReScan = False And OutPut = "Updated" Then RTB.AppendText(subkey & Environment.NewLine)
                 End If
                 If subkey.ToString.Contains(ProcessHackerName) Then
-                    If installedVersion < ProcessHackerVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, ProcessHackerVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_ProcessHacker.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_ProcessHacker.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= ProcessHackerVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, ProcessHackerVer) >= 0 And OutPut = "Updated" Then
                         Chk_ProcessHacker.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1051,89 +1051,89 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(PuTTYName) Then
-                    If installedVersion < PuTTYVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, PuTTYVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Putty.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Putty.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= PuTTYVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, PuTTYVer) >= 0 And OutPut = "Updated" Then
                         Chk_Putty.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(qBittorrentName) Then
-                    If installedVersion < qBittorrentVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, qBittorrentVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_QBTorrent.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_QBTorrent.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= qBittorrentVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, qBittorrentVer) >= 0 And OutPut = "Updated" Then
                         Chk_QBTorrent.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(QuicktimeName) Then
-                    If installedVersion < QuicktimeVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, QuicktimeVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_AppleQuicktime.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AppleQuicktime.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= QuicktimeVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, QuicktimeVer) >= 0 And OutPut = "Updated" Then
                         Chk_AppleQuicktime.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(RealPlayerName) Then
-                    If installedVersion < RealPlayerVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, RealPlayerVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_RealPlayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_RealPlayer.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= RealPlayerVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, RealPlayerVer) >= 0 And OutPut = "Updated" Then
                         Chk_RealPlayer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(RevoName) Then
-                    If installedVersion < RevoVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, RevoVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Revo.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Revo.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= RevoVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, RevoVer) >= 0 And OutPut = "Updated" Then
                         Chk_Revo.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SafariName) Then
-                    If installedVersion < SafariVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, SafariVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Safari.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Safari.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= SafariVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, SafariVer) >= 0 And OutPut = "Updated" Then
                         Chk_Safari.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SamsungKies3Name) Then
-                    If installedVersion < SamsungKies3Ver And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, SamsungKies3Ver) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_SamsungKies.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SamsungKies.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= SamsungKies3Ver And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, SamsungKies3Ver) >= 0 And OutPut = "Updated" Then
                         Chk_SamsungKies.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SandboxieName) Then
-                    If installedVersion < SandboxieVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, SandboxieVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         CHk_SanBoxie.ForeColor = OutdatedColor
                         If ReScan = False Then CHk_SanBoxie.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= SandboxieVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, SandboxieVer) >= 0 And OutPut = "Updated" Then
                         CHk_SanBoxie.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1151,45 +1151,45 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(SMPlayerName) Then
-                    If installedVersion < SMPlayerVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, SMPlayerVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_SMPlayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SMPlayer.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= SMPlayerVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, SMPlayerVer) >= 0 And OutPut = "Updated" Then
                         Chk_SMPlayer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SonyPCName) Then
-                    If installedVersion < SonyPCVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, SonyPCVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_SonyPC.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SonyPC.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= SonyPCVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, SonyPCVer) >= 0 And OutPut = "Updated" Then
                         Chk_SonyPC.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SpybotName) Then
-                    If installedVersion < SpybotVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, SpybotVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Spybot.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Spybot.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= SpybotVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, SpybotVer) >= 0 And OutPut = "Updated" Then
                         Chk_Spybot.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(StartupDelayerName) Then
-                    If installedVersion < StartupDelayerVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, StartupDelayerVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_StartupDelayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_StartupDelayer.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= StartupDelayerVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, StartupDelayerVer) >= 0 And OutPut = "Updated" Then
                         Chk_StartupDelayer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1201,34 +1201,34 @@ Partial Public Class VELVEREN
                     If ReScan = False And OutPut = "Updated" Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                 End If
                 If subkey.ToString.Contains(SumatraPDFName) Then
-                    If installedVersion < SumatraPDFVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, SumatraPDFVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_SumatraPDF.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SumatraPDF.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= SumatraPDFVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, SumatraPDFVer) >= 0 And OutPut = "Updated" Then
                         Chk_SumatraPDF.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SuperAntiSpywareName) Then
-                    If installedVersion < SuperAntiSpywareVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, SuperAntiSpywareVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_SUPERAntiSpyware.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SUPERAntiSpyware.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= SuperAntiSpywareVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, SuperAntiSpywareVer) >= 0 And OutPut = "Updated" Then
                         Chk_SUPERAntiSpyware.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(TeamSpeakName) Then
-                    If installedVersion < TeamSpeakVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, TeamSpeakVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_TeamSpeak.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_TeamSpeak.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= TeamSpeakVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, TeamSpeakVer) >= 0 And OutPut = "Updated" Then
                         Chk_TeamSpeak.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1246,124 +1246,124 @@ Partial Public Class VELVEREN
                 End If
                 ' TeraCopy is judged by the number in its display name and listed by name only.
                 If subkey.ToString.Contains(TeraCopyName) Then
-                    If extV < TeraCopyVer And OutPut = "Outdated" Then
+                    If CompareVersions(extV, TeraCopyVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                         Chk_TeraCopy.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_TeraCopy.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf extV >= TeraCopyVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(extV, TeraCopyVer) >= 0 And OutPut = "Updated" Then
                         Chk_TeraCopy.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(TortoiseSVNName) Then
-                    If installedVersion < TortoiseSVNVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, TortoiseSVNVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_TortoiseSVN.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_TortoiseSVN.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= TortoiseSVNVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, TortoiseSVNVer) >= 0 And OutPut = "Updated" Then
                         Chk_TortoiseSVN.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(SimpleSystemTweakerName) Then
-                    If installedVersion < SimpleSystemTweakerVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, SimpleSystemTweakerVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_SimpleSystemTweaker.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_SimpleSystemTweaker.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= SimpleSystemTweakerVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, SimpleSystemTweakerVer) >= 0 And OutPut = "Updated" Then
                         Chk_SimpleSystemTweaker.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(WindowsRepairName) Then
-                    If installedVersion < WindowsRepairVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, WindowsRepairVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_WindowsRepair.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WindowsRepair.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= WindowsRepairVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, WindowsRepairVer) >= 0 And OutPut = "Updated" Then
                         Chk_WindowsRepair.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(UPlayName) Then
-                    If installedVersion < UPlayVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, UPlayVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Uplay.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Uplay.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= UPlayVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, UPlayVer) >= 0 And OutPut = "Updated" Then
                         Chk_Uplay.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(UncheckyName) Then
-                    If installedVersion < UncheckyVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, UncheckyVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Unchecky.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Unchecky.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= UncheckyVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, UncheckyVer) >= 0 And OutPut = "Updated" Then
                         Chk_Unchecky.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(VLCName) Then
-                    If installedVersion < VLCVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, VLCVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_VLCPlayer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_VLCPlayer.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= VLCVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, VLCVer) >= 0 And OutPut = "Updated" Then
                         Chk_VLCPlayer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(VuzeName) Then
-                    If installedVersion < VuzeVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, VuzeVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Vuze.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Vuze.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= VuzeVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, VuzeVer) >= 0 And OutPut = "Updated" Then
                         Chk_Vuze.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 ' WhoCrashed is judged by the number in its display name and listed by name only.
                 If subkey.ToString.Contains(WhoCrashedName) Then
-                    If extV < WhoCrashedVer And OutPut = "Outdated" Then
+                    If CompareVersions(extV, WhoCrashedVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                         Chk_WhoCrashed.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WhoCrashed.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf extV >= WhoCrashedVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(extV, WhoCrashedVer) >= 0 And OutPut = "Updated" Then
                         Chk_WhoCrashed.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(WinampName) Then
-                    If installedVersion < WinampVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, WinampVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_WinAMP.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WinAMP.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= WinampVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, WinampVer) >= 0 And OutPut = "Updated" Then
                         Chk_WinAMP.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 ' WinDirStat is judged by the number in its display name and listed by name only.
                 If subkey.ToString.Contains(WinDirStatName) Then
-                    If extV < WinDirStatVer And OutPut = "Outdated" Then
+                    If CompareVersions(extV, WinDirStatVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                         chk_WinDirStat.ForeColor = OutdatedColor
                         If ReScan = False Then chk_WinDirStat.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf extV >= WinDirStatVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(extV, WinDirStatVer) >= 0 And OutPut = "Updated" Then
                         chk_WinDirStat.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & Environment.NewLine)
                     End If
@@ -1372,46 +1372,46 @@ Partial Public Class VELVEREN
                 ' entries under this KeyPath are passed over in both passes.
                 If subfold = True Then
                     If subkey.ToString.Contains(WinRARName) Then
-                        If installedVersion < WinRARVer And OutPut = "Outdated" Then
+                        If CompareVersions(installedVersion, WinRARVer) < 0 And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                             Chk_Winrar.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_Winrar.Checked = True
                             AppsHKLM = AppsHKLM + 1
-                        ElseIf installedVersion >= WinRARVer And OutPut = "Updated" Then
+                        ElseIf CompareVersions(installedVersion, WinRARVer) >= 0 And OutPut = "Updated" Then
                             Chk_Winrar.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
                     End If
                 End If
                 If subkey.ToString.Contains(WinSCPName) Then
-                    If installedVersion < WinSCPVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, WinSCPVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_WinSCP.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WinSCP.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= WinSCPVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, WinSCPVer) >= 0 And OutPut = "Updated" Then
                         Chk_WinSCP.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(WinUAEName) Then
-                    If installedVersion < WinUAEVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, WinUAEVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_WinUAE.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WinUAE.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= WinUAEVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, WinUAEVer) >= 0 And OutPut = "Updated" Then
                         Chk_WinUAE.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(WireSharkName) Then
-                    If installedVersion < WireSharkVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, WireSharkVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Wireshark.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Wireshark.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= WireSharkVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, WireSharkVer) >= 0 And OutPut = "Updated" Then
                         Chk_Wireshark.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1419,12 +1419,12 @@ Partial Public Class VELVEREN
                 ' Wise Registry Cleaner is judged by the number in its display name, but the
                 ' listed text shows the DisplayVersion.
                 If subkey.ToString.Contains(WiseRegistryCleanerName) Then
-                    If extV < WiseRegistryCleanerVer And OutPut = "Outdated" Then
+                    If CompareVersions(extV, WiseRegistryCleanerVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_WiseRegistryCleaner.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_WiseRegistryCleaner.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf extV >= WiseRegistryCleanerVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(extV, WiseRegistryCleanerVer) >= 0 And OutPut = "Updated" Then
                         Chk_WiseRegistryCleaner.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1437,12 +1437,12 @@ Partial Public Class VELVEREN
                     If ReScan = False And OutPut = "Updated" Then RTB.AppendText(subkey & Environment.NewLine)
                 End If
                 If subkey.ToString.Contains(ZonerPhotoName) Then
-                    If installedVersion < ZonerPhotoVer And OutPut = "Outdated" Then
+                    If CompareVersions(installedVersion, ZonerPhotoVer) < 0 And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Zoner.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Zoner.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf installedVersion >= ZonerPhotoVer And OutPut = "Updated" Then
+                    ElseIf CompareVersions(installedVersion, ZonerPhotoVer) >= 0 And OutPut = "Updated" Then
                         Chk_Zoner.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1455,4 +1455,15 @@ Partial Public Class VELVEREN
         Next
         Key.Close()
     End Sub
+
+    ''' <summary>
+    ''' Compares two version strings part by part as numbers when both parse as a Version, so
+    ''' "10.0" ranks above "9.5"; otherwise as plain strings.
+    ''' </summary>
+    Private Shared Function CompareVersions(ByVal first As String, ByVal second As String) As Integer
+        Dim firstVer As Version = Nothing
+        Dim secondVer As Version = Nothing
+        If Version.TryParse(first, firstVer) AndAlso Version.TryParse(second, secondVer) Then Return firstVer.CompareTo(secondVer)
+        Return String.CompareOrdinal(first, second)
+    End Function
 End Class

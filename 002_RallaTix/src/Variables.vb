@@ -155,9 +155,9 @@ Module Variables
 
 #Region "Software Defintions"
     ''' <summary>
-    ''' Each application has a Name and a Ver string kept side by side. Ver is raw text, and
-    ''' compared as strings "10.0" sorts before "9.0" because "1" comes before "9". That is why the
-    ''' comparison goes through the matching VerConverted field further down, where one exists.
+    ''' Each application has a Name and a Ver string kept side by side. Ver is raw text; the scans
+    ''' compare it through CompareVersions, or through the matching VerConverted field further down,
+    ''' so that "10.0" ranks above "9.0".
     ''' Every field here is Nothing until filled, and Version.Parse throws on Nothing, so a version
     ''' has to be read before it is converted.
     ''' </summary>

@@ -71,6 +71,19 @@ Public Class ScanTests
     End Sub
 
     <Fact>
+    Public Sub VersionWithMoreDigitsIsNotOutdated()
+        RegisterApp(Registry.LocalMachine, "ScanTestSevenZip", "Seven Zip", "10.0.0.0")
+        Try
+            Using form As VELVEREN = OpenMainForm()
+                Assert.Equal(Variables.UpdatedColor, form.Chk_7Zip.ForeColor)
+                Assert.False(form.Chk_7Zip.Checked)
+            End Using
+        Finally
+            UnregisterApp(Registry.LocalMachine, "ScanTestSevenZip")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SixtyFourBitMachineGetsTheX64Download()
         Using form As VELVEREN = OpenMainForm()
             Assert.EndsWith("/VLCx64Download.exe", Variables.VLCDownload)
