@@ -572,26 +572,29 @@ Partial Public Class VELVEREN
         For Each Key As RegistryKey In {Registry.LocalMachine.OpenSubKey(UninstallKey), Registry.LocalMachine.OpenSubKey("SOFTWARE\Wow6432Node\Microsoft\Windows\CurrentVersion\Uninstall"), Registry.CurrentUser.OpenSubKey(UninstallKey)}
             If Key Is Nothing Then Continue For
             For Each SubKey As String In Key.GetSubKeyNames()
-                Dim Entry As RegistryKey = Key.OpenSubKey(SubKey)
-                If Entry.GetValue("DisplayName", "").ToString.Contains(AppName) AndAlso Entry.GetValue("UninstallString") IsNot Nothing Then
-                    Try
-                        Dim Uninstall As String = Entry.GetValue("UninstallString").ToString().Replace("/I", "/X")
-                        If Uninstall.Contains("Msi") = True Or Uninstall.Contains("msi") = True Then
-                            Uninstall = Uninstall.Replace("msiexec.exe", "").Replace("Msiexec.exe", "").Replace("MsiExec.exe", "")
-                            Dim AppUninstall As Process = Process.Start(winRoot + "msiexec.exe", Uninstall + " /qb /norestart")
-                            While Not AppUninstall.HasExited()
-                                Application.DoEvents()
-                                System.Threading.Thread.Sleep(250)
-                            End While
-                        Else
-                            Shell(Uninstall, AppWinStyle.MinimizedFocus)
-                        End If
-                    Catch ex As Exception
-                        MsgBox(String.Format("{0} {1}", Translate("Msg_ErrorExecutingUninstall"), ex.Message), MsgBoxStyle.Exclamation, Translate("Msg_Error"))
-                    End Try
-                    Exit Sub
-                End If
+                Using Entry As RegistryKey = Key.OpenSubKey(SubKey)
+                    If Entry.GetValue("DisplayName", "").ToString.Contains(AppName) AndAlso Entry.GetValue("UninstallString") IsNot Nothing Then
+                        Try
+                            Dim Uninstall As String = Entry.GetValue("UninstallString").ToString().Replace("/I", "/X")
+                            If Uninstall.Contains("Msi") = True Or Uninstall.Contains("msi") = True Then
+                                Uninstall = Uninstall.Replace("msiexec.exe", "").Replace("Msiexec.exe", "").Replace("MsiExec.exe", "")
+                                Dim AppUninstall As Process = Process.Start(winRoot + "msiexec.exe", Uninstall + " /qb /norestart")
+                                While Not AppUninstall.HasExited()
+                                    Application.DoEvents()
+                                    System.Threading.Thread.Sleep(250)
+                                End While
+                            Else
+                                Shell(Uninstall, AppWinStyle.MinimizedFocus)
+                            End If
+                        Catch ex As Exception
+                            MsgBox(String.Format("{0} {1}", Translate("Msg_ErrorExecutingUninstall"), ex.Message), MsgBoxStyle.Exclamation, Translate("Msg_Error"))
+                        End Try
+                        Key.Close()
+                        Exit Sub
+                    End If
+                End Using
             Next
+            Key.Close()
         Next
     End Sub
 
