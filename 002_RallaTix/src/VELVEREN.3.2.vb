@@ -18,11 +18,10 @@ Partial Public Class VELVEREN
         CheckConnections()
 
         Dim osVersion As Version = Environment.OSVersion.Version
-        ' These are string comparisons. For example, Windows 8 reports 6.2: "6" >= "6" and "2" >
-        ' "1", so Win8orHigher is set.
-        If osVersion.Major.ToString() >= "6" And osVersion.Minor.ToString() > "1" Or osVersion.Major.ToString() >= "7" Then
+        ' For example, Windows 8 reports 6.2 and Windows 10 reports 10.0, so Win8orHigher is set.
+        If osVersion.Major > 6 OrElse (osVersion.Major = 6 And osVersion.Minor > 1) Then
             Win8orHigher = True
-        ElseIf osVersion.Major.ToString() <= "5" Then
+        ElseIf osVersion.Major <= 5 Then
             XPorLower = True
         End If
 
