@@ -20,9 +20,9 @@ Partial Public Class VELVEREN
             'all programs are installed in the order they are checked
             Wininstaller("Msiexec")
             Dim filesize As Integer
-            updater.ReportProgress(CInt("30"), "Verifying " & AppName & " Download URL And Size")
+            updater.ReportProgress(30, "Verifying " & AppName & " Download URL And Size")
             Try
-                If Variables.DebugMode Then updater.ReportProgress(CInt("30"), "DEBUG: URL " & Download)
+                If Variables.DebugMode Then updater.ReportProgress(30, "DEBUG: URL " & Download)
                 If Download.ToUpper.Contains("FTP://") Then
                     Dim request As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create(Download)
                     request.Method = System.Net.WebRequestMethods.Ftp.GetFileSize
@@ -40,38 +40,38 @@ Partial Public Class VELVEREN
                     request.Abort()
                     response.Close()
                 End If
-                updater.ReportProgress(CInt("30"), "Successfully Verified " & AppName & " Download URL And Size")
+                updater.ReportProgress(30, "Successfully Verified " & AppName & " Download URL And Size")
                 Try
                     If Variables.Passcode.ToUpper.Contains("SKIPDOWNLOAD") = True And Variables.DebugMode = True Then
-                        updater.ReportProgress(CInt("30"), "DEBUG: Skip download enabled")
-                        updater.ReportProgress(CInt("30"), "DEBUG: Filesize (" & Math.Round(filesize / 1048576, 2) & " MB)")
+                        updater.ReportProgress(30, "DEBUG: Skip download enabled")
+                        updater.ReportProgress(30, "DEBUG: Filesize (" & Math.Round(filesize / 1048576, 2) & " MB)")
                         Exit Sub
                     End If
                 Catch ex As Exception
 
                     Variables.DidUpdateFail = 1
                     Variables.ExitCode = "DEBUG: Failed to check Filesize"
-                    updater.ReportProgress(CInt("16"), "DEBUG: Failed to check Filesize")
+                    updater.ReportProgress(16, "DEBUG: Failed to check Filesize")
                     Exit Sub
                 End Try
                 ' Report Progress 30 = Downloading ProgramName
                 Try
                     Dim Psize As String
                     Psize = " (" & Math.Round(filesize / 1048576, 2) & " MB)"
-                    updater.ReportProgress(CInt("30"), "Downloading " & AppName & Psize)
+                    updater.ReportProgress(30, "Downloading " & AppName & Psize)
                     My.Computer.Network.DownloadFile(Download, DownloadPath & "\" & LocalFile, "", "", False, 5000, True)
                     ' Report Progress 16 = Program Downloaded
-                    updater.ReportProgress(CInt("16"), "" & AppName & " Downloaded Successfully")
+                    updater.ReportProgress(16, "" & AppName & " Downloaded Successfully")
 
                 Catch failed As Exception
-                    updater.ReportProgress(CInt("16"), "Download Failed")
+                    updater.ReportProgress(16, "Download Failed")
                     Variables.DidUpdateFail = 1
                     Variables.ExitCode = "Download Failed"
                     Exit Sub
 
                 End Try
                 If Me.Chk_Options_DownloadOnlyMode.Checked = True Then
-                    updater.ReportProgress(CInt("16"), Translate("DownloadOnlyModeEnabledSkippingInstall"))
+                    updater.ReportProgress(16, Translate("DownloadOnlyModeEnabledSkippingInstall"))
                 ElseIf updater.CancellationPending = False Then
                     Try
                         ' Report Progress 16 = Program Installing
@@ -83,10 +83,10 @@ Partial Public Class VELVEREN
                             Next
                         Next
                         If Me.Chk_Options_DisableSilentInstallOfApps.Checked = True Or ManualInstall = True Then
-                            updater.ReportProgress(CInt("16"), "Installing " & AppName & " Manually")
+                            updater.ReportProgress(16, "Installing " & AppName & " Manually")
                             ProcessSwitch = ""
                         Else
-                            updater.ReportProgress(CInt("16"), "Installing " & AppName & " Please Wait")
+                            updater.ReportProgress(16, "Installing " & AppName & " Please Wait")
                         End If
 
                         If MSI = True Then
@@ -97,8 +97,8 @@ Partial Public Class VELVEREN
 
                         Dim proc As New ProcessStartInfo
                         proc.FileName = ProcessPath
-                        If Variables.DebugMode Then updater.ReportProgress(CInt("30"), "DEBUG: installer path is: " & ProcessPath)
-                        If Variables.DebugMode Then updater.ReportProgress(CInt("30"), "DEBUG: Switch is: " & ProcessSwitch)
+                        If Variables.DebugMode Then updater.ReportProgress(30, "DEBUG: installer path is: " & ProcessPath)
+                        If Variables.DebugMode Then updater.ReportProgress(30, "DEBUG: Switch is: " & ProcessSwitch)
                         proc.Arguments = " " & ProcessSwitch
                         Dim exe As New Process
                         exe.EnableRaisingEvents = True
@@ -123,18 +123,18 @@ Partial Public Class VELVEREN
 
                         If OptionUpdate = False Then Variables.updateapplied = 1
 
-                        updater.ReportProgress(CInt("16"), "Install Complete Exit Code " & exe.ExitCode & System.Environment.NewLine)
+                        updater.ReportProgress(16, "Install Complete Exit Code " & exe.ExitCode & System.Environment.NewLine)
 
 
                     Catch installfailed As Exception
                         ' Report Progress 16 = Failed To Install
-                        updater.ReportProgress(CInt("16"), "" & AppName & " Failed to start installation of " & DownloadPath & "\" & LocalFile)
+                        updater.ReportProgress(16, "" & AppName & " Failed to start installation of " & DownloadPath & "\" & LocalFile)
                         Variables.DidUpdateFail = 1
                         Variables.ExitCode = "Failed To Start Install"
                         Exit Sub
                     End Try
                 Else
-                    updater.ReportProgress(CInt("16"), "Skipping " & AppName & " since update process is cancelling")
+                    updater.ReportProgress(16, "Skipping " & AppName & " since update process is cancelling")
                 End If
                 Try
                     If Me.Chk_Options_DeleteDesktopShortcuts.Checked = True Then
@@ -145,14 +145,14 @@ Partial Public Class VELVEREN
                         SHChangeNotify(134217728, 0, 0, 0)
                     End If
                 Catch updatefailed As Exception
-                    updater.ReportProgress(CInt("16"), "" & AppName & " Failed to delete the desktop shortcut")
+                    updater.ReportProgress(16, "" & AppName & " Failed to delete the desktop shortcut")
                     Variables.DidUpdateFail = 1
                     Variables.ExitCode = "Failed To Delete Desktop Shortcut"
                     Exit Sub
                 End Try
 
             Catch failed As Exception
-                updater.ReportProgress(CInt("16"), "Failed to verify file Size from URL")
+                updater.ReportProgress(16, "Failed to verify file Size from URL")
                 Variables.DidUpdateFail = 1
                 Variables.ExitCode = "Download Verify Failed"
                 Exit Sub
@@ -160,7 +160,7 @@ Partial Public Class VELVEREN
             End Try
 
         Else
-            updater.ReportProgress(CInt("16"), "Skipping " & AppName & " since update process is cancelling")
+            updater.ReportProgress(16, "Skipping " & AppName & " since update process is cancelling")
 
         End If
         ' The rescan paints the boxes, their group headers and the log box, which belong to the
@@ -199,19 +199,19 @@ Partial Public Class VELVEREN
     ''' </summary>
     Public Sub PortableAppSub(ByVal AppName As String, ByVal Version As String, ByVal Download As String, ByVal LocalFile As String, ByVal PortablePath As String)
         If updater.CancellationPending = True Then
-            updater.ReportProgress(CInt("16"), "Skipping " & AppName & " since update process is cancelling")
+            updater.ReportProgress(16, "Skipping " & AppName & " since update process is cancelling")
             Exit Sub
         End If
         Try
-            updater.ReportProgress(CInt("30"), "Downloading " & AppName & " " & Version)
-            If Variables.DebugMode Then updater.ReportProgress(CInt("30"), "DEBUG: URL " & Download)
+            updater.ReportProgress(30, "Downloading " & AppName & " " & Version)
+            If Variables.DebugMode Then updater.ReportProgress(30, "DEBUG: URL " & Download)
             My.Computer.Network.DownloadFile(Download, PortablePath & "\" & LocalFile, "", "", False, 5000, True)
             Using PortableAppKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\RallaTixPortableApps\" & AppName)
                 PortableAppKey.SetValue("Version", Version)
             End Using
-            updater.ReportProgress(CInt("16"), Translate("PortableDownloadSuccessfully") & ": " & AppName & " " & Version)
+            updater.ReportProgress(16, Translate("PortableDownloadSuccessfully") & ": " & AppName & " " & Version)
         Catch failed As Exception
-            updater.ReportProgress(CInt("16"), AppName & " Download Failed")
+            updater.ReportProgress(16, AppName & " Download Failed")
             Variables.DidUpdateFail = 1
             Variables.ExitCode = "Download Failed"
         End Try
@@ -373,7 +373,7 @@ Partial Public Class VELVEREN
 
                 If Variables.KillPrograms = True Then
                     oProcess.Kill()
-                    updater.ReportProgress(CInt("32"), processtocheck & " was closed")
+                    updater.ReportProgress(32, processtocheck & " was closed")
                 Else
                     itcount = 2
                 End If
@@ -385,7 +385,7 @@ Partial Public Class VELVEREN
 
             If count >= 1 Then
                 If openwarning = 1 Then
-                    updater.ReportProgress(CInt("32"), System.Environment.NewLine & "This update requires " & processtocheck & " to be closed. Please close " & processtocheck & " and update process will begin." & System.Environment.NewLine)
+                    updater.ReportProgress(32, System.Environment.NewLine & "This update requires " & processtocheck & " to be closed. Please close " & processtocheck & " and update process will begin." & System.Environment.NewLine)
                     openwarning += 1
                 End If
                 Threading.Thread.Sleep(2000)
@@ -436,7 +436,7 @@ Partial Public Class VELVEREN
 
             If count > 3 Then
                 If openwarning = 1 Then
-                    updater.ReportProgress(CInt("32"), "Another install is running please wait " & TimeOfDay)
+                    updater.ReportProgress(32, "Another install is running please wait " & TimeOfDay)
                     openwarning += 1
                 End If
                 Threading.Thread.Sleep(4000)
@@ -444,7 +444,7 @@ Partial Public Class VELVEREN
 
 
         End While
-        If openwarning > 1 Then updater.ReportProgress(CInt("32"), "Install finished " & TimeOfDay & System.Environment.NewLine)
+        If openwarning > 1 Then updater.ReportProgress(32, "Install finished " & TimeOfDay & System.Environment.NewLine)
 
     End Sub
 

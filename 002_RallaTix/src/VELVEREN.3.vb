@@ -37,10 +37,10 @@ Partial Public Class VELVEREN
 
         Dim StartupFolder As String = Application.StartupPath
 
-        updater.ReportProgress(CInt("98"), String.Format("RallaTix {0} | {1} | {2}{3}", My.Application.Info.Version, LblRallaTixVersion.Text, DateTime.Now, vbNewLine))
+        updater.ReportProgress(98, String.Format("RallaTix {0} | {1} | {2}{3}", My.Application.Info.Version, LblRallaTixVersion.Text, DateTime.Now, vbNewLine))
 
         If RestorePointCreate = True And AppsToInstall >= 1 Then
-            updater.ReportProgress(CInt("55"), String.Format("{0}{1}", Translate("CreatingRestorePoint"), vbNewLine))
+            updater.ReportProgress(55, String.Format("{0}{1}", Translate("CreatingRestorePoint"), vbNewLine))
             RestorePointComplete = False
             restorepoint.RunWorkerAsync()
             Do Until restorepoint.IsBusy = False Or RestorePointComplete = True
@@ -55,7 +55,7 @@ Partial Public Class VELVEREN
             osinfox = " x86"
         End If
         Dim commandparams As ReadOnlyCollection(Of String) = My.Application.CommandLineArgs
-        If runsilently = 1 Then updater.ReportProgress(CInt("98"), String.Format("{0} {1} {2}", Translate("RunWith"), Command().ToUpper(), Translate("Switch")))
+        If runsilently = 1 Then updater.ReportProgress(98, String.Format("{0} {1} {2}", Translate("RunWith"), Command().ToUpper(), Translate("Switch")))
 
         Try
             Log("OS: " & My.Computer.Info.OSFullName & osinfox & vbNewLine)
@@ -2585,7 +2585,7 @@ Partial Public Class VELVEREN
         End If
 
         If (runsilently = 1) Then Thread.Sleep(2000)
-        updater.ReportProgress(CInt("40"), String.Format("{0}{1} {2}", vbNewLine, Translate("PmpUpdateComplete"), DateTime.Now))
+        updater.ReportProgress(40, String.Format("{0}{1} {2}", vbNewLine, Translate("PmpUpdateComplete"), DateTime.Now))
 
         Invoke(New MethodInvoker(Sub()
                                      For Each child As Control In FlowLayoutPanel_AppsMain.Controls
