@@ -27,8 +27,8 @@ Partial Public Class VELVEREN
         Dim UninstallKeyHKCUX86 As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Uninstall", False)
         Dim Subkey As RegistryKey
         Dim Value As String
-        Dim DisplayNameForeach As String
-        Dim WinDirStatForeach As String
+        Dim DisplayVersionForeach As String
+        Dim NameVersionForeach As String
 
         ' This handle is opened for writing but serves only the existence check below. The loop
         ' enumerates UninstallKeyHKCUX86 instead.
@@ -50,8 +50,8 @@ Partial Public Class VELVEREN
             Subkey = Registry.CurrentUser.OpenSubKey(uninstallkey & "" & Value, False)
             ' This is reset for every entry so that appended log lines are written in black.
             RTB.SelectionColor = Color.Black
-            DisplayNameForeach = String.Empty
-            WinDirStatForeach = String.Empty
+            DisplayVersionForeach = String.Empty
+            NameVersionForeach = String.Empty
             ' Entries without a DisplayName get a placeholder name and keep an empty version
             ' string. New Version("") throws for them.
             If Subkey.GetValue("DisplayName") Is Nothing Then
@@ -60,21 +60,20 @@ Partial Public Class VELVEREN
                 ' The loop variable is overwritten with the display name, so the subkey name is no
                 ' longer available after this line.
                 Value = Subkey.GetValue("DisplayName")
-                ' Despite its name, this variable holds the DisplayVersion value.
-                DisplayNameForeach = Subkey.GetValue("DisplayVersion")
+                DisplayVersionForeach = Subkey.GetValue("DisplayVersion")
                 ' Only digits and dots are kept. For example, "1.2.3 (x64)" becomes "1.2.3" and
                 ' "v2.10-beta" becomes "2.10".
-                DisplayNameForeach = Regex.Replace(DisplayNameForeach.ToString, "[^0-9.]", "")
+                DisplayVersionForeach = Regex.Replace(DisplayVersionForeach.ToString, "[^0-9.]", "")
                 ' This is the digit-and-dot part of the display name. For example, "Tool 1.1.2"
                 ' becomes "1.1.2". Only the WhoCrashed and WinDirStat checks use it.
-                WinDirStatForeach = Regex.Replace(Value.ToString, "[^0-9.]", "")
+                NameVersionForeach = Regex.Replace(Value.ToString, "[^0-9.]", "")
             End If
             Subkey.Close()
 
                 ' Version needs two to four numeric parts. "5" or an empty string fails here, and
                 ' such an entry only reaches the display-name checks below.
                 Dim v1 As Version = Nothing
-                If Not Version.TryParse(DisplayNameForeach, v1) Then
+                If Not Version.TryParse(DisplayVersionForeach, v1) Then
                     v1 = Nothing
                     If Not Value.StartsWith(WhoCrashedName) AndAlso Not Value.StartsWith(WinDirStatName) Then
                         Continue For
@@ -91,7 +90,7 @@ Partial Public Class VELVEREN
                     If ReScan = False Then
                         ' Log lines have the form "Name  -  1.2.3". Some applications below log
                         ' the name only.
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                     Chk_Atom.ForeColor = OutdatedColor
                     ' Checked is only ever set, never cleared, and only while FirstCheck is True.
@@ -103,7 +102,7 @@ Partial Public Class VELVEREN
                 ElseIf v1 >= AtomVerConverted And OutPut = "Updated" Then
                     Chk_Atom.ForeColor = UpdatedColor
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                 End If
                 ' This runs on any name match in either pass, whatever the version outcome.
@@ -114,7 +113,7 @@ Partial Public Class VELVEREN
                 If Value.StartsWith(AmazonMusicName) And Not Chk_AmazonMusic.Tag = "DisableAppScan" Then
                     If v1 < AmazonMusicVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                         Chk_AmazonMusic.ForeColor = OutdatedColor
                         If FirstCheck = True Then
@@ -124,7 +123,7 @@ Partial Public Class VELVEREN
                     ElseIf v1 >= AmazonMusicVerConverted And OutPut = "Updated" Then
                         Chk_AmazonMusic.ForeColor = UpdatedColor
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                     End If
                 End If
@@ -132,7 +131,7 @@ Partial Public Class VELVEREN
                 If Value.StartsWith(BraveName) And Not Chk_Brave.Tag = "DisableAppScan" Then
                     If v1 < BraveVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                         Chk_Brave.ForeColor = OutdatedColor
                         If FirstCheck = True Then
@@ -142,7 +141,7 @@ Partial Public Class VELVEREN
                     ElseIf v1 >= BraveVerConverted And OutPut = "Updated" Then
                         Chk_Brave.ForeColor = UpdatedColor
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                     End If
                     If Is64bit = True Then
@@ -153,7 +152,7 @@ Partial Public Class VELVEREN
                 If Value.StartsWith(CodeblocksName) And Not Chk_Codeblocks.Tag = "DisableAppScan" Then
                     If v1 < CodeblocksVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                         Chk_Codeblocks.ForeColor = OutdatedColor
                         If FirstCheck = True Then
@@ -163,7 +162,7 @@ Partial Public Class VELVEREN
                     ElseIf v1 >= CodeblocksVerConverted And OutPut = "Updated" Then
                         Chk_Codeblocks.ForeColor = UpdatedColor
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                     End If
                 End If
@@ -173,7 +172,7 @@ Partial Public Class VELVEREN
                 If Value.StartsWith(DiscordName) And Not Chk_Discord.Tag = "DisableAppScan" And Not Value.Contains("PTB") And Not Value.Contains("Beta") Then
                 If v1 < DiscordVerConverted And OutPut = "Outdated" Then
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                     Chk_Discord.ForeColor = OutdatedColor
                     If FirstCheck = True Then
@@ -183,7 +182,7 @@ Partial Public Class VELVEREN
                 ElseIf v1 >= DiscordVerConverted And OutPut = "Updated" Then
                     Chk_Discord.ForeColor = UpdatedColor
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                 End If
             End If
@@ -191,7 +190,7 @@ Partial Public Class VELVEREN
             If Value.StartsWith(EtcherName) And Not Chk_Etcher.Tag = "DisableAppScan" Then
                 If v1 < EtcherVerConverted And OutPut = "Outdated" Then
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                     Chk_Etcher.ForeColor = OutdatedColor
                     If FirstCheck = True Then
@@ -210,7 +209,7 @@ Partial Public Class VELVEREN
                 If Value.StartsWith(FiddlerName) And Not Chk_Fiddler.Tag = "DisableAppScan" Then
                     If v1 < FiddlerVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                         Chk_Fiddler.ForeColor = OutdatedColor
                         If FirstCheck = True Then
@@ -220,7 +219,7 @@ Partial Public Class VELVEREN
                     ElseIf v1 >= FiddlerVerConverted And OutPut = "Updated" Then
                         Chk_Fiddler.ForeColor = UpdatedColor
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                     End If
                 End If
@@ -250,7 +249,7 @@ Partial Public Class VELVEREN
             If Value.StartsWith(GitHubDesktopName) AndAlso Not Value.ToLower.Contains("deployment tool") AndAlso Not Chk_GitHubDesktop.Tag = "DisableAppScan" Then
                 If v1 < GitHubDesktopVerConverted And OutPut = "Outdated" Then
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                     Chk_GitHubDesktop.ForeColor = OutdatedColor
                     If FirstCheck = True Then
@@ -260,7 +259,7 @@ Partial Public Class VELVEREN
                 ElseIf v1 >= GitHubDesktopVerConverted And OutPut = "Updated" Then
                     Chk_GitHubDesktop.ForeColor = UpdatedColor
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                 End If
             End If
@@ -270,7 +269,7 @@ Partial Public Class VELVEREN
             If Value.StartsWith(ChromeName) And Not Chk_GoogleChrome.Tag = "DisableAppScan" And Not Value.StartsWith("Backup") Then
                 If v1 < ChromeVerConverted And OutPut = "Outdated" Then
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                     Chk_GoogleChrome.ForeColor = OutdatedColor
                     If FirstCheck = True Then
@@ -280,7 +279,7 @@ Partial Public Class VELVEREN
                 ElseIf v1 >= ChromeVerConverted And OutPut = "Updated" Then
                     Chk_GoogleChrome.ForeColor = UpdatedColor
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                 End If
                 If Is64bit = True Then
@@ -313,7 +312,7 @@ Partial Public Class VELVEREN
             If Value.StartsWith(OperaName) And Not Chk_Opera.Tag = "DisableAppScan" And Not Value.ToUpper.Contains("OPERATION") And Not Value.ToUpper.Contains("MAN") And Not Value.ToUpper.Contains("SIBE") And Not Value.ToUpper.Contains("PXE") And Not Value.ToUpper.Contains("KONICA") And Not Value.ToUpper.Contains("NEON") And Not Value.ToUpper.Contains("BETA") And Not Value.ToUpper.Contains("GX") Then
                 If v1 < OperaVerConverted And OutPut = "Outdated" Then
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                     Chk_Opera.ForeColor = OutdatedColor
                     If FirstCheck = True Then
@@ -336,7 +335,7 @@ Partial Public Class VELVEREN
                 If Value.StartsWith(ResilioSyncName) And Not Chk_ResilioSync.Tag = "DisableAppScan" And Not Value.Contains("Home") And Not Value.Contains("Family") And Not Value.Contains("Business") Then
                     If v1 < ResilioSyncVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                         Chk_ResilioSync.ForeColor = OutdatedColor
                         If FirstCheck = True Then
@@ -346,7 +345,7 @@ Partial Public Class VELVEREN
                     ElseIf v1 >= ResilioSyncVerConverted And OutPut = "Updated" Then
                         Chk_ResilioSync.ForeColor = UpdatedColor
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                     End If
                     If Is64bit = True Then
@@ -357,7 +356,7 @@ Partial Public Class VELVEREN
                 If Value.StartsWith(SumatraPDFName) And Not Chk_SumatraPDF.Tag = "DisableAppScan" And Not Value.Contains("Home") And Not Value.Contains("Family") And Not Value.Contains("Business") Then
                     If v1 < SumatraPDFVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                         Chk_SumatraPDF.ForeColor = OutdatedColor
                         If FirstCheck = True Then
@@ -367,7 +366,7 @@ Partial Public Class VELVEREN
                     ElseIf v1 >= SumatraPDFVerConverted And OutPut = "Updated" Then
                         Chk_SumatraPDF.ForeColor = UpdatedColor
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                     End If
                 End If
@@ -375,7 +374,7 @@ Partial Public Class VELVEREN
                 If Value.StartsWith(TelegramName) And Not Chk_Telegram.Tag = "DisableAppScan" Then
                 If v1 < TelegramVerConverted And OutPut = "Outdated" Then
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                     Chk_Telegram.ForeColor = OutdatedColor
                     If FirstCheck = True Then
@@ -393,7 +392,7 @@ Partial Public Class VELVEREN
             If Value.StartsWith(ViberName) And Not Chk_Viber.Tag = "DisableAppScan" Then
                 If v1 < ViberVerConverted And OutPut = "Outdated" Then
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                     Chk_Viber.ForeColor = OutdatedColor
                     If FirstCheck = True Then
@@ -406,7 +405,7 @@ Partial Public Class VELVEREN
                         Chk_Viber.ForeColor = UpdatedColor
                     End If
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                 End If
 
@@ -416,7 +415,7 @@ Partial Public Class VELVEREN
                 If Value.StartsWith(VivaldiName) And Not Chk_Vivaldi.Tag = "DisableAppScan" And Not Value.Contains("Snapshots") Then
                     If v1 < VivaldiVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                         Chk_Vivaldi.ForeColor = OutdatedColor
                         If FirstCheck = True Then
@@ -426,7 +425,7 @@ Partial Public Class VELVEREN
                     ElseIf v1 >= VivaldiVerConverted And OutPut = "Updated" Then
                         Chk_Vivaldi.ForeColor = UpdatedColor
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                     End If
                     If Is64bit = True Then
@@ -437,7 +436,7 @@ Partial Public Class VELVEREN
             If Value.StartsWith(WhatsAppName) And Not Chk_WhatsApp.Tag = "DisableAppScan" Then
                     If v1 < WhatsAppVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                         Chk_WhatsApp.ForeColor = OutdatedColor
                         If FirstCheck = True Then
@@ -447,7 +446,7 @@ Partial Public Class VELVEREN
                     ElseIf v1 >= WhatsAppVerConverted And OutPut = "Updated" Then
                         Chk_WhatsApp.ForeColor = UpdatedColor
                         If ReScan = False Then
-                            RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                            RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                         End If
                     End If
                     ' This check depends on X64AppX64OS being 1, not on Is64bit as the other
@@ -460,7 +459,7 @@ Partial Public Class VELVEREN
             If Value.StartsWith(WhoCrashedName) And Not Chk_WhoCrashed.Tag = "DisableAppScan" Then
                 ' The version taken from the display name is compared with WhoCrashedVer, not
                 ' DisplayVersion.
-                If CompareVersions(WinDirStatForeach, WhoCrashedVer) < 0 And OutPut = "Outdated" Then
+                If CompareVersions(NameVersionForeach, WhoCrashedVer) < 0 And OutPut = "Outdated" Then
                     If ReScan = False Then
                         RTB.AppendText(Value & vbNewLine)
                     End If
@@ -469,7 +468,7 @@ Partial Public Class VELVEREN
                         Chk_WhoCrashed.Checked = True
                     End If
                     AppsHKCU += 1
-                ElseIf CompareVersions(WinDirStatForeach, WhoCrashedVer) >= 0 And OutPut = "Updated" Then
+                ElseIf CompareVersions(NameVersionForeach, WhoCrashedVer) >= 0 And OutPut = "Updated" Then
                     Chk_WhoCrashed.ForeColor = UpdatedColor
                     If ReScan = False Then
                         RTB.AppendText(Value & vbNewLine)
@@ -480,7 +479,7 @@ Partial Public Class VELVEREN
             ' The same display-name version comparison used for WhoCrashed applies here against
             ' WinDirStatVer.
             If Value.StartsWith(WinDirStatName) And Not Chk_WinDirStat.Tag = "DisableAppScan" Then
-                If CompareVersions(WinDirStatForeach, WinDirStatVer) < 0 And OutPut = "Outdated" Then
+                If CompareVersions(NameVersionForeach, WinDirStatVer) < 0 And OutPut = "Outdated" Then
                     If ReScan = False Then
                         RTB.AppendText(Value & vbNewLine)
                     End If
@@ -489,7 +488,7 @@ Partial Public Class VELVEREN
                         Chk_WinDirStat.Checked = True
                     End If
                     AppsHKCU += 1
-                ElseIf CompareVersions(WinDirStatForeach, WinDirStatVer) >= 0 And OutPut = "Updated" Then
+                ElseIf CompareVersions(NameVersionForeach, WinDirStatVer) >= 0 And OutPut = "Updated" Then
                     Chk_WinDirStat.ForeColor = UpdatedColor
                     If ReScan = False Then
                         RTB.AppendText(Value & vbNewLine)
@@ -500,7 +499,7 @@ Partial Public Class VELVEREN
             If Value.StartsWith(WPSOfficeName) And Not Chk_WPSOffice.Tag = "DisableAppScan" Then
                 If v1 < WPSOfficeVerConverted And OutPut = "Outdated" Then
                     If ReScan = False Then
-                        RTB.AppendText(Value & "  -  " & DisplayNameForeach & vbNewLine)
+                        RTB.AppendText(Value & "  -  " & DisplayVersionForeach & vbNewLine)
                     End If
                     Chk_WPSOffice.ForeColor = OutdatedColor
                     If FirstCheck = True Then

@@ -57,12 +57,12 @@ Partial Public Class VELVEREN
                 Dim extV = System.Text.RegularExpressions.Regex.Replace(subkey.ToString(), "[^0-9.]", "")
                 ' Version accepts two to four dot-separated numeric parts. Stripped values such as
                 ' "", "7" or "1..2" make this constructor throw, and On Error Resume Next moves
-                ' past the assignment, so convertTeminVer stays 0.0 and such an entry counts as
+                ' past the assignment, so installedVersionConverted stays 0.0 and such an entry counts as
                 ' outdated, as an empty version does in the checks on installedVersion. Both kinds
                 ' of check compare versions part by part as numbers, so 10.0 ranks above 9.5 and
                 ' 1.10 above 1.9.
-                Dim convertTeminVer As New Version()
-                convertTeminVer = New Version(installedVersion)
+                Dim installedVersionConverted As New Version()
+                installedVersionConverted = New Version(installedVersion)
 
                 ' The tests below are separate Ifs, not ElseIf, so one display name can satisfy
                 ' several of them and every matching block runs. String.Contains is a
@@ -126,12 +126,12 @@ Partial Public Class VELVEREN
                     ' Adobe AIR is compared as a Version against AirVerConverted, so multi-digit
                     ' parts order numerically. "Not >=" treats anything that is not at or above
                     ' the known version as outdated.
-                    If Not convertTeminVer >= AirVerConverted And OutPut = "Outdated" Then
+                    If Not installedVersionConverted >= AirVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_AdobeAir.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AdobeAir.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf convertTeminVer >= AirVerConverted And OutPut = "Updated" Then
+                    ElseIf installedVersionConverted >= AirVerConverted And OutPut = "Updated" Then
                         Chk_AdobeAir.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -180,12 +180,12 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains("Adobe Reader ") And Not subkey.ToString.Contains("Spelling") And Not subkey.ToString.Contains("Fonts") Then
                     ' Reader is compared as a Version against ReaderVerConverted, so 11.0.10 ranks
                     ' above 11.0.9.
-                    If Not convertTeminVer >= ReaderVerConverted And OutPut = "Outdated" Then
+                    If Not installedVersionConverted >= ReaderVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_AdobeReader.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_AdobeReader.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf convertTeminVer >= ReaderVerConverted And OutPut = "Updated" Then
+                    ElseIf installedVersionConverted >= ReaderVerConverted And OutPut = "Updated" Then
                         Chk_AdobeReader.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -423,12 +423,12 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(FileZillaName) Then
-                    If Not convertTeminVer >= FileZilaVerConvered And OutPut = "Outdated" Then
+                    If Not installedVersionConverted >= FileZilaVerConvered And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_FileZilla.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_FileZilla.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf convertTeminVer >= FileZilaVerConvered And OutPut = "Updated" Then
+                    ElseIf installedVersionConverted >= FileZilaVerConvered And OutPut = "Updated" Then
                         Chk_FileZilla.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -492,12 +492,12 @@ Partial Public Class VELVEREN
                 End If
                 If subkey.ToString.Contains(GlaryUtilitiesName) Then
                     ' Glary Utilities is compared as a Version against GlaryUtilitiesVerCoverted.
-                    If Not convertTeminVer >= GlaryUtilitiesVerCoverted And OutPut = "Outdated" Then
+                    If Not installedVersionConverted >= GlaryUtilitiesVerCoverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_GlaryUtilities.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_GlaryUtilities.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf convertTeminVer >= GlaryUtilitiesVerCoverted And OutPut = "Updated" Then
+                    ElseIf installedVersionConverted >= GlaryUtilitiesVerCoverted And OutPut = "Updated" Then
                         Chk_GlaryUtilities.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -517,12 +517,12 @@ Partial Public Class VELVEREN
                 If subkey.ToString.Contains(ChromeName) And Not subkey.ToString.Contains("Backup") Then
                     ' Chrome is compared as a Version, which keeps parts such as 40.0.2214.115 in
                     ' numeric order.
-                    If Not convertTeminVer >= ChromeVerConverted And OutPut = "Outdated" Then
+                    If Not installedVersionConverted >= ChromeVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_GoogleChrome.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_GoogleChrome.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf convertTeminVer >= ChromeVerConverted And OutPut = "Updated" Then
+                    ElseIf installedVersionConverted >= ChromeVerConverted And OutPut = "Updated" Then
                         Chk_GoogleChrome.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -602,12 +602,12 @@ Partial Public Class VELVEREN
                     ' judged as the runtime. This test uses subkey.Contains directly; it behaves
                     ' the same as the ToString form used elsewhere.
                     If subkey.ToString.Contains(JavaName) And Not subkey.Contains("Development Kit") Then
-                        If Not convertTeminVer >= JavaVerConvered And OutPut = "Outdated" Then
+                        If Not installedVersionConverted >= JavaVerConvered And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                             Chk_OracleJavax86.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_OracleJavax86.Checked = True
                             AppsHKLM = AppsHKLM + 1
-                        ElseIf convertTeminVer >= JavaVerConvered And OutPut = "Updated" Then
+                        ElseIf installedVersionConverted >= JavaVerConvered And OutPut = "Updated" Then
                             Chk_OracleJavax86.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
@@ -616,12 +616,12 @@ Partial Public Class VELVEREN
                     ' Same runtime test as above, routed to the x64 checkbox for keys outside
                     ' Wow6432Node on a 64-bit machine.
                     If subkey.ToString.Contains(JavaName) And Not subkey.Contains("Development Kit") Then
-                        If Not convertTeminVer >= JavaVerConvered And OutPut = "Outdated" Then
+                        If Not installedVersionConverted >= JavaVerConvered And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                             Chk_OracleJavax64.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_OracleJavax64.Checked = True
                             AppsHKLM = AppsHKLM + 1
-                        ElseIf convertTeminVer >= JavaVerConvered And OutPut = "Updated" Then
+                        ElseIf installedVersionConverted >= JavaVerConvered And OutPut = "Updated" Then
                             Chk_OracleJavax64.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
@@ -631,12 +631,12 @@ Partial Public Class VELVEREN
                 ' display name that contains both JavaName and Java8Name is judged by both blocks.
                 If is64bit = 0 Or KeyPath.ToString.Contains("Wow6432Node") Then
                     If subkey.ToString.Contains(Java8Name) And Not subkey.Contains("Development Kit") Then
-                        If Not convertTeminVer >= Java8VerConverted And OutPut = "Outdated" Then
+                        If Not installedVersionConverted >= Java8VerConverted And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                             Chk_Java8x86.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_Java8x86.Checked = True
                             AppsHKLM = AppsHKLM + 1
-                        ElseIf convertTeminVer >= Java8VerConverted And OutPut = "Updated" Then
+                        ElseIf installedVersionConverted >= Java8VerConverted And OutPut = "Updated" Then
                             Chk_Java8x86.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
@@ -645,12 +645,12 @@ Partial Public Class VELVEREN
                     ' Java 8 entries outside Wow6432Node on a 64-bit machine fill the x64 Java 8
                     ' checkbox.
                     If subkey.ToString.Contains(Java8Name) And Not subkey.Contains("Development Kit") Then
-                        If Not convertTeminVer >= Java8VerConverted And OutPut = "Outdated" Then
+                        If Not installedVersionConverted >= Java8VerConverted And OutPut = "Outdated" Then
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                             Chk_Java8x64.ForeColor = OutdatedColor
                             If ReScan = False Then Chk_Java8x64.Checked = True
                             AppsHKLM = AppsHKLM + 1
-                        ElseIf convertTeminVer >= Java8VerConverted And OutPut = "Updated" Then
+                        ElseIf installedVersionConverted >= Java8VerConverted And OutPut = "Updated" Then
                             Chk_Java8x64.ForeColor = UpdatedColor
                             If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         End If
@@ -679,12 +679,12 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(KliteName) Then
-                    If Not convertTeminVer >= KliteVerConverted And OutPut = "Outdated" Then
+                    If Not installedVersionConverted >= KliteVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Klite.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Klite.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf convertTeminVer >= KliteVerConverted And OutPut = "Updated" Then
+                    ElseIf installedVersionConverted >= KliteVerConverted And OutPut = "Updated" Then
                         Chk_Klite.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -802,24 +802,24 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(FirefoxName) Then
-                    If Not convertTeminVer >= FirefoxVerConverted And OutPut = "Outdated" Then
+                    If Not installedVersionConverted >= FirefoxVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_MozillaFirefox.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MozillaFirefox.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf convertTeminVer >= FirefoxVerConverted And OutPut = "Updated" Then
+                    ElseIf installedVersionConverted >= FirefoxVerConverted And OutPut = "Updated" Then
                         Chk_MozillaFirefox.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
                 End If
                 If subkey.ToString.Contains(ThunderbirdName) Then
                     ' Thunderbird is compared as a Version against ThunderbirdVerConvered.
-                    If Not convertTeminVer >= ThunderbirdVerConvered And OutPut = "Outdated" Then
+                    If Not installedVersionConverted >= ThunderbirdVerConvered And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Thunderbird.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Thunderbird.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf convertTeminVer >= ThunderbirdVerConvered And OutPut = "Updated" Then
+                    ElseIf installedVersionConverted >= ThunderbirdVerConvered And OutPut = "Updated" Then
                         Chk_Thunderbird.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1001,12 +1001,12 @@ Partial Public Class VELVEREN
                 End If
                 If subkey.ToString.Contains(PidginName) Then
                     ' Pidgin is compared as a Version against PidginVerConverted.
-                    If Not convertTeminVer >= PidginVerConverted And OutPut = "Outdated" Then
+                    If Not installedVersionConverted >= PidginVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_Pidgin.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_Pidgin.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf convertTeminVer >= PidginVerConverted And OutPut = "Updated" Then
+                    ElseIf installedVersionConverted >= PidginVerConverted And OutPut = "Updated" Then
                         Chk_Pidgin.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1040,12 +1040,12 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(PureSyncName) Then
-                    If Not convertTeminVer >= PureSyncVerConverted And OutPut = "Outdated" Then
+                    If Not installedVersionConverted >= PureSyncVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_PureSync.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_PureSync.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf convertTeminVer >= PureSyncVerConverted And OutPut = "Updated" Then
+                    ElseIf installedVersionConverted >= PureSyncVerConverted And OutPut = "Updated" Then
                         Chk_PureSync.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1140,12 +1140,12 @@ Partial Public Class VELVEREN
                 End If
                 ' Skype is compared as a Version against SkypeVerConverted.
                 If subkey.ToString.Contains(SkypeName) Then
-                    If Not convertTeminVer >= SkypeVerConverted And OutPut = "Outdated" Then
+                    If Not installedVersionConverted >= SkypeVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_MSSkype.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_MSSkype.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf convertTeminVer >= SkypeVerConverted And OutPut = "Updated" Then
+                    ElseIf installedVersionConverted >= SkypeVerConverted And OutPut = "Updated" Then
                         Chk_MSSkype.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
@@ -1234,12 +1234,12 @@ Partial Public Class VELVEREN
                     End If
                 End If
                 If subkey.ToString.Contains(TeamVeiwerName) Then
-                    If Not convertTeminVer >= TeamVeiwerVerConverted And OutPut = "Outdated" Then
+                    If Not installedVersionConverted >= TeamVeiwerVerConverted And OutPut = "Outdated" Then
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                         Chk_TeamViewer.ForeColor = OutdatedColor
                         If ReScan = False Then Chk_TeamViewer.Checked = True
                         AppsHKLM = AppsHKLM + 1
-                    ElseIf convertTeminVer >= TeamVeiwerVerConverted And OutPut = "Updated" Then
+                    ElseIf installedVersionConverted >= TeamVeiwerVerConverted And OutPut = "Updated" Then
                         Chk_TeamViewer.ForeColor = UpdatedColor
                         If ReScan = False Then RTB.AppendText(subkey & "  -  " & installedVersion & Environment.NewLine)
                     End If
