@@ -171,7 +171,7 @@ Partial Public Class VELVEREN
     'Checks boolean and flags the program as unchecked
     Private Sub Chk_MSSilverlight_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
         If Chk_MSSilverlight.Checked = False Then
-            unchecked_skype = 1
+            unchecked_silverlight = 1
         End If
     End Sub
 

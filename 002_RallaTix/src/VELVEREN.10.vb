@@ -33,6 +33,7 @@ Partial Public Class VELVEREN
         PictureBox_about.BackColor = Color.FromArgb(100, 100, 100)
         Label10.BackColor = Color.FromArgb(100, 100, 100)
         If My.Computer.FileSystem.FileExists(Environment.GetEnvironmentVariable("SystemRoot") & "\Microsoft.NET\assembly\GAC_MSIL\Microsoft.Win32.TaskScheduler\v4.0_2.5.28.0__0d013ddd5178a2ae\Microsoft.Win32.TaskScheduler.dll") = True Then
+            GetScheduleTask()
         ElseIf My.Computer.FileSystem.FileExists(Application.StartupPath & "\Microsoft.Win32.TaskScheduler.dll") Then
 
             ' This is an exact string match on FileVersion. Any other version in the startup
@@ -249,8 +250,7 @@ Partial Public Class VELVEREN
             ' AppMenuStip_Opening treats a missing value the same as "0".
             regKey.SetValue("Skip_" & AppMenuStip.SourceControl.Name.ToString, "0")
             Dim EnableAppCheckbox As CheckBox = AppMenuStip.SourceControl
-            Me.Font = New Font(EnableAppCheckbox.Font, System.Drawing.FontStyle.Regular)
-            EnableAppCheckbox.Font = Me.Font
+            EnableAppCheckbox.Font = New Font(EnableAppCheckbox.Font, System.Drawing.FontStyle.Regular)
             ' The checkbox is re-ticked only if it currently shows OutdatedColor, meaning an
             ' update is pending.
             If EnableAppCheckbox.ForeColor = OutdatedColor Then
@@ -263,8 +263,7 @@ Partial Public Class VELVEREN
 
             regKey.SetValue("Skip_" & AppMenuStip.SourceControl.Name.ToString, "1")
             Dim DisableCheckbox As CheckBox = AppMenuStip.SourceControl
-            Me.Font = New Font(DisableCheckbox.Font, System.Drawing.FontStyle.Strikeout)
-            DisableCheckbox.Font = Me.Font
+            DisableCheckbox.Font = New Font(DisableCheckbox.Font, System.Drawing.FontStyle.Strikeout)
             ' Black plus strikeout is the look of a checkbox whose scanning is off.
             ' AppMenuStip_Opening reads black as "no uninstall entry".
             DisableCheckbox.ForeColor = Color.Black

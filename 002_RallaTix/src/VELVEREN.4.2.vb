@@ -1220,7 +1220,7 @@ Partial Public Class VELVEREN
                     If ComboBox_Options_Language.Text = "French" And reader.Name = "MSEDownload_FR" Then
                         MSEDownload = reader.ReadInnerXml.ToString()
                     End If
-                    If ComboBox_Options_Language.Text = "German" And reader.Name = "MSEDownload_DA" Then
+                    If ComboBox_Options_Language.Text = "German" And reader.Name = "MSEDownload_DE" Then
                         MSEDownload = reader.ReadInnerXml.ToString()
                     End If
                     If ComboBox_Options_Language.Text = "Japanese" And reader.Name = "MSEDownload_JP" Then

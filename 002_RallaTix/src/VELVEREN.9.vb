@@ -237,6 +237,14 @@ Partial Public Class VELVEREN
                 ITCacheFirstCheckDone = 0
                 Chk_Options_ITCacheMode.CheckState = CheckState.Checked
                 ITCacheFirstCheckDone = 1
+            Else
+                ' With the folder gone, the default download folder and the two options come back.
+                Registry.LocalMachine.CreateSubKey("SOFTWARE\RallaTix\Options").DeleteValue("DownloadPath", False)
+                DownloadPath = Mid(System.Environment.GetFolderPath(Environment.SpecialFolder.System), 1, 3) + "RallaTixUpdates"
+                Chk_Options_DownloadPathChange.Text = String.Format("{0}: {1}", Translate("Cache"), DownloadPath)
+                Chk_Options_DownloadPathChange.Enabled = True
+                Chk_Options_DontDeleteAppInstallers.Enabled = True
+                SetToolTips()
             End If
         End If
     End Sub

@@ -112,6 +112,7 @@ Module globalmodule
     Public unchecked_CCleaner As Integer = 0
     Public unchecked_chrome As Integer = 0
     Public unchecked_skype As Integer = 0
+    Public unchecked_silverlight As Integer = 0
     Public unchecked_itunes As Integer = 0
     Public unchecked_quicktime As Integer = 0
     Public unchecked_javax64 As Integer = 0

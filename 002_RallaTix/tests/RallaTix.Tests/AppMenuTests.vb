@@ -59,6 +59,9 @@ Public Class AppMenuTests
             Assert.Equal(RallaTix.Variables.OutdatedColor, form.Chk_WinSCP.ForeColor)
             UseItem(form, form.Chk_WinSCP, form.ToolStrip_DisableScanningPerApp)
             Assert.Equal("1", Registry.LocalMachine.OpenSubKey(Options).GetValue("Skip_Chk_WinSCP"))
+            ' Only the app's box is struck through, not the window's font that the others inherit.
+            Assert.True(form.Chk_WinSCP.Font.Strikeout)
+            Assert.False(form.Font.Strikeout)
             Click(form.CHKBTN)
             Assert.Equal(Drawing.Color.Black, form.Chk_WinSCP.ForeColor)
             Assert.False(form.Chk_WinSCP.Checked)

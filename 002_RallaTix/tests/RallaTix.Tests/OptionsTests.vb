@@ -96,6 +96,31 @@ Public Class OptionsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ClearedCacheModeWithItsFolderDeletedGivesBackTheDefaultFolder()
+        Dim saved = SaveKeys()
+        Dim savedPath As String = RallaTix.Variables.DownloadPath
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList.ForEach(Sub(f) f.Close())
+        Try
+            Using form As RallaTix.VELVEREN = OpenMainForm()
+                closer.Start()
+                form.Chk_Options_ITCacheMode.Checked = True
+                closer.Stop()
+                Assert.False(form.Chk_Options_DownloadPathChange.Enabled)
+                IO.Directory.Delete(RallaTix.Variables.DownloadPath)
+                form.Chk_Options_ITCacheMode.Checked = False
+                Assert.Equal(savedPath, RallaTix.Variables.DownloadPath)
+                Assert.True(form.Chk_Options_DownloadPathChange.Enabled)
+                Assert.True(form.Chk_Options_DontDeleteAppInstallers.Enabled)
+                Assert.Null(Registry.LocalMachine.OpenSubKey("SOFTWARE\RallaTix\Options").GetValue("DownloadPath"))
+            End Using
+        Finally
+            RallaTix.Variables.DownloadPath = savedPath
+            RestoreKeys(saved)
+        End Try
+    End Sub
+
     ''' <summary>A new start of the program: the options are not yet read (as in a new process).</summary>
     Private Function OpenNextStart() As RallaTix.VELVEREN
         RallaTix.Variables.FirstOptionsCheck = True

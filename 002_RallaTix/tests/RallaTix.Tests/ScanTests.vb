@@ -39,6 +39,22 @@ Public Class ScanTests
     End Sub
 
     <Fact>
+    Public Sub GermanLanguageTakesTheGermanDownloads()
+        Using options = Registry.LocalMachine.CreateSubKey("SOFTWARE\RallaTix\Options")
+            options.SetValue("Language", "German")
+        End Using
+        Try
+            Using form As VELVEREN = OpenMainForm()
+                Assert.EndsWith("/MSEDownload_DE.exe", globalmodule.MSEDownload)
+            End Using
+        Finally
+            Using options = Registry.LocalMachine.CreateSubKey("SOFTWARE\RallaTix\Options")
+                options.DeleteValue("Language", False)
+            End Using
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AppWithScanDisabledIsNotJudged()
         Using options = Registry.LocalMachine.CreateSubKey("SOFTWARE\RallaTix\Options")
             options.SetValue("Skip_Chk_Atom", "1")

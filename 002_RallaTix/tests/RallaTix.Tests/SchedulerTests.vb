@@ -122,6 +122,25 @@ Public Class SchedulerTests
     End Sub
 
     <Fact>
+    Public Sub TabReadsTheTaskWhenTheLibraryIsInstalledForAllUsers()
+        Dim systemRoot As String = Path.Combine(Path.GetTempPath(), "rallatix-systemroot-" & Guid.NewGuid().ToString("N"))
+        Dim gac As String = Path.Combine(systemRoot, "Microsoft.NET", "assembly", "GAC_MSIL", "Microsoft.Win32.TaskScheduler", "v4.0_2.5.28.0__0d013ddd5178a2ae")
+        Directory.CreateDirectory(gac)
+        File.Copy(GetType(Microsoft.Win32.TaskScheduler.TaskService).Assembly.Location, Path.Combine(gac, "Microsoft.Win32.TaskScheduler.dll"))
+        Environment.SetEnvironmentVariable("SystemRoot", systemRoot)
+        Try
+            ClickAndAnswer(_form.Button_SaveSuggestedSchedule)
+            _form.Button_Scheduler_Clear.PerformClick()
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(_form.Label_Scheduler, {EventArgs.Empty})
+            Assert.True(_form.RB_TaskTrue.Checked)
+            Assert.Equal("12", _form.ComboBox1.Text)
+        Finally
+            Environment.SetEnvironmentVariable("SystemRoot", Nothing)
+            Directory.Delete(systemRoot, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DeleteRemovesTheTask()
         ClickAndAnswer(_form.Button_SaveSuggestedSchedule)
         Assert.True(File.Exists(TaskFile))
